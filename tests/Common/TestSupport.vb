@@ -49,9 +49,8 @@ Public Module TestLayout
     End Function
 
     Public Sub SetRegistry(app As String)
-        If Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH") Is Nothing Then
-            Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Path.GetTempPath(), "symphony-test-registry"))
-        End If
+        ' One registry store per test process, so test runs side by side don't share the key.
+        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Path.GetTempPath(), "symphony-registry-" & Process.GetCurrentProcess().Id))
         For Each key In {"SOFTWARE\FOREST\Symphony", "SOFTWARE\FOREST\Symphony_Nagano"}
             Using k = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(key)
                 k.SetValue("ApplicationPath", app)
