@@ -24,7 +24,7 @@ for key in symphony symphony_nagano; do
   printf '<values>\n<value name="ApplicationPath" type="string">%s/</value>\n</values>\n' "$APP" \
     > "$MONO_REGISTRY_PATH/LocalMachine/software/forest/$key/values.xml"
 done
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=ja_JP.UTF-8    # backslash paths; the clinic's Japanese culture
 export FONTCONFIG_FILE="$REPO/setup/fonts.conf"
 
 # A default printer (cups-pdf) for the code that asks PrinterSettings for one.
