@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Imports System.IO
 
 ''' <summary>
-''' Checks the edition, runs the schema and fee steps on every DATA subfolder, then copies program,
+''' Checks the edition, runs the schema and fee steps on every Data subfolder, then copies program,
 ''' report and restore files into the install folder.
 ''' </summary>
 Public Class アップデート
@@ -123,8 +123,8 @@ Public Class アップデート
       Me.Close()
       Exit Sub
     End If
-    ' A trailing backslash lets the "DATA", "Exe" and other suffixes form paths: "D:\Inst" becomes
-    ' "D:\Inst\", then "D:\Inst\DATA".
+    ' A trailing backslash lets the "Data", "Exe" and other suffixes form paths: "D:\Inst" becomes
+    ' "D:\Inst\", then "D:\Inst\Data".
     If Microsoft.VisualBasic.Right(Value, 1) <> "\" Then
       Value = Value & "\"
     End If
@@ -145,16 +145,16 @@ Public Class アップデート
     End If
 
     'データアップデート処理
-    Dim DirAll As New DirectoryInfo(WK_Path + "DATA")
+    Dim DirAll As New DirectoryInfo(WK_Path + "Data")
 
-    ' Each subfolder of DATA holds one month's Data.dat. Characters 1–4 and 5–6 of its name are
+    ' Each subfolder of Data holds one month's Data.dat. Characters 1–4 and 5–6 of its name are
     ' used only for the status text: a folder named "ABCDEF" shows " [ABCD年EF月分]". Enumeration
     ' order is not guaranteed.
     For Each dI As DirectoryInfo In DirAll.GetDirectories()
-      ToolStripStatusLabel.Text = " [" & Mid(dI.ToString(), 1, 4) & "年" & Mid(dI.ToString(), 5, 2) & "月分]　データ更新中..."
+      ToolStripStatusLabel.Text = " [" & Mid(dI.Name, 1, 4) & "年" & Mid(dI.Name, 5, 2) & "月分]　データ更新中..."
       Application.DoEvents()
 
-      Dim WK_Path2 As String = WK_Path + "DATA\" + dI.ToString()
+      Dim WK_Path2 As String = WK_Path + "Data\" + dI.Name
       Try
         ' This Cnn is local to the Using block and hides the field of the same name.
         Using Cnn As New OleDbConnection
@@ -236,21 +236,21 @@ Public Class アップデート
     ' folder throws here, outside any Try, unlike in the database loop.
     Dim uDir As New DirectoryInfo(My.Application.Info.DirectoryPath + "\Exe")
     For Each dF As FileInfo In uDir.GetFiles
-      My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\Exe\" + dF.ToString, WK_Path + "Exe\" + dF.ToString, True)
+      My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\Exe\" + dF.Name, WK_Path + "Exe\" + dF.Name, True)
     Next
 
     ToolStripStatusLabel.Text = " Reportsファイル更新中..."
     Application.DoEvents()
     Dim Rdir As New DirectoryInfo(My.Application.Info.DirectoryPath + "\Reports")
     For Each dF As FileInfo In Rdir.GetFiles
-      My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\Reports\" + dF.ToString, WK_Path + "Reports\" + dF.ToString, True)
+      My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\Reports\" + dF.Name, WK_Path + "Reports\" + dF.Name, True)
     Next
 
     ToolStripStatusLabel.Text = " SysRestoreファイル更新中..."
     Application.DoEvents()
     Dim uSR As New DirectoryInfo(My.Application.Info.DirectoryPath + "\SysRestore")
     For Each dF As FileInfo In uSR.GetFiles
-      My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\SysRestore\" + dF.ToString, WK_Path + "SysRestore\" + dF.ToString, True)
+      My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\SysRestore\" + dF.Name, WK_Path + "SysRestore\" + dF.Name, True)
     Next
 
     ' Copied files keep the source's attributes, so read-only is cleared again on Exe and Reports.
