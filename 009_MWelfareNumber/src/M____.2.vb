@@ -160,6 +160,7 @@ Partial Public Class M福祉番号
 
         If MaxLength < Length Then
             byteCheck = Encoding.GetEncoding(932).GetBytes(Sender.Text)
+            If Encoding.GetEncoding(932).GetByteCount(Encoding.GetEncoding(932).GetChars(byteCheck, 0, MaxLength)) > MaxLength Then MaxLength -= 1 ' a cut inside a double-byte character: cut before it
             Sender.Text = Encoding.GetEncoding(932).GetChars(byteCheck, 0, MaxLength)
             Sender.SelectionStart = MaxLength
         End If

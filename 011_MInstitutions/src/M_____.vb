@@ -393,6 +393,7 @@ READ:
             部分バイト列 = Encoding.GetEncoding(932).GetBytes(Sender.Text)
             ' Assigning Text raises this handler again. That second pass finds the text within the
             ' limit and leaves it alone.
+            If Encoding.GetEncoding(932).GetByteCount(Encoding.GetEncoding(932).GetChars(部分バイト列, 0, 既定バイト数)) > 既定バイト数 Then 既定バイト数 -= 1 ' a cut inside a double-byte character: cut before it
             Sender.Text = Encoding.GetEncoding(932).GetChars(部分バイト列, 0, 既定バイト数)
 
             ' 末尾にカーソルを移動

@@ -682,6 +682,7 @@ Partial Public Class M保険者番号
             ByteData = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
             ' Setting Text raises TextChanged again. On that pass the text is within the limit, so
             ' nothing more is cut.
+            If System.Text.Encoding.GetEncoding(932).GetByteCount(System.Text.Encoding.GetEncoding(932).GetChars(ByteData, 0, MaxLen)) > MaxLen Then MaxLen -= 1 ' a cut inside a double-byte character: cut before it
             Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(ByteData, 0, MaxLen)
             ' MaxLen is a byte count, so with full-width text it is larger than the text length.
             Sender.SelectionStart = MaxLen  'カーソルを末尾とする

@@ -78,7 +78,7 @@ Partial Public Class 要加療期間確認
 
         Try
             ''データベース開く
-            Cnn = New System.Data.OleDb.OleDbConnection("PROVIDER=Microsoft.ACE.OLEDB.12.0;DATA SOURCE=" & DATA_Path & STR_DSN & "\DATA.dat;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+            Cnn = New System.Data.OleDb.OleDbConnection("PROVIDER=Microsoft.ACE.OLEDB.12.0;DATA SOURCE=" & DATA_Path & STR_DSN & "\Data.dat;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
             Cnn.Open()
             Cmd = Cnn.CreateCommand
 

@@ -51,11 +51,11 @@ Partial Public Class 要加療期間確認
     Dim Ctrl_許可lbl() As Label
 
     ''' <summary>
-    ''' The array is declared without bounds and stays Nothing until it is given a size; its length
-    ''' and the twenty visible rows are separate numbers, so a scroll position must be range-checked
-    ''' against it.
+    ''' Rows 0 to 999, one per patient, matching the scroll bar's Maximum of 999; its length and the
+    ''' twenty visible rows are separate numbers, so a scroll position must be range-checked against
+    ''' it.
     ''' </summary>
-    Private Mデータ() As MyResult
+    Private Mデータ(999) As MyResult
 
     ''' <summary>
     ''' These are Public, so other code can use the same connection; while zRdr is open, ADO.NET
