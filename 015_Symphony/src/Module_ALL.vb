@@ -219,4 +219,32 @@ Module Module_ALL
 
     End Function
 
+    ''' <summary>
+    ''' The current month folder (yyyyMM) under DATA_Path; 月度切替FLG is the folder 月度切替Dialog switched to.
+    ''' </summary>
+    Public Dataフォルダ As String
+    Public 月度切替FLG As String = ""
+
+    ''' <summary>
+    ''' Reads the first row of Q_施術者 in the current month's database into M月度, M機関ID and M施術者名.
+    ''' </summary>
+    Public Sub M管理取得()
+        Cnn = New OleDb.OleDbConnection("PROVIDER=Microsoft.ACE.OLEDB.12.0;DATA SOURCE=" & DATA_Path & Dataフォルダ & "\Data.dat;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+        Cnn.Open()
+        Cmd = Cnn.CreateCommand()
+        Cmd.CommandText = "SELECT * FROM [Q_施術者]"
+        Rdr = Cmd.ExecuteReader()
+        If Rdr.Read() Then
+            M月度 = Date.Parse(Rdr("月度")).ToString("yyyy/MM/dd")
+            M施術者名 = ""
+            If Not String.IsNullOrEmpty(Rdr("@機関ID").ToString) Then
+                M機関ID = Rdr("@機関ID")
+                M施術者名 = Rdr("施術者名").ToString
+            End If
+        End If
+        Rdr.Close()
+        Cmd.Dispose()
+        Cnn.Close()
+    End Sub
+
 End Module

@@ -18,6 +18,7 @@ Public Class 月度切替Dialog
         ディレクト = New DirectoryInfo(DATA_Path)
 
         DirList = ディレクト.GetDirectories()
+        Array.Sort(DirList, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
 
         If DirList.Length = 0 Then
             Exit Sub
@@ -32,8 +33,8 @@ Public Class 月度切替Dialog
         For 連番 = 0 To DirList.Length - 1
             ' The "000000" folder is skipped and its slot stays Nothing; Array.Sort puts Nothing
             ' first, and the list loop below drops it.
-            If Not DirList(連番).ToString = "000000" Then
-                月度月日(連番) = DirList(連番).ToString.Substring(0, 4) & "/" & DirList(連番).ToString.Substring(4, 2) + "/01"
+            If Not DirList(連番).Name = "000000" Then
+                月度月日(連番) = DirList(連番).Name.Substring(0, 4) & "/" & DirList(連番).Name.Substring(4, 2) + "/01"
             End If
 
         Next

@@ -13,13 +13,14 @@ Public Class データ削除Dialog
 
         Dim DI As New System.IO.DirectoryInfo(DATA_Path)
         Dim 年月Folder() As System.IO.DirectoryInfo = DI.GetDirectories()
+        Array.Sort(年月Folder, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
         If 年月Folder.Length = 0 Then Exit Sub
 
         Dim 履歴データ(年月Folder.Length - 1) As String
         For i As Integer = 0 To 年月Folder.Length - 1
             ' A folder such as 202301 becomes "2023/01/01" so Date.Parse can read it.
-            If 年月Folder(i).ToString <> "000000" Then
-                履歴データ(i) = 年月Folder(i).ToString.Substring(0, 4) & "/" & 年月Folder(i).ToString.Substring(4, 2) & "/01"
+            If 年月Folder(i).Name <> "000000" Then
+                履歴データ(i) = 年月Folder(i).Name.Substring(0, 4) & "/" & 年月Folder(i).Name.Substring(4, 2) & "/01"
             End If
         Next
 
@@ -83,7 +84,7 @@ Public Class データ削除Dialog
 
             For i As Integer = 0 To 年月Folder.Length - 1
                 Dim foldername As Integer = 0
-                Integer.TryParse(年月Folder(i).ToString, foldername)
+                Integer.TryParse(年月Folder(i).Name, foldername)
                 ' Folder names are compared as yyyyMM integers, and the cutoff month itself is
                 ' included.
                 If btn年月 >= foldername Then
