@@ -3,6 +3,29 @@ Partial Class M料金参照
 
 #Region "Windows フォーム デザイナで生成されたコード "
 
+    Public Sub New()
+        MyBase.New()
+
+        'この呼び出しは、Windows フォーム デザイナで必要です。
+        InitializeComponent()
+
+    End Sub
+
+    'Form は、コンポーネント一覧に後処理を実行するために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(M料金参照))
@@ -952,6 +975,215 @@ Partial Class M料金参照
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
     End Sub
+
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents StatusBarLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStrip見出 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Btn_ESC As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Btn_F12 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lbl_当月度 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_鍼灸 As System.Windows.Forms.TabPage
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術12 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術5 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H労施術4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txt_H労施術7 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H施術0 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H労施術6 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H施術11 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H労施術11 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H施術6 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H労施術0 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H施術7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術4 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_H施術5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents txt_H施術12 As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Tab_マッサージ As System.Windows.Forms.TabPage
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術26 As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術27 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術32 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術28 As System.Windows.Forms.TextBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術3 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術30 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術29 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術31 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術32 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術30 As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術9 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術21 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術8 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術22 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術7 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術23 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術6 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術31 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術24 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術25 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術15 As System.Windows.Forms.TextBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術14 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術16 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術13 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術17 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術12 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術18 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術11 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術19 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術20 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術20 As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術19 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術11 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術18 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術12 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術17 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術13 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術16 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術14 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術15 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術25 As System.Windows.Forms.TextBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術24 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術23 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術6 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術22 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術7 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術21 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術9 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術0 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術10 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M施術29 As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術28 As System.Windows.Forms.TextBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術27 As System.Windows.Forms.TextBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents txt_M施術26 As System.Windows.Forms.TextBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents txt_M労施術2 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_M労施術1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tab_往療 As System.Windows.Forms.TabPage
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents txt_労往療2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents txt_往療2 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_労往療1 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_労往療0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents txt_往療1 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_往療0 As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_労開始1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_労開始0 As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents lbl_労終了1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_労終了0 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents lbl_開始1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_開始0 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lbl_終了1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_終了0 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents comb_端数日 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents comb_端数月 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txt_交付料 As System.Windows.Forms.TextBox
 
 #End Region
 
