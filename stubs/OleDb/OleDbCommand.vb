@@ -1,0 +1,64 @@
+' Stand-in for System.Data.OleDb.OleDbCommand (System.Data.dll; Mono does not implement OleDb).
+' Runs the Jet statement on the connection's SQLite file after OleDbJetSql has translated it;
+' markers bind by position, surplus parameters are ignored. The transaction is the connection's,
+' so Transaction is only kept.
+Namespace Global.System.Data.OleDb
+
+    Public Class OleDbCommand
+        Implements IDisposable
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(cmdText As String, connection As OleDbConnection)
+            CommandText = cmdText
+            Me.Connection = connection
+        End Sub
+
+        Public Property CommandText As String = ""
+        Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
+        Public ReadOnly Property Parameters As New OleDbParameterCollection
+
+        Public Function CreateParameter() As OleDbParameter
+            Return New OleDbParameter()
+        End Function
+
+        Private Function Prepare() As Mono.Data.Sqlite.SqliteCommand
+            If Connection Is Nothing OrElse Connection.Sqlite Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
+            Dim values As New List(Of Object)
+            Dim c = Connection.Sqlite.CreateCommand()
+            c.CommandText = OleDbJetSql.Translate(CommandText, Parameters.List, Connection, values)
+            For i = 0 To values.Count - 1
+                c.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter("@p" & (i + 1), values(i)))
+            Next
+            Return c
+        End Function
+
+        Public Function ExecuteNonQuery() As Integer
+            Using c = Prepare()
+                Return c.ExecuteNonQuery()
+            End Using
+        End Function
+
+        Public Function ExecuteReader() As OleDbDataReader
+            Using c = Prepare()
+                Using r = c.ExecuteReader()
+                    Return New OleDbDataReader(r)
+                End Using
+            End Using
+        End Function
+
+        ''' <summary>The first column of the first row; Nothing when there is no row.</summary>
+        Public Function ExecuteScalar() As Object
+            Dim r = ExecuteReader()
+            If r.Rows.Count = 0 OrElse r.FieldCount = 0 Then Return Nothing
+            Return r.Rows(0)(0)
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
+    End Class
+
+End Namespace
