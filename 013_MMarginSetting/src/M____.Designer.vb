@@ -327,7 +327,7 @@ Partial Class M余白設定
         'RBtn_データ様式
         '
         Me.RBtn_データ様式.AutoSize = True
-        Me.RBtn_データ様式.Location = New System.Drawing.Point(116, 24)
+        Me.RBtn_データ様式.Location = New System.Drawing.Point(112, 24)
         Me.RBtn_データ様式.Name = "RBtn_データ様式"
         Me.RBtn_データ様式.Size = New System.Drawing.Size(90, 20)
         Me.RBtn_データ様式.TabIndex = 7
@@ -338,7 +338,7 @@ Partial Class M余白設定
         'RBtn_施術様式
         '
         Me.RBtn_施術様式.AutoSize = True
-        Me.RBtn_施術様式.Location = New System.Drawing.Point(212, 24)
+        Me.RBtn_施術様式.Location = New System.Drawing.Point(204, 24)
         Me.RBtn_施術様式.Name = "RBtn_施術様式"
         Me.RBtn_施術様式.Size = New System.Drawing.Size(90, 20)
         Me.RBtn_施術様式.TabIndex = 8
