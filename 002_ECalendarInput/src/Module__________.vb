@@ -239,12 +239,12 @@ Friend Module Module_施術カレンダー共有
                 If .Ctrl_施術C(i).Checked = True Then
                     Z_施術明細(i).施術C = 1
                 End If
+                ' An empty treater number is stored as 0.
+                Z_施術明細(i).施術者番号 = IIf(String.IsNullOrEmpty(.Ctrl_施術者番号(i).Text), 0, .Ctrl_施術者番号(i).Text)
                 ' Dropdown index 0 means no visit. Only a real selection fills in the visit
                 ' fields.
                 If .Ctrl_前患家名(i).SelectedIndex > 0 Then '訪問FLG
                     Z_施術明細(i).前患家名 = .Ctrl_前患家名(i).Text
-                    ' An empty treater number is stored as 0.
-                    Z_施術明細(i).施術者番号 = IIf(String.IsNullOrEmpty(.Ctrl_施術者番号(i).Text), 0, .Ctrl_施術者番号(i).Text)
                     With .Ctrl_訪問(i)
                         Select Case .Text
                             Case "訪１"
