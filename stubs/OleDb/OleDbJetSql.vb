@@ -364,7 +364,11 @@ Namespace Global.System.Data.OleDb
                     For Each t In run
                         If t.Kind = K.Sym AndAlso t.Text = op Then
                             Dim x = Join(piece).Trim()
-                            parts.Add(If(op = "&", "IFNULL((" & x & "),'')", "(" & x & ")"))
+                            If piece.FindAll(Function(y) y.Kind <> K.Space).Count = 1 AndAlso Not piece.Exists(Function(y) y.Kind = K.Group OrElse y.Kind = K.Sym) Then
+                                parts.Add(If(op = "&" AndAlso piece.Exists(Function(y) y.Kind <> K.Str AndAlso y.Kind <> K.Space), "IFNULL(" & x & ",'')", x))
+                            Else
+                                parts.Add(If(op = "&", "IFNULL((" & x & "),'')", "(" & x & ")"))
+                            End If
                             piece.Clear()
                         Else
                             piece.Add(t)
