@@ -74,8 +74,8 @@ Partial Public Class M保険者番号
         If LimitLen < byteLen Then
             '入力されている部分をバイト型配列に変換
             byteOriginal = System.Text.Encoding.GetEncoding(EncodeType).GetBytes(Sender.Text)
-            'バイト数で切り出し
-            Sender.Text = System.Text.Encoding.GetEncoding(EncodeType).GetChars(byteOriginal, 0, LimitLen)
+            'バイト数で切り出し（2バイト文字の途中で切れるときはその手前まで）
+            Sender.Text = System.Text.Encoding.GetEncoding(EncodeType).GetChars(byteOriginal, 0, LimitLen - If(System.Text.Encoding.GetEncoding(EncodeType).GetByteCount(System.Text.Encoding.GetEncoding(EncodeType).GetChars(byteOriginal, 0, LimitLen)) > LimitLen, 1, 0))
             ' Setting Text raises this handler again. The second pass is within the limit and
             ' changes nothing.
             Sender.SelectionStart = LimitLen
