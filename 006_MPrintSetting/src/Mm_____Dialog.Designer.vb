@@ -167,7 +167,7 @@ Partial Class Mm保険者番号Dialog
         Me.保険者名.HeaderText = "保険者名"
         Me.保険者名.Name = "保険者名"
         Me.保険者名.ReadOnly = True
-        Me.保険者名.Width = 330
+        Me.保険者名.Width = 320
         '
         'Mm保険者番号Dialog
         '
