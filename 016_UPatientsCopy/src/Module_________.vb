@@ -114,6 +114,7 @@ Partial Public Class 患者コピー
 
         ' BC_pathの物理ディレクトリ内にある月度ディレクトリを取得
         dir = BC_path.GetDirectories()
+        Array.Sort(dir, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
         ' With no month folders the list stays empty, and the SelectedIndex check blocks the copy.
         If dir.Length = 0 Then
             Exit Sub
@@ -127,9 +128,9 @@ Partial Public Class 患者コピー
             ' The "000000" folder is skipped and its slot stays Nothing. Empty slots are dropped
             ' when the rows are built. Every other folder name must have at least 6 characters or
             ' Substring throws.
-            If dir(MonthIndex).ToString = "000000" Then
+            If dir(MonthIndex).Name = "000000" Then
             Else
-                strFull(MonthIndex) = dir(MonthIndex).ToString.Substring(0, 4) & "/" & dir(MonthIndex).ToString.Substring(4, 2) & "/01"
+                strFull(MonthIndex) = dir(MonthIndex).Name.Substring(0, 4) & "/" & dir(MonthIndex).Name.Substring(4, 2) & "/01"
             End If
         Next
 

@@ -146,3 +146,35 @@ Public Class MessageBoxAnswerer
         timer.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' Drives a form the code shows modally (ShowDialog): a WinForms timer finds the first visible open
+''' form of the given class name and runs the action on it once.
+''' </summary>
+Public Class FormDriver
+    Implements IDisposable
+
+    Public Done As Boolean
+    Private ReadOnly typeName As String
+    Private ReadOnly action As Action(Of Form)
+    Private WithEvents timer As New Timer With {.Interval = 50}
+
+    Public Sub New(typeName As String, action As Action(Of Form))
+        Me.typeName = typeName
+        Me.action = action
+        timer.Start()
+    End Sub
+
+    Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible)
+        If f Is Nothing Then Return
+        timer.Stop()
+        Done = True
+        action(f)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
