@@ -485,4 +485,22 @@ Partial Public Class 施術シート
         End With
     End Sub
 
+    Private Sub TextBox_Enter(Sender As Object, e As System.EventArgs)
+        If Sender.GetType Is GetType(TextBox) Then
+            If Sender.IMEMode = ImeMode.Disable Then
+                Sender.SelectAll() '全選択
+            Else
+                Sender.SelectionStart = Sender.Text.Length '編集時にカーソルをテキスト末尾にする
+            End If
+        End If
+    End Sub
+
+    Private Sub TextBox_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+        '0～9と、バックスペースとデリート以外の場合
+        If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
+            '何もしない
+            e.Handled = True
+        End If
+    End Sub
+
 End Class

@@ -11,7 +11,7 @@ Partial Public Class 患者シート
     Private components As System.ComponentModel.IContainer
 
     '***宣言******************************************************************
-    Private F患者Dialog As M患者Dialog
+    Private F患者Dialog As New M患者Dialog
 
     ''' <summary>
     ''' The six Ctrl_ arrays match, by element type, the six kinds of control in each 往療明細 row: one

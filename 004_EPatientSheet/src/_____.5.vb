@@ -401,7 +401,7 @@ Partial Public Class 患者シート
                             往療明細_距離0.Focus()
                             Return False
                         End If
-                        For j As Integer = i + 1 To 1
+                        For j As Integer = i + 1 To 15
                             If .前患家名 = M往療明細データ(j).前患家名 Then
                                 MessageBox.Show("往療明細 [前患家名]が重複しています。確認して下さい。" & vbCrLf &
                                                 " 前患家名:" & .前患家名 & " (" & i + 1 & "行目、" & j + 1 & "行目)",

@@ -567,7 +567,7 @@ Partial Public Class 患者シート
             If Rdr.HasRows Then
                 Rdr.Read()
                 With F報告書シート
-                    .交付年号.Text = Rdr("評価日（年号）").ToString
+                    .評価年号.Text = Rdr("評価日（年号）").ToString
                     If Rdr("評価日（年）") > 0 Then
                         .評価年.Text = Rdr("評価日（年）")
                     End If
