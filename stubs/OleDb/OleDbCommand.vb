@@ -1,7 +1,8 @@
 ' Stand-in for System.Data.OleDb.OleDbCommand (System.Data.dll; Mono does not implement OleDb).
 ' Runs the Jet statement on the connection's SQLite file after OleDbJetSql has translated it;
 ' markers bind by position, surplus parameters are ignored. The transaction is the connection's,
-' so Transaction is only kept.
+' so Transaction is only kept. ALTER TABLE ... DROP COLUMN runs with the views set aside, as Jet
+' does not check saved queries.
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
@@ -37,7 +38,25 @@ Namespace Global.System.Data.OleDb
 
         Public Function ExecuteNonQuery() As Integer
             Using c = Prepare()
-                Return c.ExecuteNonQuery()
+                If Not Text.RegularExpressions.Regex.IsMatch(CommandText, "^\s*ALTER\s+TABLE\s.*\sDROP\s+COLUMN\s", Text.RegularExpressions.RegexOptions.IgnoreCase) Then Return c.ExecuteNonQuery()
+                ' Jet drops a column that saved queries read (they fail only when run). SQLite refuses
+                ' while any view fails its check, which also rejects the nested joins of 010's
+                ' Q_連続印刷（状態記入書）, so the views stand aside meanwhile (010's DROP COLUMN steps).
+                Dim views As New List(Of String())
+                Using v = Connection.Sqlite.CreateCommand()
+                    v.CommandText = "SELECT name, sql FROM sqlite_master WHERE type='view' ORDER BY rowid"
+                    Using r = v.ExecuteReader()
+                        While r.Read() : views.Add({r.GetString(0), r.GetString(1)}) : End While
+                    End Using
+                End Using
+                Connection.Run("SAVEPOINT dropcolumn")
+                views.ForEach(Sub(x) Connection.Run("DROP VIEW [" & x(0) & "]"))
+                Try
+                    Return c.ExecuteNonQuery()
+                Finally
+                    views.ForEach(Sub(x) Connection.Run(x(1)))
+                    Connection.Run("RELEASE dropcolumn")
+                End Try
             End Using
         End Function
 
