@@ -105,6 +105,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Dim folder As String = Path.Combine(ReportFolder(), "Printed")
             Directory.CreateDirectory(folder)
             Dim file As String = Path.Combine(folder, Path.GetFileNameWithoutExtension(ReportName()) & "-" & Now.ToString("yyyyMMdd-HHmmss-fff") & ".txt")
+            ' Copies printed within one millisecond each keep their own file.
+            Dim n As Integer = 1
+            Do While IO.File.Exists(file)
+                n += 1
+                file = Path.Combine(folder, Path.GetFileNameWithoutExtension(ReportName()) & "-" & Now.ToString("yyyyMMdd-HHmmss-fff") & "-" & n & ".txt")
+            Loop
             IO.File.WriteAllText(file, ToText(), Encoding.UTF8)
             Return file
         End Function
