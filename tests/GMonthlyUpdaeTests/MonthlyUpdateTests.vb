@@ -80,6 +80,17 @@ Public Class MonthlyUpdateTests
     End Sub
 
     <Fact>
+    Public Sub AFailedUpdateLeavesNoNextMonth()
+        OpenBehindTheCheck()
+        TestLayout.Query(Db(TestLayout.Month), "DROP TABLE [E_患者シート（施術）]")
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            f.Btn_更新開始.PerformClick()
+            Assert.Contains("月次更新は、失敗しました。", a.AllText)
+        End Using
+        Assert.False(Directory.Exists(app & "Data/202412"))
+    End Sub
+
+    <Fact>
     Public Sub RefusesWhenTheNextMonthExists()
         OpenBehindTheCheck()
         Directory.CreateDirectory(app & "Data/202412")

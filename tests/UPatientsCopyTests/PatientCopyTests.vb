@@ -112,4 +112,24 @@ Public Class PatientCopyTests
         Assert.Equal("長野市", TestLayout.Query(Db("202412"), "SELECT 住所 FROM [E_患者シート（往療）] WHERE 患者ID = '0006'")(0))
     End Sub
 
+    <Fact>
+    Public Sub CopyKeepsTheIdWhenItIsFreeInTheTargetMonth()
+        Open(Sub()
+                 Directory.CreateDirectory(app & "Data/202412")
+                 File.Copy(Db(TestLayout.Month), Db("202412"))
+                 TestLayout.Query(Db("202412"), "DELETE FROM E_患者シート")
+             End Sub)
+        f.患者ID.Text = "0001"
+        Press(f.患者ID, Keys.Enter)
+        f.Cmb_月度.SelectedValue = "2024/12/01"
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            f.Btn_患者コピー.PerformClick()
+            Assert.DoesNotContain("使用されています", a.AllText)
+            Assert.Contains("【患者IDは 0001 です】", a.AllText)
+        End Using
+        Assert.Equal("佐藤花子", TestLayout.Query(Db("202412"), "SELECT 患者名 FROM E_患者シート WHERE 患者ID = '0001'")(0))
+        ' The target's own rows of that ID are replaced, not added to.
+        Assert.Equal(1L, TestLayout.Query(Db("202412"), "SELECT COUNT(*) FROM [E_患者シート（傷病）] WHERE 患者ID = '0001'")(0))
+    End Sub
+
 End Class
