@@ -1,8 +1,8 @@
 ' Stand-in for System.Data.OleDb.OleDbCommand (System.Data.dll; Mono does not implement OleDb).
 ' Runs the Jet statement on the connection's SQLite file after OleDbJetSql has translated it;
 ' markers bind by position, surplus parameters are ignored. The transaction is the connection's,
-' so Transaction is only kept. ALTER TABLE ... DROP COLUMN runs with the views set aside, as Jet
-' does not check saved queries.
+' so Transaction is only kept. ALTER TABLE ... ADD COLUMN leaves the rows already there Null, and
+' DROP COLUMN runs with the views set aside (Jet does not check saved queries), as in Jet.
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
@@ -38,6 +38,14 @@ Namespace Global.System.Data.OleDb
 
         Public Function ExecuteNonQuery() As Integer
             Using c = Prepare()
+                Dim add = Text.RegularExpressions.Regex.Match(CommandText, "^\s*ALTER\s+TABLE\s+(\[[^\]]+\]|\S+)\s+ADD\s+COLUMN\s+(\[[^\]]+\]|\S+)", Text.RegularExpressions.RegexOptions.IgnoreCase)
+                If add.Success Then
+                    ' Jet's ADD COLUMN ... DEFAULT leaves the rows already there Null (010 fills them after,
+                    ' and its older months take Null as "not yet converted"); SQLite gives them the default.
+                    c.ExecuteNonQuery()
+                    Connection.Run("UPDATE " & add.Groups(1).Value & " SET " & add.Groups(2).Value & " = NULL")
+                    Return 0
+                End If
                 If Not Text.RegularExpressions.Regex.IsMatch(CommandText, "^\s*ALTER\s+TABLE\s.*\sDROP\s+COLUMN\s", Text.RegularExpressions.RegexOptions.IgnoreCase) Then Return c.ExecuteNonQuery()
                 ' Jet drops a column that saved queries read (they fail only when run). SQLite refuses
                 ' while any view fails its check, which also rejects the nested joins of 010's

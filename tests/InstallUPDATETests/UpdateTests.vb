@@ -81,10 +81,12 @@ Public Class UpdateTests
     Public Sub StartUpdatesAnOlderDatabaseAndCopiesTheFiles()
         Dim app = TestLayout.Make()
         Module_ALL.WritePrivateProfileString("SYSTEM", "VERSION", "20220601", app & "Exe/Z_Version.INI")
+        For Each m In {"202410", "202405"}
+            Directory.CreateDirectory(app & "Data/" & m)
+            TestLayout.RunSql(Path.Combine(TestLayout.RepoRoot(), "setup", "Data.sql"), app & "Data/" & m & "/Data.dat")
+            MakeVer220601(app & "Data/" & m & "/Data.dat", m)
+        Next
         Dim db = app & "Data/202410/Data.dat"
-        Directory.CreateDirectory(app & "Data/202410")
-        TestLayout.RunSql(Path.Combine(TestLayout.RepoRoot(), "setup", "Data.sql"), db)
-        MakeVer220601(db)
         For Each d In {"Reports", "SysRestore"}
             Directory.CreateDirectory(Here() & d)
             File.WriteAllText(Here() & d & "/" & d & ".txt", d)
@@ -114,6 +116,11 @@ Public Class UpdateTests
         Assert.Equal(0L, One(db, "SELECT 施術所特別地域FLG FROM [Q_集計表] WHERE 患者ID='0001'"))
         Assert.Equal("国保", One(db, "SELECT ﾚｾﾌﾟﾄ保種略称 FROM [Q_連続印刷（tblレセプト患者）] WHERE 患者ID='0001'"))
         Assert.Equal("0001", One(db, "SELECT 患者ID FROM [Q_連続印刷]"))
+        ' A month before 202406 keeps its own prices, converted to the new columns.
+        Dim old = app & "Data/202405/Data.dat"
+        Assert.Equal("002", One(old, "SELECT 訪問施術1||訪問施術2||訪問施術3 FROM [E_患者シート（施術）]"))
+        Assert.Equal("1200,1200,1200,450", One(old, "SELECT 通所||','||訪問1||','||訪問4||','||変形徒手料金 FROM M_マッサージ料金 WHERE 料金FLG=0 AND 部位数=3"))
+        Assert.Equal("1700,1600,30", One(old, "SELECT 初回料金||','||通所||','||電療料金 FROM M_鍼灸料金 WHERE 料金FLG=0 AND 術数=2"))
         ' The INI key and the copied files.
         Assert.Equal("1", Ini(app & "Exe/Z_Margin.INI", "レセプト様式", "TYPE"))
         Assert.Equal("20241001", Ini(app & "Exe/Z_Version.INI", "SYSTEM", "VERSION"))
@@ -125,7 +132,7 @@ Public Class UpdateTests
     ''' Takes the database back to the version before Ver241001: the columns that step adds taken
     ''' out, the ones it drops put back, the old fee and treatment rows, and one patient.
     ''' </summary>
-    Private Shared Sub MakeVer220601(db As String)
+    Private Shared Sub MakeVer220601(db As String, month As String)
         ' Every view goes while the tables change (SQLite will not drop a column a view reads); all
         ' come back after, the three Ver241001 re-creates in an older form without its new columns.
         Dim names = TestLayout.Query(db, "SELECT name FROM sqlite_master WHERE type='view' ORDER BY rowid")
@@ -158,7 +165,7 @@ Public Class UpdateTests
             sql.AppendLine("INSERT INTO [M_鍼灸料金](鍼灸施術ｺｰﾄﾞ,料金FLG,初回料金,鍼料金,灸料金,鍼灸料金,電気料金) VALUES(" & code & ",0,1700,1500,1500,1600,30);")
         Next
         sql.AppendLine("CREATE UNIQUE INDEX [PrimaryKey] ON [M_鍼灸料金]([鍼灸施術ｺｰﾄﾞ],[料金FLG]);")
-        sql.AppendLine("UPDATE [M_管理] SET 月度='2024/10/01', 往療基準距離=4;")
+        sql.AppendLine("UPDATE [M_管理] SET 月度='" & month.Insert(4, "/") & "/01', 往療基準距離=4;")
         ' One patient: 国保, 鍼灸施術内容ｺｰﾄﾞ 4 (old numbering), a third party injury, and visits on
         ' days 1-3 (day 2 marked '－', day 3's house recorded with 距離 0).
         sql.AppendLine("INSERT INTO [E_患者シート](患者ID,患者名,保険種別ｺｰﾄﾞ,鍼灸施術内容ｺｰﾄﾞ,連続発行FLG,機関ID) VALUES('0001','長野 太郎',2,4,1,0);")
