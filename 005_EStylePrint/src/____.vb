@@ -828,7 +828,7 @@ Public Class 様式印刷
     ''' <param name="処理"></param>
     ''' <returns></returns>
     Private Function 療養費申請書集計表(処理 As String) As Boolean
-
+        syuDataSet.Clear()
         ToolStripStatusLabel.Text = "レポート初期化中..."
         Application.DoEvents()
         Dim Rpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -955,6 +955,7 @@ Public Class 様式印刷
     ''' <param name="処理"></param>
     ''' <returns></returns>
     Private Function 後期高齢者内訳書(処理 As String) As Boolean
+        syuDataSet.Clear()
         Dim dRow2 As DataRow = syuDataSet.tbl集計表_後期総括表.NewRow
         dRow2.Item("保険者番号") = ""
         syuDataSet.tbl集計表_後期総括表.Rows.Add(dRow2)
@@ -1001,7 +1002,7 @@ Public Class 様式印刷
     ''' <param name="処理"></param>
     ''' <returns></returns>
     Private Function 国保総括表(処理 As String) As Boolean
-
+        syuDataSet.Clear()
         ToolStripStatusLabel.Text = "レポート初期化中..."
         Application.DoEvents()
         Dim Rpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -1047,7 +1048,7 @@ Public Class 様式印刷
     ''' <param name="処理"></param>
     ''' <returns></returns>
     Private Function 国保連総括集計表(処理 As String) As Boolean
-
+        syuDataSet.Clear()
         ToolStripStatusLabel.Text = "レポート初期化中..."
         Application.DoEvents()
         Dim Rpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument

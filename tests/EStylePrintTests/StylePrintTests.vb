@@ -131,6 +131,26 @@ Public Class StylePrintTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub PrintingAFormTwiceGivesTheSameRows()
+        Dim app As String = Nothing
+        Dim f = Open(app)
+        For Each box In {f.Chk_子ども医療費助成事業対象一覧表, f.Chk_後期高齢者内訳書, f.Chk_療養費申請書集計表, f.Chk_国保総括表, f.Chk_国保連総括集計表}
+            f.Btn_チェックOFF.PerformClick()
+            box.Checked = True
+            For i = 1 To 2
+                Using a As New MessageBoxAnswerer(DialogResult.Yes)
+                    f.Btn_印刷.PerformClick()
+                End Using
+            Next
+        Next
+        ' Each form prints only the rows it builds itself, the second time as the first.
+        Dim tables = Printed(app).Select(Function(t) String.Join("|", t.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("Table ")))).ToList()
+        Dim kodomo = "Table tbl集計表_子ども一覧表 (8 rows)", kouki = "Table tbl集計表_後期総括表 (1 rows)"
+        Assert.Equal({kodomo, kodomo, kouki, kouki, "", "", "", "", "", ""}, tables)
+        f.Close()
+    End Sub
+
     ''' <summary>Closes each Preview_Frm the code shows, keeping the text its viewer shows.</summary>
     Private Class PreviewCloser
         Implements IDisposable
