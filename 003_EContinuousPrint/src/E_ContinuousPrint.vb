@@ -199,11 +199,11 @@ Partial Public Class 連続印刷
         レセプト印刷データ作成(txt_患者ID.Text)
 
         ReportName = "Receipt"
-        ' Both prefixes can apply. With wレセプト様式 = 0 and M月度 "2024/08/01" the name becomes
-        ' "OLD_OLD_Receipt". M月度 is compared as text, so the comparison is chronological only for
-        ' zero-padded yyyy/MM/dd values. September 2024 itself still counts as old.
+        ' Either rule gives the OLD_ layout, and the prefix is put once. M月度 is compared as text, so
+        ' the comparison is chronological only for zero-padded yyyy/MM/dd values. September 2024
+        ' itself still counts as old.
         If wレセプト様式 = 0 Then ReportName = "OLD_" & ReportName
-        If M月度 <= "2024/09/01" Then ReportName = "OLD_" & ReportName
+        If M月度 <= "2024/09/01" AndAlso wレセプト様式 <> 0 Then ReportName = "OLD_" & ReportName
 
         余白設定("レセプト")
 
@@ -277,7 +277,7 @@ Partial Public Class 連続印刷
 
         ReportName = "Receipt"
         If wレセプト様式 = 0 Then ReportName = "OLD_" & ReportName
-        If M月度 <= "2024/09/01" Then ReportName = "OLD_" & ReportName
+        If M月度 <= "2024/09/01" AndAlso wレセプト様式 <> 0 Then ReportName = "OLD_" & ReportName
 
         余白設定("まる福")
 

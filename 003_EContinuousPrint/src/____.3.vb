@@ -149,7 +149,7 @@ Partial Public Class 連続印刷
 		End If
 
 		'2024/04/10 旧様式
-		If M月度 <= "2024/09/01" Then
+		If M月度 <= "2024/09/01" AndAlso wレセプト様式 <> 0 Then
 			Btn_レセプト.Text += "【旧様式】"
 			Btn_福祉医療.Text += " 【旧様式】"
 			lbl_連続印刷見出.Text += "                  【旧様式】"

@@ -275,7 +275,7 @@ Partial Public Class 連続印刷
         '-------------------------------------------------------
 
         If wレセプト様式 = 0 Then Rレセプト名 = "OLD_" & Rレセプト名
-        If M月度 <= "2024/09/01" Then Rレセプト名 = "OLD_" & Rレセプト名
+        If M月度 <= "2024/09/01" AndAlso wレセプト様式 <> 0 Then Rレセプト名 = "OLD_" & Rレセプト名
 
         Dim rpt_Frm As New ReportDocument
         ' The suffix follows the chosen layout: standard uses the plain name, data uses Data, and

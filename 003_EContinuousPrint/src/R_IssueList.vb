@@ -1,0 +1,52 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports CrystalDecisions
+Imports CrystalDecisions.CrystalReports
+Imports CrystalDecisions.Shared
+
+
+''' <summary>
+''' Typed wrapper for the embedded report R_IssueList.rpt (発行一覧表 of 連続印刷, data set DataSet_連続印刷).
+''' </summary>
+Public Class R_IssueList
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Sub New()
+        MyBase.New()
+    End Sub
+    
+    ''' <summary>
+    ''' The setters on these properties ignore the value, so the names are fixed.
+    ''' </summary>
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "R_IssueList.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return true
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' This must equal the namespace plus the file name of the embedded resource.
+    ''' </summary>
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "E_ContinuousPrint.R_IssueList.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class
