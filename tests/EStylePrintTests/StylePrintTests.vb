@@ -14,8 +14,10 @@ Public Class StylePrintTests
         "Spreadsheet_FukushiKi", "Spreadsheet_AppForm1", "Spreadsheet_AppForm2", "OLD_Receipt", "OLD_Receipt"}
 
     ''' <summary>Lays out the installed folder and opens the main form as the start does.</summary>
-    Private Shared Function Open(ByRef app As String) As 様式印刷
+    Private Shared Function Open(ByRef app As String, Optional monthRounding As Integer = 0) As 様式印刷
         app = TestLayout.Make()
+        Dim ini = app & "Exe/Z_Margin.INI"
+        File.WriteAllText(ini, Text.RegularExpressions.Regex.Replace(File.ReadAllText(ini), "(\[保険請求端数処理\][^\[]*MONTH=)\d", "${1}" & monthRounding))
         ' The clinic as registered in 011 (機関登録) before forms are printed.
         Dim sql = Path.GetTempFileName()
         File.WriteAllText(sql, "INSERT INTO M_機関 (機関ID, 施術所名, 施術者名, [機関ｺｰﾄﾞ（鍼灸）], 所在地) VALUES (0, 'さくら治療院', '山田太郎', '2012345', '長野市1-1');")
@@ -47,8 +49,9 @@ Public Class StylePrintTests
     <Fact>
     Public Sub OpenReadsTheClinicAndTheIniAndSetsTheBoxes()
         Dim app As String = Nothing
-        Dim f = Open(app)
+        Dim f = Open(app, 2)
         Dim db = app & "Data/" & TestLayout.Month & "/Data.dat"
+        Assert.Equal(2, Z_保険端数処理_月)
         Assert.Equal("さくら治療院", M施術所名)
         Assert.Equal("山田太郎", M施術者名)
         Assert.Equal(CStr(TestLayout.Query(db, "SELECT 県番号 FROM Q_施術者")(0)), M県番号)
