@@ -1,7 +1,8 @@
 -- Data.dat (one per month folder Data\<yyyyMM>\): the Access database's schema for the SQLite
 -- stand-in (stubs/OleDb), in its plainest working form (db-inventory.md §A-§E). Columns stand
--- in the order the positional INSERTs need; flags DEFAULT 0; Date/Time columns are 'datetime'
--- (read back as DateTime). Names the code never reads are 予備 (unknown in the original).
+-- in the order the positional INSERTs need; flags DEFAULT 0; Date/Time columns are DATETEXT:
+-- 'yyyy/MM/dd' text that the stand-in reads back as DateTime (Mono.Data.Sqlite's own DATETIME
+-- parsing rejects that form). Names the code never reads are 予備 (unknown in the original).
 -- Run: sqlite3 Data.dat < setup/Data.sql
 
 CREATE TABLE [E_患者シート] (
@@ -43,7 +44,7 @@ CREATE TABLE [E_患者シート] (
   [施術所距離] double DEFAULT 0,
   [予備] int DEFAULT 0,
   [レセプト回数] int DEFAULT 0,
-  [集計月度] datetime,
+  [集計月度] DATETEXT,
   [返戻FLG] int DEFAULT 0,
   [初検料FLG] int DEFAULT 0,
   [連続発行FLG] int DEFAULT 0,
@@ -57,7 +58,7 @@ CREATE TABLE [E_患者シート] (
   [領収書（備考）] TEXT,
   [領収書（形式）] int DEFAULT 0,
   [機関ID] int DEFAULT 0,
-  [更新日時] datetime,
+  [更新日時] DATETEXT,
   [申請者名印字FLG] int DEFAULT 0,
   [施術所特別地域FLG] int DEFAULT 0,
   [連合会福祉番号FLG] int DEFAULT 0
@@ -270,7 +271,7 @@ CREATE TABLE [E_患者シート（傷病）] (
   [初療年月日（年）] int DEFAULT 0,
   [初療年月日（月）] int DEFAULT 0,
   [初療年月日（日）] int DEFAULT 0,
-  [初療年月日] datetime,
+  [初療年月日] DATETEXT,
   [傷病名] TEXT,
   [傷病名（その他）] TEXT,
   [傷病名（付記）] TEXT,
@@ -415,7 +416,7 @@ CREATE TABLE [E_患者シート（人体図）] (
   [変形徒手（左下肢）] int DEFAULT 0
 );
 CREATE TABLE [M_管理] (
-  [月度] datetime,
+  [月度] DATETEXT,
   [機関ID] int DEFAULT 0,
   [会社名1] TEXT,
   [会社名2] TEXT,
@@ -604,6 +605,7 @@ CREATE TABLE [M_変形徒手料金] (
   [料金] int DEFAULT 0,
   [初回料金] int DEFAULT 0
 );
+
 
 -- The saved queries 010_InstallUPDATE creates, in its newest step's form (Q_集計表 with the four
 -- columns 001 also reads), as the stand-in translates them to SQLite.

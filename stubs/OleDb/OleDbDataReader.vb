@@ -1,7 +1,8 @@
 ' Stand-in for System.Data.OleDb.OleDbDataReader (System.Data.dll; Mono does not implement OleDb).
 ' The rows are read in full when the command runs, so other commands may update the same
 ' connection while the code walks them. NULL reads as DBNull.Value; a column declared Date/Time
-' (DATETIME, DATE) reads as DateTime; numbers and text come as SQLite holds them ('0001' stays text).
+' (DATETEXT in setup/Data.sql, or any type naming DATE or TIME) reads as DateTime; numbers and
+' text come as SQLite holds them ('0001' stays text).
 Imports System.Globalization
 
 Namespace Global.System.Data.OleDb
