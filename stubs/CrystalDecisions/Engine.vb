@@ -111,7 +111,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 n += 1
                 file = Path.Combine(folder, Path.GetFileNameWithoutExtension(ReportName()) & "-" & Now.ToString("yyyyMMdd-HHmmss-fff") & "-" & n & ".txt")
             Loop
-            IO.File.WriteAllText(file, ToText(), Encoding.UTF8)
+            IO.File.WriteAllText(file, ToText(), New UTF8Encoding(False))
             Return file
         End Function
 
