@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Public Class Mm保険者番号Dialog
 
     ''' <summary>

@@ -1,6 +1,5 @@
 Option Strict Off
 
-Imports System.Data.OleDb
 ''' <summary>
 ''' The monthly update: makes the next month's database from the current one.
 ''' </summary>

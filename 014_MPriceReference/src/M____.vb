@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 
 Partial Public Class M料金参照
     Inherits System.Windows.Forms.Form

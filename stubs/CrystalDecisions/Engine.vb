@@ -3,10 +3,6 @@
 ' Reports\Printed\<report>-<time>.txt beside the report file, naming the report, its parameters
 ' (with subreport), paper and margins, and every row of every non-empty table of its data source.
 ' The .rpt layouts are not read.
-Imports System.IO
-Imports System.Text
-Imports System.Reflection
-Imports CrystalDecisions.Shared
 
 Namespace CrystalDecisions.CrystalReports.Engine
 

@@ -2,7 +2,6 @@
 ' ("OleDb is not implemented"). The Access file named by DATA SOURCE is a SQLite file here, opened
 ' through Mono.Data.Sqlite; PROVIDER, the database password and OLE DB Services are ignored.
 ' Only the members the code calls (design.md, Stand-ins 1; db-inventory.md §1).
-Imports System.IO
 
 Namespace Global.System.Data.OleDb
 
@@ -39,8 +38,8 @@ Namespace Global.System.Data.OleDb
             For Each name In path.Split(New Char() {"/"c}, StringSplitOptions.RemoveEmptyEntries)
                 Dim exact = IO.Path.Combine(found, name)
                 Dim match As String = Nothing
-                If Directory.Exists(found) OrElse found = "" Then
-                    For Each entry In Directory.GetFileSystemEntries(If(found = "", ".", found))
+                If IO.Directory.Exists(found) OrElse found = "" Then
+                    For Each entry In IO.Directory.GetFileSystemEntries(If(found = "", ".", found))
                         If IO.Path.GetFileName(entry) = name Then match = Nothing : Exit For
                         If IO.Path.GetFileName(entry).Equals(name, StringComparison.OrdinalIgnoreCase) Then match = IO.Path.GetFileName(entry)
                     Next
@@ -52,7 +51,7 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Open()
             Dim file = DataSource()
-            If Not IO.File.Exists(file) Then Throw New FileNotFoundException("Could not find file '" & file & "'.", file)
+            If Not IO.File.Exists(file) Then Throw New IO.FileNotFoundException("Could not find file '" & file & "'.", file)
             Sqlite = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
             Sqlite.Open()
         End Sub

@@ -3,7 +3,6 @@
 ' connection while the code walks them. NULL reads as DBNull.Value; a column declared Date/Time
 ' (DATETEXT in setup/Data.sql, or any type naming DATE or TIME) reads as DateTime; numbers and
 ' text come as SQLite holds them ('0001' stays text).
-Imports System.Globalization
 
 Namespace Global.System.Data.OleDb
 
@@ -33,8 +32,8 @@ Namespace Global.System.Data.OleDb
             If declared.Contains("DATE") OrElse declared.Contains("TIME") Then
                 Dim text = r.GetString(i)
                 Dim d As DateTime
-                If DateTime.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, d) OrElse
-                   DateTime.TryParse(text, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
+                If DateTime.TryParse(text, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, d) OrElse
+                   DateTime.TryParse(text, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return d
                 Return text
             End If
             Return r.GetValue(i)

@@ -5,8 +5,6 @@
 ' DELETE * FROM, UPDATE a INNER JOIN b ON ... SET, table-qualified SET targets,
 ' DROP INDEX [x] ON [t], and binds ? and @name markers by position (a bare @name that is a column
 ' of a table or view in the statement is that column). Dates are kept as 'yyyy/MM/dd' text.
-Imports System.Globalization
-Imports System.Text.RegularExpressions
 
 Namespace Global.System.Data.OleDb
 
@@ -74,22 +72,22 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Private Shared Function DateText(d As DateTime) As String
-            Return d.ToString("yyyy/MM/dd", CultureInfo.InvariantCulture) & If(d.TimeOfDay = TimeSpan.Zero, "", d.ToString(" HH:mm:ss", CultureInfo.InvariantCulture))
+            Return d.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & If(d.TimeOfDay = TimeSpan.Zero, "", d.ToString(" HH:mm:ss", Globalization.CultureInfo.InvariantCulture))
         End Function
 
         ''' <summary>Date text as the code writes it ("2024/11/1 0:00:00") made 'yyyy/MM/dd', so it sorts and compares as a date.</summary>
         Private Shared Function NormalDate(s As String) As String
-            If Not Regex.IsMatch(s, "^\d{4}/\d{1,2}/\d{1,2}( \d{1,2}:\d{2}:\d{2})?$") Then Return s
+            If Not Text.RegularExpressions.Regex.IsMatch(s, "^\d{4}/\d{1,2}/\d{1,2}( \d{1,2}:\d{2}:\d{2})?$") Then Return s
             Dim d As DateTime
-            If DateTime.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return DateText(d)
+            If DateTime.TryParse(s, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return DateText(d)
             Return s
         End Function
 
         ''' <summary>A #date# literal: yyyy/M/d (the clinic's culture) or Jet's m/d/yyyy.</summary>
         Private Shared Function JetDate(s As String) As DateTime
             Dim d As DateTime
-            If DateTime.TryParseExact(s, {"yyyy/M/d", "yyyy/M/d H:mm:ss", "yyyy-M-d"}, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
-            Return DateTime.Parse(s, CultureInfo.InvariantCulture)
+            If DateTime.TryParseExact(s, {"yyyy/M/d", "yyyy/M/d H:mm:ss", "yyyy-M-d"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return d
+            Return DateTime.Parse(s, Globalization.CultureInfo.InvariantCulture)
         End Function
 
         Private Shared Function IsWordChar(c As Char) As Boolean

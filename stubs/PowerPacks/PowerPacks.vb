@@ -1,9 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks (Microsoft.VisualBasic.PowerPacks.Vs.dll), which is
 ' not available under Mono: only what 004_EPatientSheet's body chart uses. A ShapeContainer is a
 ' transparent control that draws its OvalShapes (Location, Size, FillStyle, FillColor, BorderColor).
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks
 

@@ -1,8 +1,6 @@
 ' Shared by every part's test project (linked as source): lays out the installed folder the code
 ' expects in a temporary folder (design.md, "The installed layout") and answers the message boxes
 ' the code shows.
-Imports System.IO
-Imports System.Reflection
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 

@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports E_CalendarInput
-
 ''' <summary>002 施術カレンダー入力: open, load (behind the licence check), save and 金額確認 from its main form.</summary>
 Public Class CalendarInputTests
 

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports E_StylePrint
-
 ''' <summary>005 様式印刷: blank forms printed and previewed from its main form.</summary>
 Public Class StylePrintTests
 

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports G_MonthlyUpdae
-
 ''' <summary>
 ''' The monthly update, driven from behind the licence check: with no key Load closes the form, so
 ''' the tests make the state Load makes after the check and click 更新開始.
@@ -58,11 +55,11 @@ Public Class MonthlyUpdateTests
     Public Sub UpdateMakesTheNextMonthWithTheResets()
         OpenBehindTheCheck()
         ' 昭和25年12月15日生まれ: 73 at the end of November, 74 at the end of December.
-        For Each sql In {"INSERT INTO E_患者シート (患者ID, 患者名, [生年月日（年号）], [生年月日（年）], [生年月日（月）], [生年月日（日）], 年齢, 集計月度, 返戻FLG, 初検料FLG, [領収書（年号）], [領収書（保険外料金）]) VALUES ('0001', '佐藤花子', 3, 25, 12, 15, 73, '2024/11/01', 1, 1, '令和', 500)",
+        For Each statement In {"INSERT INTO E_患者シート (患者ID, 患者名, [生年月日（年号）], [生年月日（年）], [生年月日（月）], [生年月日（日）], 年齢, 集計月度, 返戻FLG, 初検料FLG, [領収書（年号）], [領収書（保険外料金）]) VALUES ('0001', '佐藤花子', 3, 25, 12, 15, 73, '2024/11/01', 1, 1, '令和', 500)",
                          "INSERT INTO [E_患者シート（傷病）] (患者ID, 施術経過所見, 加療期間許可FLG) VALUES ('0001', '良好', 1)",
                          "INSERT INTO [E_患者シート（報告書）] (患者ID, 施術報告書交付FLG, [交付日（年号）], [交付日（年）]) VALUES ('0001', 1, '令和', 6)",
                          "INSERT INTO [E_患者シート（施術）] (患者ID, 施術A1) VALUES ('0001', 1)"}
-            TestLayout.Query(Db(TestLayout.Month), sql)
+            TestLayout.Query(Db(TestLayout.Month), statement)
         Next
         Using a As New MessageBoxAnswerer(DialogResult.Yes)
             f.Btn_更新開始.PerformClick()

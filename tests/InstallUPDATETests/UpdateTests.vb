@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Install_UPDATE
-
 Public Class UpdateTests
 
     ''' <summary>The main form as the program makes it, shown until its Load and Shown have run.</summary>

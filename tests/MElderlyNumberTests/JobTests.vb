@@ -1,5 +1,3 @@
-Imports M_ElderlyNumber
-
 ''' <summary>007's job: the table M_保険者番号（後期高齢者） edited on the grid and saved with F12.</summary>
 Public Class JobTests
 

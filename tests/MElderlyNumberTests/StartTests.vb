@@ -1,5 +1,3 @@
-Imports M_ElderlyNumber
-
 Public Class StartTests
 
     <Fact>

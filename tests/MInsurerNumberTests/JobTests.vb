@@ -1,5 +1,3 @@
-Imports M_InsurerNumber
-
 Public Class JobTests
 
     Private ReadOnly db As String = TestLayout.Make() & "Data/" & TestLayout.Month & "/Data.dat"

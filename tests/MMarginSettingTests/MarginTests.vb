@@ -1,6 +1,3 @@
-Imports System.IO
-Imports M_MarginSetting
-
 Public Class MarginTests
 
     ''' <summary>Opens the main form as the program makes it (My.Forms' default instance).</summary>

@@ -1,5 +1,3 @@
-Imports M_PriceReference
-
 Public Class PriceTests
 
     Private Function Open() As M料金参照

@@ -1,5 +1,3 @@
-Imports M_PrintSetting
-
 Public Class PrintSettingTests
 
     Private db As String

@@ -1,5 +1,3 @@
-Imports M_WelfareNumber
-
 Public Class JobTests
 
     Private ReadOnly db As String = TestLayout.Make() & "Data/" & TestLayout.Month & "/Data.dat"

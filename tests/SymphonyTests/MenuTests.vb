@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Symphony
-
 ''' <summary>
 ''' The main menu as the program starts it, and its three dialogs driven from its buttons.
 ''' </summary>

@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports U_PatientsCopy
-
 ''' <summary>
 ''' 患者コピー as the program starts it, on a layout with one patient (0001) in the current month.
 ''' </summary>
@@ -21,7 +17,7 @@ Public Class PatientCopyTests
     ''' </summary>
     Private Sub Open(Optional prepare As Action = Nothing)
         app = TestLayout.Make()
-        For Each sql In {"INSERT INTO M_機関 (機関ID, 施術者名) VALUES (1, '山田太郎')", "UPDATE M_管理 SET 機関ID = 1",
+        For Each statement In {"INSERT INTO M_機関 (機関ID, 施術者名) VALUES (1, '山田太郎')", "UPDATE M_管理 SET 機関ID = 1",
                          "INSERT INTO E_患者シート (患者ID, 患者名, ﾌﾘｶﾞﾅ, 施術種別, [生年月日（年号）], [生年月日（年）], [生年月日（月）], [生年月日（日）], 保険種別ｺｰﾄﾞ, 集計月度, 返戻FLG, 初検料FLG, [領収書（年号）], 機関ID) VALUES ('0001', '佐藤花子', 'ｻﾄｳﾊﾅｺ', 1, 3, 25, 12, 15, 2, '2024/11/01', 1, 1, '令和', 1)",
                          "INSERT INTO [E_患者シート（往療）] (患者ID, 行, 住所) VALUES ('0001', 1, '長野市')",
                          "INSERT INTO [E_患者シート（傷病）] (患者ID, 施術経過所見, 加療期間許可FLG) VALUES ('0001', '良好', 1)",
@@ -29,7 +25,7 @@ Public Class PatientCopyTests
                          "INSERT INTO [E_患者シート（保険証）] (患者ID, 保険者番号) VALUES ('0001', '123456')",
                          "INSERT INTO [E_患者シート（報告書）] (患者ID, 施術報告書交付FLG, [交付日（年）]) VALUES ('0001', 1, 6)",
                          "INSERT INTO [E_患者シート（施術）] (患者ID, 施術A1) VALUES ('0001', 1)"}
-            TestLayout.Query(Db(TestLayout.Month), sql)
+            TestLayout.Query(Db(TestLayout.Month), statement)
         Next
         prepare?.Invoke()
         f = U_PatientsCopy.My.MyProject.Forms.患者コピー

@@ -1,5 +1,3 @@
-Imports U_PeriodCheck
-
 Public Class JobTests
 
     Private ReadOnly db As String = TestLayout.Make() & "Data/" & TestLayout.Month & "/Data.dat"
