@@ -477,8 +477,9 @@ Partial Public Class 連続印刷
     End Sub
 
     Private Sub HScrollBar_ValueChanged(sender As Object, e As EventArgs) Handles HScrollBar.ValueChanged
-        ' Mono raises ValueChanged when InitializeComponent sets Minimum, before the database is open.
-        If Cmd Is Nothing Then Exit Sub
+        ' Mono raises ValueChanged when InitializeComponent sets Minimum, before the form and the
+        ' database are open.
+        If Not IsHandleCreated Then Exit Sub
         Dim ID As String = ""
         ' TOP n with the same ORDER BY as the search makes the last row read the nth patient. A
         ' value of 0 drops TOP, so every row is read and ID ends on the last patient.
