@@ -1,12 +1,3 @@
-Option Strict Off
-Option Explicit On
-
-Imports System
-Imports CrystalDecisions
-Imports CrystalDecisions.CrystalReports
-Imports CrystalDecisions.Shared
-
-
 ''' <summary>
 ''' Typed wrapper for the embedded report R_IssueList.rpt (発行一覧表 of 連続印刷, data set DataSet_連続印刷).
 ''' </summary>

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 ''' <summary>
 ''' 連続印刷設定: lists the patients of 連続印刷 (Q_連続印刷（個別印刷）, same order) with their
 ''' E_患者シート.連続発行FLG as a tick; 登録 saves the ticks, Esc / 戻る closes without saving.
