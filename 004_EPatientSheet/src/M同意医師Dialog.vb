@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Public Class M同意医師Dialog
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 Partial Public Class 保険証シート
     Inherits System.Windows.Forms.Form
 
@@ -118,7 +116,7 @@ Partial Public Class 保険証シート
 
             s_初療年月日 = F傷病シート.初療年号.Text + F傷病シート.初療年.Text.Trim + "年" + F傷病シート.初療月.Text.Trim + "月" + F傷病シート.初療日.Text.Trim + "日"
 
-            If Date.TryParse(s_初療年月日, CI_jaJP, DateTimeStyles.AssumeLocal, d_初療日) = True Then
+            If Date.TryParse(s_初療年月日, CI_jaJP, Globalization.DateTimeStyles.AssumeLocal, d_初療日) = True Then
                 If d_初療日.ToString("yyyy/MM") = Date.Parse(M月度).ToString("yyyy/MM") Then
                     .Chk_初検料.Enabled = True
                 Else

@@ -1,5 +1,3 @@
-Imports E_PatientSheet
-
 ''' <summary>
 ''' The patient jobs of 004, from its start (the 患者シート default instance). The sheets are module
 ''' forms made once per process, so every test works on the one open form and its own patient.
