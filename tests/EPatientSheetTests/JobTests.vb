@@ -6,16 +6,16 @@
 ''' </summary>
 Public Class JobTests
 
-    Private Shared app As String
+    Friend Shared app As String
     Private Shared form As 患者シート
 
-    Private Shared ReadOnly Property Db As String
+    Friend Shared ReadOnly Property Db As String
         Get
             Return app & "Data/" & TestLayout.Month & "/Data.dat"
         End Get
     End Property
 
-    Private Shared Function Open() As 患者シート
+    Friend Shared Function Open() As 患者シート
         If form Is Nothing Then
             app = TestLayout.Make()
             form = E_PatientSheet.My.MyProject.Forms.患者シート
@@ -36,7 +36,7 @@ Public Class JobTests
         Return form
     End Function
 
-    Private Shared Sub Press(c As Control, key As Keys)
+    Friend Shared Sub Press(c As Control, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
     End Sub
 
@@ -68,12 +68,12 @@ Public Class JobTests
         End Using
     End Sub
 
-    Private Shared Function Count(sql As String) As Long
+    Friend Shared Function Count(sql As String) As Long
         Return CLng(TestLayout.Query(Db, sql)(0))
     End Function
 
     ''' <summary>What mode 1 (新規) does once the licence check has passed.</summary>
-    Private Shared Sub NewPatientBehindTheCheck(f As 患者シート)
+    Friend Shared Sub NewPatientBehindTheCheck(f As 患者シート)
         f.処理区分.SelectedIndex = 0
         Dim max = TestLayout.Query(Db, "SELECT MAX(患者ID) FROM [E_患者シート]")(0)
         f.患者ID.Text = String.Format("{0:D4}", If(IsDBNull(max), 0, CInt(max)) + 1)
@@ -97,7 +97,7 @@ Public Class JobTests
     End Sub
 
     ''' <summary>Fills the five sheets with a patient who passes the input checks.</summary>
-    Private Shared Sub Fill(f As 患者シート, name As String)
+    Friend Shared Sub Fill(f As 患者シート, name As String)
         f.患者名.Text = name
         f.カナ.Text = "ﾔﾏﾀﾞ"
         f.Opt_鍼灸.Checked = True
@@ -120,7 +120,7 @@ Public Class JobTests
         F報告書シート.評価年号.Text = "令和"
     End Sub
 
-    Private Shared Function Save(f As 患者シート) As MessageBoxAnswerer
+    Friend Shared Function Save(f As 患者シート) As MessageBoxAnswerer
         Dim a As New MessageBoxAnswerer(DialogResult.Yes)
         f.Btn_保存.PerformClick()
         a.Dispose()
