@@ -904,7 +904,9 @@ Partial Public Class 印刷シート
         If byteAmout < byteCount Then
             Dim bSjisBuffer() As Byte
             bSjisBuffer = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
-            Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(bSjisBuffer, 0, byteAmout)
+            ' A cut inside a double-byte character stops before it (Mono gives a NUL there, and the
+            ' handler would run again without end).
+            Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(bSjisBuffer, 0, byteAmout - If(sjisEnc.GetByteCount(sjisEnc.GetChars(bSjisBuffer, 0, byteAmout)) > byteAmout, 1, 0))
             Sender.SelectionStart = byteAmout
         End If
     End Sub

@@ -88,6 +88,9 @@ Public Class PrintSheetTests
         p.領収日.Text = "20"
         p.保険外名.Text = "文書料"
         p.保険外料金.Text = "1,500"
+        ' 備考 holds 60 bytes: a cut inside a double-byte character stops before it.
+        p.備考.Text = "a" & New String("あ"c, 30)
+        Assert.Equal("a" & New String("あ"c, 29), p.備考.Text)
         p.備考.Text = "再発行分"
         p.Chk_申請者名印字FLG.Checked = True
         p.Btn_患者.PerformClick()
