@@ -3,8 +3,8 @@ Partial Public Class 施術シート
 
 #Region "FORM LOAD"
     Private Sub 施術シート_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono raises Load again at the first real Show, after the start-up pre-show's ShowInTaskbar
-        ' change remade the handle; the day controls (and the lists 施術シート設定 filled) are kept.
+        ' Mono raises Load again when the start-up pre-show's ShowInTaskbar change remakes the
+        ' handle; the day controls (and the lists 施術シート設定 fills) are made once.
         If Ctrl_日 IsNot Nothing Then Exit Sub
         lbl_当月度.Text = 患者シート.lbl_当月度.Text
         lbl_施術者名.Text = 患者シート.lbl_施術者名.Text

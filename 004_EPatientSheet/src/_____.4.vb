@@ -291,14 +291,15 @@ Partial Public Class 患者シート
         Application.DoEvents()
 
         ' Showing and then hiding at zero opacity runs the sheet's first-show work now without a
-        ' visible flash. Opacity and the taskbar entry are restored only after Hide, so the next
-        ' Show is seen normally.
+        ' visible flash. The taskbar entry is restored before Hide (the change remakes the window,
+        ' which Mono would leave drawn over this sheet once hidden) and Opacity after it, so the
+        ' next Show is seen normally.
         F施術シート.ShowInTaskbar = False
         F施術シート.Opacity = 0.0
         F施術シート.Show()
+        F施術シート.ShowInTaskbar = True
         F施術シート.Hide()
         F施術シート.Opacity = 1
-        F施術シート.ShowInTaskbar = True
 
         ToolStripStatusLabel.Text = " 傷病シート調整中...しばらくお待ち下さい"
         Application.DoEvents()
@@ -306,9 +307,9 @@ Partial Public Class 患者シート
         F傷病シート.ShowInTaskbar = False
         F傷病シート.Opacity = 0.0
         F傷病シート.Show()
+        F傷病シート.ShowInTaskbar = True
         F傷病シート.Hide()
         F傷病シート.Opacity = 1
-        F傷病シート.ShowInTaskbar = True
 
         ToolStripStatusLabel.Text = " 保険証シート調整中...しばらくお待ち下さい"
         Application.DoEvents()
@@ -316,9 +317,9 @@ Partial Public Class 患者シート
         F保険証シート.ShowInTaskbar = False
         F保険証シート.Opacity = 0.0
         F保険証シート.Show()
+        F保険証シート.ShowInTaskbar = True
         F保険証シート.Hide()
         F保険証シート.Opacity = 1
-        F保険証シート.ShowInTaskbar = True
 
         ToolStripStatusLabel.Text = " 報告書シート調整中...しばらくお待ち下さい"
         Application.DoEvents()
@@ -326,9 +327,9 @@ Partial Public Class 患者シート
         F報告書シート.ShowInTaskbar = False
         F報告書シート.Opacity = 0.0
         F報告書シート.Show()
+        F報告書シート.ShowInTaskbar = True
         F報告書シート.Hide()
         F報告書シート.Opacity = 1
-        F報告書シート.ShowInTaskbar = True
 
         Me.TopMost = False
 
