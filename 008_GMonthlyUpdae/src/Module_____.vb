@@ -10,9 +10,6 @@ Module Module_月次更新
     ''' </summary>
     Public z更新月 As Date
 
-    Public zCnn As OleDbConnection
-    Public zCmd As OleDbCommand
-
     ''' <summary>
     ''' Copies the current month's Data.dat into Data\(z更新月) and readies the copy for the new month
     ''' as 患者コピー実行 (016) readies one copied patient: M_管理.月度, each patient's 年齢 and
@@ -36,9 +33,9 @@ Module Module_月次更新
             IO.Directory.CreateDirectory(更新Path)
             IO.File.Copy(DATA_Path & Date.Parse(M月度).ToString("yyyyMM") & "\Data.dat", 更新Path & "\Data.dat")
 
-            zCnn = New OleDbConnection("PROVIDER=Microsoft.ACE.OLEDB.12.0;DATA SOURCE=" & 更新Path & "\Data.dat;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+            Dim zCnn As New OleDbConnection("PROVIDER=Microsoft.ACE.OLEDB.12.0;DATA SOURCE=" & 更新Path & "\Data.dat;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
             zCnn.Open()
-            zCmd = zCnn.CreateCommand()
+            Dim zCmd As OleDbCommand = zCnn.CreateCommand()
 
             Try
                 wTxn = zCnn.BeginTransaction
