@@ -85,6 +85,23 @@ Public Module TestLayout
         Return result
     End Function
 
+    ''' <summary>Raises a key on a control as the user's key press does (its KeyDown handlers).</summary>
+    Public Sub Press(c As Control, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>The texts the report stand-in printed under the layout's Reports\Printed, oldest first.</summary>
+    Public Function Printed(app As String) As List(Of String)
+        Dim dir = Path.Combine(app, "Reports", "Printed")
+        If Not Directory.Exists(dir) Then Return New List(Of String)
+        Return Directory.GetFiles(dir).OrderBy(Function(x) File.GetLastWriteTimeUtc(x)).ThenBy(Function(x) x).Select(Function(x) File.ReadAllText(x)).ToList()
+    End Function
+
+    ''' <summary>The report a printed text names in its first line, without the file extension.</summary>
+    Public Function ReportOf(text As String) As String
+        Return Path.GetFileNameWithoutExtension(text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)(0).Substring("Report: ".Length))
+    End Function
+
     ''' <summary>Pumps the form's messages for a while so Load/Shown and paints run.</summary>
     Public Sub Pump(Optional times As Integer = 5)
         For i = 1 To times
@@ -173,6 +190,51 @@ Public Class FormDriver
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
+
+''' <summary>
+''' Handles each Preview_Frm the code shows: keeps the text its viewer shows, prints it with the
+''' preview's own 印刷 button (answering its question) when asked, and closes it.
+''' </summary>
+Public Class PreviewCloser
+    Implements IDisposable
+    Private ReadOnly shown As List(Of String)
+    Private ReadOnly print As Boolean
+    Private WithEvents timer As New Timer With {.Interval = 50}
+
+    Public Sub New(Optional shown As List(Of String) = Nothing, Optional print As Boolean = False)
+        Me.shown = If(shown, New List(Of String))
+        Me.print = print
+        timer.Start()
+    End Sub
+
+    Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        timer.Stop()
+        For Each p In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "Preview_Frm" AndAlso x.Visible).ToList()
+            shown.Add(FirstTextBox(p).Text)
+            If print Then
+                Using a As New MessageBoxAnswerer(DialogResult.Yes)
+                    CType(p.Controls.Find("Btn_印刷", True)(0), Button).PerformClick()
+                End Using
+            End If
+            CType(p.Controls.Find("Btn_閉じる", True)(0), Button).PerformClick()
+        Next
+        timer.Start()
+    End Sub
+
+    ''' <summary>The first text box in the control tree, depth first (the viewer's page).</summary>
+    Private Shared Function FirstTextBox(c As Control) As TextBox
+        For Each child As Control In c.Controls
+            If TypeOf child Is TextBox Then Return CType(child, TextBox)
+            Dim t = FirstTextBox(child)
+            If t IsNot Nothing Then Return t
+        Next
+        Return Nothing
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
     End Sub
 End Class

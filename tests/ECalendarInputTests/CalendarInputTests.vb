@@ -25,11 +25,6 @@ Public Class CalendarInputTests
         End Using
     End Sub
 
-    ''' <summary>A key pressed in a control: its KeyDown runs as for a real key.</summary>
-    Private Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
     ''' <summary>Patient 0001 of this clinic (massage, 1 part, 3割), with its 傷病 row.</summary>
     Private Sub AddPatient()
         TestLayout.Query(db, "INSERT INTO E_患者シート (患者ID,患者名,機関ID,施術種別,保険種別ｺｰﾄﾞ,負担割合,ﾏｯｻｰｼﾞ部位数,転帰,レセプト回数) " &

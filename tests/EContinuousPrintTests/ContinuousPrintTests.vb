@@ -32,17 +32,6 @@ Public Class ContinuousPrintTests
         Return f
     End Function
 
-    ''' <summary>The printed texts under Reports\Printed, oldest first.</summary>
-    Private Function Printed() As List(Of String)
-        Dim dir = Path.Combine(app, "Reports", "Printed")
-        If Not Directory.Exists(dir) Then Return New List(Of String)
-        Return Directory.GetFiles(dir).OrderBy(Function(x) File.GetLastWriteTimeUtc(x)).ThenBy(Function(x) x).Select(Function(x) File.ReadAllText(x)).ToList()
-    End Function
-
-    Private Shared Function ReportOf(text As String) As String
-        Return Path.GetFileNameWithoutExtension(text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)(0).Substring("Report: ".Length))
-    End Function
-
     ''' <summary>The rows of one table of a printed text, each as column → value.</summary>
     Private Shared Function Rows(text As String, table As String) As List(Of Dictionary(Of String, String))
         Dim result As New List(Of Dictionary(Of String, String))
@@ -55,11 +44,6 @@ Public Class ContinuousPrintTests
         Next
         Return result
     End Function
-
-    ''' <summary>Raises a key on a control as the user's key press does (KeyDown handlers).</summary>
-    Private Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
 
     <Fact>
     Public Sub OpenReadsTheClinicTheIniTheFirstPatientAndTheCounts()
@@ -95,12 +79,12 @@ Public Class ContinuousPrintTests
         Assert.False(f.Btn_様式用紙連続.Enabled)
         f.HScrollBar.Value = 2
         Assert.True(f.Btn_往療内訳表.Enabled)
-        Using closer As New PreviewDriver(print:=True)
+        Using closer As New PreviewCloser(print:=True)
             f.Btn_レセプト.PerformClick()
             f.Btn_往療内訳表.PerformClick()
         End Using
-        Assert.Equal({"OLD_ReceiptData", "VisitContents"}, Printed().Select(AddressOf ReportOf))
-        Assert.Equal("山田花子", Rows(Printed()(1), "tbl往療内訳表")(0)("患者名"))
+        Assert.Equal({"OLD_ReceiptData", "VisitContents"}, Printed(app).Select(AddressOf ReportOf))
+        Assert.Equal("山田花子", Rows(Printed(app)(1), "tbl往療内訳表")(0)("患者名"))
         f.Close()
     End Sub
 
@@ -134,7 +118,7 @@ Public Class ContinuousPrintTests
         Dim f = Open()
         Dim shown As New List(Of String)
         f.HScrollBar.Value = 2      ' 0001 山田花子: 後期高齢者, 20 days of massage, a treatment report
-        Using closer As New PreviewDriver(print:=True, shown:=shown)
+        Using closer As New PreviewCloser(print:=True, shown:=shown)
             For Each b In {f.Btn_施術録表面, f.Btn_施術録裏面, f.Btn_レセプト, f.Btn_施術報告書, f.Btn_データ入力, f.Btn_領収書施術,
                            f.Btn_一部負担金明細書, f.Btn_同意書, f.Btn_診断書, f.Btn_様式用紙}
                 b.PerformClick()
@@ -143,7 +127,7 @@ Public Class ContinuousPrintTests
             f.Btn_福祉医療.PerformClick()
             f.Btn_様式用紙福.PerformClick()
         End Using
-        Dim texts = Printed()
+        Dim texts = Printed(app)
         Assert.Equal({"MedicalRecord", "MedicalRecordBack", "Receipt", "DoctorReports", "InputSheet", "InputSheetBack", "CashReceipt",
                       "BurdenStatement", "ConsentForm", "ConsentFormBack", "ConsentForm", "Receipt", "Receipt", "Receipt"}, texts.Select(AddressOf ReportOf))
         Assert.Equal(texts.Select(AddressOf ReportOf), shown.Select(AddressOf ReportOf))
@@ -173,7 +157,7 @@ Public Class ContinuousPrintTests
             Assert.StartsWith("施術録(表面)の印刷を開始します。" & vbCrLf & "用紙を [3枚] 準備して下さい。", a.Texts(1))
             Assert.Equal(9, a.Texts.Count)
         End Using
-        Dim texts = Printed()
+        Dim texts = Printed(app)
         Assert.Equal({"MedicalRecord", "MedicalRecordBack", "BurdenStatement", "DoctorReports", "Receipt", "Receipt", "Receipt", "Receipt"}, texts.Select(AddressOf ReportOf))
         ' Every patient of Q_連続印刷（枚数確認）, numbered in フリガナ order (INI SORT=0).
         Dim patients = Rows(texts(0), "tblレセプト患者")
@@ -186,12 +170,12 @@ Public Class ContinuousPrintTests
         f.Btn_チェックOFF.PerformClick()
         f.Chk_施術録表.Checked = True
         Dim shown As New List(Of String)
-        Using closer As New PreviewDriver(print:=False, shown:=shown)
+        Using closer As New PreviewCloser(print:=False, shown:=shown)
             f.Btn_プレビュー.PerformClick()
         End Using
         Assert.Equal({"MedicalRecord"}, shown.Select(AddressOf ReportOf))
         Assert.Equal(3, Rows(shown(0), "tblレセプト患者").Count)
-        Assert.Equal(8, Printed().Count)
+        Assert.Equal(8, Printed(app).Count)
         f.Close()
     End Sub
 
@@ -199,13 +183,13 @@ Public Class ContinuousPrintTests
     Public Sub ReceiptRunLeavesOutZeroAmountsAndDatesWhenAsked()
         Dim f = Open()
         Assert.True(f.Chk_領収0円.Checked)
-        Using closer As New PreviewDriver(print:=True)
+        Using closer As New PreviewCloser(print:=True)
             f.Btn_領収書.PerformClick()
             f.Chk_領収0円.Checked = False
             f.Chk_領収日なし.Checked = True
             f.Btn_領収書.PerformClick()
         End Using
-        Dim texts = Printed()
+        Dim texts = Printed(app)
         Assert.Equal({"0001"}, Rows(texts(0), "tbl領収書").Select(Function(r) r("患者ID")))
         Dim all = Rows(texts(1), "tbl領収書")
         Assert.Equal({"0002", "0001", "0003"}, all.Select(Function(r) r("患者ID")))
@@ -216,13 +200,13 @@ Public Class ContinuousPrintTests
     <Fact>
     Public Sub ListsInputSheetsAndBlankFormsOfThePatients()
         Dim f = Open()
-        Using closer As New PreviewDriver(print:=True)
+        Using closer As New PreviewCloser(print:=True)
             f.Btn_発行一覧表.PerformClick()
             f.Btn_患者一覧表.PerformClick()
             f.Btn_他データ入力用シート.PerformClick()
             f.Btn_様式用紙連続.PerformClick()
         End Using
-        Dim texts = Printed()
+        Dim texts = Printed(app)
         Assert.Equal({"R_IssueList", "R_PatientList", "InputSheet", "InputSheetBack", "Receipt"}, texts.Select(AddressOf ReportOf))
         Dim issue = Rows(texts(0), "tbl発行一覧表")
         Assert.Equal({"0002:4:障", "0001:20:", "0003:0:"}, issue.Select(Function(r) r("患者ID") & ":" & r("施術日数") & ":" & r("まる福")))
@@ -267,43 +251,8 @@ Public Class ContinuousPrintTests
             f.Btn_領収書.PerformClick()
             Assert.Equal({"患者IDを 確認して下さい", "個別印刷する患者を選択して下さい", "[印刷物]を確認してください。", "該当するデータはありません"}, a.Texts)
         End Using
-        Assert.Empty(Printed())
+        Assert.Empty(Printed(app))
         f.Close()
     End Sub
-
-    ''' <summary>
-    ''' Handles each Preview_Frm the code shows: keeps the text its viewer shows, prints it with the
-    ''' preview's own 印刷 button (answering its question) when asked, and closes it.
-    ''' </summary>
-    Private Class PreviewDriver
-        Implements IDisposable
-        Private ReadOnly shown As List(Of String)
-        Private ReadOnly print As Boolean
-        Private WithEvents timer As New Timer With {.Interval = 50}
-
-        Public Sub New(print As Boolean, Optional shown As List(Of String) = Nothing)
-            Me.print = print
-            Me.shown = If(shown, New List(Of String))
-            timer.Start()
-        End Sub
-
-        Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            timer.Stop()
-            For Each p In Application.OpenForms.OfType(Of Preview_Frm)().Where(Function(x) x.Visible).ToList()
-                shown.Add(GetAllControls(p).OfType(Of TextBox)().First().Text)
-                If print Then
-                    Using a As New MessageBoxAnswerer(DialogResult.Yes)
-                        p.Btn_印刷.PerformClick()
-                    End Using
-                End If
-                p.Btn_閉じる.PerformClick()
-            Next
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
 
 End Class

@@ -36,10 +36,6 @@ Public Class JobTests
         Return form
     End Function
 
-    Friend Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
     ''' <summary>Runs open (which shows a search dialog) and picks the row whose first cell is code, with Enter.</summary>
     Private Shared Sub PickRow(typeName As String, code As String, open As Action)
         Dim t As New Timer With {.Interval = 50}

@@ -32,12 +32,6 @@ Public Class PrintSheetTests
         Return p
     End Function
 
-    Private Shared Function PrintedTexts() As List(Of String)
-        Dim dir = Path.Combine(JobTests.App, "Reports", "Printed")
-        If Not Directory.Exists(dir) Then Return New List(Of String)
-        Return Directory.GetFiles(dir).OrderBy(Function(x) File.GetLastWriteTimeUtc(x)).Select(Function(x) File.ReadAllText(x)).ToList()
-    End Function
-
     Private Shared Function ReportOf(text As String) As String
         Return text.Split({vbCr, vbLf}, StringSplitOptions.None)(0).Replace("Report: ", "")
     End Function
@@ -108,7 +102,7 @@ Public Class PrintSheetTests
             {Keys.F5, f}, {Keys.F6, F傷病シート}, {Keys.F7, F保険証シート}, {Keys.F8, F報告書シート}, {Keys.F9, F施術シート}}
         For Each t In targets
             Dim p = OpenPrintSheet("移動" & t.Key.ToString(), DialogResult.No)
-            JobTests.Press(p, t.Key Or Keys.Shift)
+            Press(p, t.Key Or Keys.Shift)
             Assert.True(p.IsDisposed, t.Key.ToString())
             Assert.True(t.Value.Visible, t.Key.ToString())
             Assert.Equal(t.Value Is f, f.Visible)
@@ -122,38 +116,15 @@ Public Class PrintSheetTests
     <Fact>
     Public Sub PrintAllPrintsEveryEnabledDocument()
         Dim p = OpenPrintSheet("全印刷三郎", DialogResult.No)
-        Dim before = PrintedTexts().Count
+        Dim before = TestLayout.Printed(JobTests.App).Count
         Using a As New MessageBoxAnswerer(DialogResult.Yes)
             p.Btn_全印刷.PerformClick()
             Assert.Equal({"印刷を開始しますが、よろしいですか？"}, a.Texts)
         End Using
-        Dim printed = PrintedTexts().Skip(before).ToList()
+        Dim printed = TestLayout.Printed(JobTests.App).Skip(before).ToList()
         Assert.Equal({"MedicalRecord.rpt", "MedicalRecordBack.rpt", "Receipt.rpt", "CashReceipt.rpt", "BurdenStatement.rpt"}, printed.Select(AddressOf ReportOf).ToArray())
         Assert.All(printed, Sub(t) Assert.Contains("患者名=全印刷三郎", t))
         p.Close()
     End Sub
-
-    ''' <summary>Closes each Preview_Frm the code shows, keeping the text its viewer shows.</summary>
-    Private Class PreviewCloser
-        Implements IDisposable
-        Private ReadOnly shown As List(Of String)
-        Private WithEvents timer As New Timer With {.Interval = 50}
-
-        Public Sub New(shown As List(Of String))
-            Me.shown = shown
-            timer.Start()
-        End Sub
-
-        Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            For Each p In Application.OpenForms.OfType(Of Preview_Frm)().Where(Function(x) x.Visible).ToList()
-                shown.Add(GetAllControls(p).OfType(Of TextBox)().First().Text)
-                p.Btn_閉じる.PerformClick()
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
 
 End Class

@@ -32,17 +32,6 @@ Public Class StylePrintTests
         Next
     End Sub
 
-    ''' <summary>The printed texts under Reports\Printed, oldest first.</summary>
-    Private Shared Function Printed(app As String) As List(Of String)
-        Dim dir = Path.Combine(app, "Reports", "Printed")
-        If Not Directory.Exists(dir) Then Return New List(Of String)
-        Return Directory.GetFiles(dir).OrderBy(Function(x) File.GetLastWriteTimeUtc(x)).ThenBy(Function(x) x).Select(Function(x) File.ReadAllText(x)).ToList()
-    End Function
-
-    Private Shared Function ReportOf(text As String) As String
-        Return Path.GetFileNameWithoutExtension(text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)(0).Substring("Report: ".Length))
-    End Function
-
     <Fact>
     Public Sub OpenReadsTheClinicAndTheIniAndSetsTheBoxes()
         Dim app As String = Nothing
@@ -150,28 +139,5 @@ Public Class StylePrintTests
         Assert.Equal({kodomo, kodomo, kouki, kouki, "", "", "", "", "", ""}, tables)
         f.Close()
     End Sub
-
-    ''' <summary>Closes each Preview_Frm the code shows, keeping the text its viewer shows.</summary>
-    Private Class PreviewCloser
-        Implements IDisposable
-        Private ReadOnly shown As List(Of String)
-        Private WithEvents timer As New Timer With {.Interval = 50}
-
-        Public Sub New(shown As List(Of String))
-            Me.shown = shown
-            timer.Start()
-        End Sub
-
-        Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            For Each p In Application.OpenForms.OfType(Of Preview_Frm)().Where(Function(x) x.Visible).ToList()
-                shown.Add(GetAllControls(p).OfType(Of TextBox)().First().Text)
-                p.Btn_閉じる.PerformClick()
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
 
 End Class

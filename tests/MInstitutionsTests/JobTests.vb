@@ -15,10 +15,6 @@ Public Class JobTests
         GetType(Control).GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
     End Sub
 
-    Private Shared Sub Press(c As Control, key As Keys)
-        Raise(c, "OnKeyDown", New KeyEventArgs(key))
-    End Sub
-
     ''' <summary>Picks a mode in 処理区分 (0 新規, 1 修正, 2 削除) and presses Enter.</summary>
     Private Shared Sub ChooseMode(f As M機関登録, index As Integer)
         f.処理区分.SelectedIndex = index

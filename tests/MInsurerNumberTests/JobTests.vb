@@ -10,10 +10,6 @@ Public Class JobTests
         Return f
     End Function
 
-    Private Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
     Private Function Rows() As String
         Return String.Join(",", TestLayout.Query(db, "SELECT 保険者番号 || ':' || 保険者名 || ':' || 所在地 FROM [M_保険者番号] ORDER BY 保険者番号"))
     End Function

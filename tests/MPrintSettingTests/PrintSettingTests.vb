@@ -48,7 +48,7 @@ Public Class PrintSettingTests
                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.DataGridView, {New DataGridViewCellEventArgs(1, 1)})
             End Sub
         t.Start()
-        PressKey(f.txt_CD01, Keys.F1)
+        Press(f.txt_CD01, Keys.F1)
         t.Dispose()
         Assert.Equal("39202010", f.txt_CD01.Text)
         f.ValidateChildren()
@@ -129,11 +129,6 @@ Public Class PrintSettingTests
         Assert.Equal("39202010", f.txt_CD01.Text)
         Assert.Equal("長野県後期高齢者医療広域連合(長野市)", f.lbl_名称01.Text)
         f.Close()
-    End Sub
-
-    ''' <summary>Raises KeyDown on a control as a key press would.</summary>
-    Private Sub PressKey(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
 End Class

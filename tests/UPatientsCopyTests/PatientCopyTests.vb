@@ -33,11 +33,6 @@ Public Class PatientCopyTests
         TestLayout.Pump()
     End Sub
 
-    ''' <summary>Presses a key in a control, as the user would.</summary>
-    Private Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Close()
     End Sub
