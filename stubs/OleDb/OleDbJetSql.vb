@@ -221,7 +221,8 @@ Namespace Global.System.Data.OleDb
             If Not t.Exists(Function(x) x.Kind = K.Param) Then Return
             Dim columns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
             Dim depths As New List(Of Integer)
-            Dim w = Solid(t, depths)
+            ' Only a bare @name can be a column: statements with ? markers alone need no look-up.
+            Dim w = If(t.Exists(Function(x) x.Kind = K.Param AndAlso x.Text.Length > 1), Solid(t, depths), New List(Of Integer))
             For n = 0 To w.Count - 2
                 If Array.IndexOf({"FROM", "JOIN", "UPDATE", "INTO"}, t(w(n)).Up()) < 0 Then Continue For
                 Dim name = t(w(n + 1))
