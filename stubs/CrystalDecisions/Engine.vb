@@ -100,12 +100,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Friend Function Print() As String
             Dim folder As String = Path.Combine(ReportFolder(), "Printed")
             Directory.CreateDirectory(folder)
-            Dim file As String = Path.Combine(folder, Path.GetFileNameWithoutExtension(ReportName()) & "-" & Now.ToString("yyyyMMdd-HHmmss-fff") & ".txt")
+            Dim stem As String = Path.Combine(folder, Path.GetFileNameWithoutExtension(ReportName()) & "-" & Now.ToString("yyyyMMdd-HHmmss-fff"))
+            Dim file As String = stem & ".txt"
             ' Copies printed within one millisecond each keep their own file.
             Dim n As Integer = 1
             Do While IO.File.Exists(file)
                 n += 1
-                file = Path.Combine(folder, Path.GetFileNameWithoutExtension(ReportName()) & "-" & Now.ToString("yyyyMMdd-HHmmss-fff") & "-" & n & ".txt")
+                file = stem & "-" & n & ".txt"
             Loop
             IO.File.WriteAllText(file, ToText(), New UTF8Encoding(False))
             Return file
