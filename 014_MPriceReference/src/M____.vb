@@ -73,9 +73,11 @@ Partial Public Class M料金参照
 
         For FLG As Integer = 0 To 1
             Dim 労 As String = 料金名(FLG)
+            Cmd.Parameters.Clear()
+            Cmd.Parameters.Add("@FLG", OleDbType.Integer).Value = FLG
 
             '鍼灸料金（1術・2術 × 初回,通所,訪問1～4  12:電療料金）
-            Cmd.CommandText = "SELECT * FROM [M_鍼灸料金] WHERE 料金FLG=" & FLG & " ORDER BY 術数"
+            Cmd.CommandText = "SELECT * FROM [M_鍼灸料金] WHERE 料金FLG=@FLG ORDER BY 術数"
             Rdr = Cmd.ExecuteReader()
             Do While Rdr.Read
                 Dim 行 As Integer = (Rdr("術数") - 1) * 6
@@ -91,7 +93,7 @@ Partial Public Class M料金参照
             Rdr.Close()
 
             'マッサージ料金（部位数1～5 × 初回,通所,訪問1～4  30:変形徒手 31:温罨 32:温電）
-            Cmd.CommandText = "SELECT * FROM [M_マッサージ料金] WHERE 料金FLG=" & FLG & " ORDER BY 部位数"
+            Cmd.CommandText = "SELECT * FROM [M_マッサージ料金] WHERE 料金FLG=@FLG ORDER BY 部位数"
             Rdr = Cmd.ExecuteReader()
             Do While Rdr.Read
                 Dim 行 As Integer = (Rdr("部位数") - 1) * 6
@@ -109,7 +111,7 @@ Partial Public Class M料金参照
             Rdr.Close()
 
             '往療料金（料金ID 1・2  2:特別地域加算）
-            Cmd.CommandText = "SELECT * FROM [M_往療料金] WHERE 料金FLG=" & FLG & " ORDER BY 料金ID"
+            Cmd.CommandText = "SELECT * FROM [M_往療料金] WHERE 料金FLG=@FLG ORDER BY 料金ID"
             Rdr = Cmd.ExecuteReader()
             Do While Rdr.Read
                 Dim 行 As Integer = Rdr("料金ID") - 1
@@ -123,6 +125,7 @@ Partial Public Class M料金参照
             Loop
             Rdr.Close()
         Next
+        Cmd.Parameters.Clear()
 
         '端数処理（0:切捨 1:切上 2:四捨五入）
         Dim 端数 As Double = 余白設定読込("保険請求端数処理", "DAY", 0)
