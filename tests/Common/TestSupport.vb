@@ -170,6 +170,7 @@ Public Class FormDriver
     Implements IDisposable
 
     Public Done As Boolean
+    Private Shared ReadOnly shownRaised As FieldInfo = GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic)
     Private ReadOnly typeName As String
     Private ReadOnly action As Action(Of Form)
     Private WithEvents timer As New Timer With {.Interval = 50}
@@ -181,7 +182,9 @@ Public Class FormDriver
     End Sub
 
     Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
-        Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible)
+        ' A form whose Load runs DoEvents is visible before Load ends: act only once Mono has raised
+        ' its Shown event.
+        Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible AndAlso CBool(shownRaised.GetValue(x)))
         If f Is Nothing Then Return
         timer.Stop()
         Done = True
