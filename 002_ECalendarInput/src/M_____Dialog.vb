@@ -32,6 +32,8 @@ Public Class M患者Dialog
 
         'DataGridViewへの表示行位置
         RowNO = 0
+        ' A kept dialog runs Load at each opening: the rows of the last one go first.
+        DataGridView.Rows.Clear()
         ToolStripStatusLabel.Text = "患者データ取得中..."
         ' This lets the status label repaint before ExecuteReader blocks the UI thread.
         Application.DoEvents()

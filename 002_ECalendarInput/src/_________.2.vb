@@ -324,6 +324,8 @@ Partial Public Class 施術カレンダー入力
         Next ' ii
 
         Me.Controls.AddRange(Me.Ctrl_日)
+        ' .NET sends a child that is added again to the back, below its day's buttons; Mono leaves it on top.
+        Array.ForEach(Me.Ctrl_日, Sub(c) c.SendToBack())
 
         ' A sixth calendar row was used, so 経過所見 is shortened and moved down by 42 scaled units to
         ' clear it. For example, a 31-day month starting on Friday needs 5 + 31 = 36 cells, which

@@ -106,12 +106,16 @@ Public Class CalendarInputTests
                          Next
                          Press(grid, Keys.Enter)
                      End Sub
-        Using driver As New FormDriver("M患者Dialog", choose), a As New MessageBoxAnswerer(DialogResult.OK)
-            Press(f.患者ID, Keys.F1)
-            Assert.Equal({"0001 試験 太郎"}, listed)
-            Assert.Equal("0001", f.患者ID.Text)
-            Assert.StartsWith("【認証失敗】USBキーが認証できません", Assert.Single(a.Texts))
-        End Using
+        ' The dialog is kept between openings: each lists the patients once.
+        For Each round In {1, 2}
+            listed.Clear()
+            Using driver As New FormDriver("M患者Dialog", choose), a As New MessageBoxAnswerer(DialogResult.OK)
+                Press(f.患者ID, Keys.F1)
+                Assert.Equal({"0001 試験 太郎"}, listed)
+                Assert.Equal("0001", f.患者ID.Text)
+                Assert.StartsWith("【認証失敗】USBキーが認証できません", Assert.Single(a.Texts))
+            End Using
+        Next
         Assert.Equal("", f.lbl_患者名.Text)
         Close(f)
     End Sub
@@ -160,6 +164,16 @@ Public Class CalendarInputTests
         Assert.Contains("; 料金1=" & price & ";", text)
         Assert.Contains("; 施術合計額=" & 3 * price & ";", text)
         Assert.Contains("; 一部負担金=" & Math.Ceiling(3 * price * 0.3D) & ";", text)
+        Close(f)
+    End Sub
+
+    ''' <summary>A click on a day's button reaches the button, not the day label around it.</summary>
+    <Fact>
+    Public Sub ADayButtonLiesAboveItsDayLabel()
+        Dim f = Open()
+        LoadBehindTheLicenceCheck(f)
+        Dim b = f.Ctrl_施術A(4)
+        Assert.Same(b, f.GetChildAtPoint(New Drawing.Point(b.Left + 2, b.Top + 2), GetChildAtPointSkip.Invisible))
         Close(f)
     End Sub
 
