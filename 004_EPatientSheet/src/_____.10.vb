@@ -235,6 +235,8 @@ Partial Public Class 施術シート
         ' belongs to sends it to the back of the z-order, so the bordered day cells end up behind
         ' the toggles, box and combo drawn inside them.
         Me.Controls.AddRange(Ctrl_日)
+        ' Mono leaves a child that is added again where it is, so the labels are sent back here as .NET does.
+        Array.ForEach(Ctrl_日, Sub(c) c.SendToBack())
 
         ' y = 5 means six week rows. The remarks box moves down 42 scaled units and shrinks by the
         ' same amount, so its bottom edge is 538 + 150 = 688 scaled units. At scale 1.0 it becomes

@@ -266,6 +266,21 @@ Public Class JobTests
         End Using
     End Sub
 
+    ''' <summary>A click on a day's button of 施術シート reaches the button, not the day label around it.</summary>
+    <Fact>
+    Public Sub ADayButtonLiesAboveItsDayLabel()
+        Dim f = Open()
+        NewPatientBehindTheCheck(f)
+        Fill(f, "施術六郎")
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            f.Btn_施術.PerformClick()
+            Dim b = F施術シート.Ctrl_施術A(4)
+            Assert.Same(b, F施術シート.GetChildAtPoint(New Drawing.Point(b.Left + 2, b.Top + 2), GetChildAtPointSkip.Invisible))
+            F施術シート.Btn_患者.PerformClick()
+            Press(f.患者名, Keys.Escape)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AVisitAddressAndAConsentingDoctorAreLookedUp()
         Dim other = SaveNew("往療先四郎")
