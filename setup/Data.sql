@@ -641,12 +641,14 @@ CREATE VIEW [Q_連続印刷（連続印刷／その他）] AS SELECT E患者.患
 -- (from 202410) and Ver220601 leave them. 県番号 20 = Nagano (Z_Version.INI PREFECTURE).
 INSERT INTO [M_管理] VALUES('2024/11/01', 0, '', '', '20', 16, 16, 480, 0, 0, 9000000, 0.035);
 -- M_年号: western year = 年 + 開始西暦 in every view (平成1 + 1988 = 1989), so 開始西暦 is the year
--- before each era's first; 使用FLG orders the birth-date list, 現在FLG = 令和 only from 202001 (010 Ver201201).
-INSERT INTO [M_年号] VALUES(1, '明治', 1867, 1, 0);
-INSERT INTO [M_年号] VALUES(2, '大正', 1911, 2, 0);
+-- before each era's first; 現在FLG = 令和 only from 202001 (010 Ver201201). 使用FLG orders the eras of
+-- 傷病シート's 発病/初療 dates newest first: the current era leads as in 現在FLG order (the default
+-- index, which 初療 copies to 同意自年号).
+INSERT INTO [M_年号] VALUES(1, '明治', 1867, 5, 0);
+INSERT INTO [M_年号] VALUES(2, '大正', 1911, 4, 0);
 INSERT INTO [M_年号] VALUES(3, '昭和', 1925, 3, 0);
-INSERT INTO [M_年号] VALUES(4, '平成', 1988, 4, 0);
-INSERT INTO [M_年号] VALUES(5, '令和', 2018, 5, 1);
+INSERT INTO [M_年号] VALUES(4, '平成', 1988, 2, 0);
+INSERT INTO [M_年号] VALUES(5, '令和', 2018, 1, 1);
 -- M_保険種別: the codes and ﾚｾﾌﾟﾄ保種略称 010 sets (Ver241001; 総括表FLG 9 for code 10, Ver220601).
 INSERT INTO [M_保険種別] VALUES(1, '後期高齢者', 0, 0, 1, 0, 0, 0, 0, '後高');
 INSERT INTO [M_保険種別] VALUES(2, '国民健康保険', 0, 0, 2, 0, 0, 0, 0, '国保');

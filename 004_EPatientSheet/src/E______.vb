@@ -60,6 +60,8 @@ Partial Public Class 傷病シート
     ''' and the lists are filled before the initial selections are made.
     ''' </summary>
     Private Sub 傷病シート_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono raises Load again when the start-up pre-show's ShowInTaskbar change remakes the handle.
+        If 初療年号.Items.Count > 0 Then Exit Sub
 
         業務上その他.AutoSize = False : 業務上その他.Height = 27
         ' Set before the handler loop, so Check_CheckedChanged does not run for this default.

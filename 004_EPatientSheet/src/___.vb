@@ -12,6 +12,8 @@ Public Class 報告書シート
     '**************************************************************************************
     Private Sub 報告書シート_Load(eventSender As System.Object, eventArgs As System.EventArgs) Handles MyBase.Load
         Dim ctl As Control
+        ' Mono raises Load again when the start-up pre-show's ShowInTaskbar change remakes the handle.
+        If 評価年号.Items.Count > 0 Then Exit Sub
 
         ' This is set before the handlers are attached, so its blue colour comes from the
         ' designer.

@@ -242,7 +242,7 @@ Partial Public Class 印刷シート
         lbl_往療金額.Text = FormatNumber(Z_往療金額, 0)
         lbl_特地回.Text = repDataSet.tbl施術明細.Select("特別地域料金>0").Length
         lbl_特地金額.Text = FormatNumber(Z_特別地域金額, 0)
-        lbl_通所.Text = repDataSet.tbl施術明細.Select("訪問FLG=0").Length
+        lbl_通所.Text = repDataSet.tbl施術明細.Select("訪問FLG=0 AND 施術料>0").Length
         lbl_訪問1.Text = repDataSet.tbl施術明細.Select("訪問FLG=1").Length
         lbl_訪問2.Text = repDataSet.tbl施術明細.Select("訪問FLG=2").Length
         lbl_訪問3.Text = repDataSet.tbl施術明細.Select("訪問FLG=3").Length

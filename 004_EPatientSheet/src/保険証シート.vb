@@ -16,6 +16,8 @@ Partial Public Class 保険証シート
     End Property
 
     Private Sub 保険証シート_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono raises Load again when the start-up pre-show's ShowInTaskbar change remakes the handle.
+        If 資格年号.Items.Count > 0 Then Exit Sub
 
         lbl_当月度.Text = 患者シート.lbl_当月度.Text
         lbl_施術者名.Text = 患者シート.lbl_施術者名.Text
@@ -36,6 +38,22 @@ Partial Public Class 保険証シート
         Opt_男性.Checked = True
         資格年号.SelectedIndex = 0
 
+    End Sub
+
+    ''' <summary>
+    ''' 郵便番号から住所を検索する（M機関登録と同じ）: an 8-character code such as "380-0836" fills a
+    ''' blank address from Zipcode.dat; an address already typed is kept.
+    ''' </summary>
+    Private Sub 郵便番号_Validated(sender As Object, e As EventArgs) Handles 郵便番号.Validated, 患者_郵便番号.Validated
+        Dim 住所欄 As TextBox = If(sender Is 郵便番号, 住所, 患者_住所)
+        If Len(Trim(sender.Text)) = 8 And String.IsNullOrEmpty(住所欄.Text.Trim) Then
+            CmdZ.CommandText = "SELECT 住所 FROM [M_郵便番号] WHERE 郵便番号=@郵便番号"
+            CmdZ.Parameters.Clear()
+            CmdZ.Parameters.Add("@郵便番号", OleDb.OleDbType.VarChar).Value = sender.Text
+            Dim 検索結果 As String = Convert.ToString(CmdZ.ExecuteScalar())
+            CmdZ.Parameters.Clear()
+            If Not String.IsNullOrEmpty(検索結果) Then 住所欄.Text = 検索結果
+        End If
     End Sub
 
     '-------------------------------------------------------------------------------

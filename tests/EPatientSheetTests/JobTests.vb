@@ -150,6 +150,10 @@ Public Class JobTests
         Assert.Equal(Count("SELECT COUNT(*) FROM [M_まる福]") + 1, f.まる福.Items.Count)
         Assert.Equal(CDec(TestLayout.Query(Db, "SELECT 最大距離 FROM [M_管理]")(0)), M最大距離)
         Assert.True(f.処理区分.Enabled)
+        ' The sheets' era lists, filled once although Mono loads the pre-shown sheets again.
+        Dim current = CInt(Count("SELECT COUNT(*) FROM [M_年号] WHERE 現在FLG>0"))
+        Assert.Equal(CInt(Count("SELECT COUNT(*) FROM [M_年号] WHERE 使用FLG>0")), F傷病シート.初療年号.Items.Count)
+        Assert.Equal({current, current}, {F保険証シート.資格年号.Items.Count, F報告書シート.評価年号.Items.Count})
     End Sub
 
     <Fact>
@@ -277,6 +281,41 @@ Public Class JobTests
             Dim b = F施術シート.Ctrl_施術A(4)
             Assert.Same(b, F施術シート.GetChildAtPoint(New Drawing.Point(b.Left + 2, b.Top + 2), GetChildAtPointSkip.Invisible))
             F施術シート.Btn_患者.PerformClick()
+            Press(f.患者名, Keys.Escape)
+        End Using
+    End Sub
+
+    ''' <summary>Leaving a field as the user does (its Validated handlers).</summary>
+    Private Shared Sub Leave(c As Control)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub AFirstTreatmentDateInTheDefaultEraFillsTheTreatmentPeriod()
+        Dim f = Open()
+        NewPatientBehindTheCheck(f)
+        With F傷病シート
+            .初療年.Text = "6" : .初療月.Text = "11" : .初療日.Text = "1"
+            .初療日.Modified = True
+            Leave(.初療日)
+            Assert.Equal("令和6/11/1-令和7/4/30", .同意自年号.Text & .同意自年.Text & "/" & .同意自月.Text & "/" & .同意自日.Text & "-" &
+                         .同意至年号.Text & .同意至年.Text & "/" & .同意至月.Text & "/" & .同意至日.Text)
+        End With
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            Press(f.患者名, Keys.Escape)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APostalCodeFillsABlankAddress()
+        Dim f = Open()
+        NewPatientBehindTheCheck(f)
+        With F保険証シート
+            .郵便番号.Text = "380-0836" : .患者_郵便番号.Text = "380-0836" : .患者_住所.Text = "入力済"
+            Leave(.郵便番号) : Leave(.患者_郵便番号)
+            Assert.Equal({"長野県長野市南県町", "入力済"}, { .住所.Text, .患者_住所.Text})
+        End With
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
             Press(f.患者名, Keys.Escape)
         End Using
     End Sub

@@ -5,7 +5,7 @@
 Public Class PrintSheetTests
 
     ''' <summary>A new patient (first treated in year 初療年 of 令和) with days 1-16 treated, sent to 印刷シート.</summary>
-    Private Shared Function OpenPrintSheet(name As String, save As DialogResult, Optional 初療年 As String = "6") As 印刷シート
+    Private Shared Function OpenPrintSheet(name As String, save As DialogResult, Optional 初療年 As String = "6", Optional 報告書交付日 As String = "") As 印刷シート
         Dim f = JobTests.Open()
         JobTests.NewPatientBehindTheCheck(f)
         JobTests.Fill(f, name)
@@ -13,6 +13,10 @@ Public Class PrintSheetTests
             .初療年.Text = 初療年
             .同意自年号.Text = "令和" : .同意自年.Text = "6" : .同意自月.Text = "11" : .同意自日.Text = "1"
             .同意至年号.Text = "令和" : .同意至年.Text = "7" : .同意至月.Text = "4" : .同意至日.Text = "30"
+        End With
+        With F報告書シート
+            .chk_交付.Checked = 報告書交付日 <> ""
+            .交付年号.Text = "令和" : .交付年.Text = "6" : .交付月.Text = "11" : .交付日.Text = 報告書交付日
         End With
         Dim errors As New List(Of String)
         Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception.ToString())
@@ -70,6 +74,18 @@ Public Class PrintSheetTests
         Assert.Contains("印刷形式 = 1", shown(8))
         Assert.Contains("同意書FLG = 1", shown(13))
         Assert.Contains("田中医師", shown(14))
+        p.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AReportFeeDayIsNoClinicVisit()
+        ' Every treated day is a visit (往療あり); the report fee (as the start reads it for a chosen
+        ' clinic) falls on day 20, which has no treatment.
+        JobTests.Open()
+        T_施術報告書交付料 = CDec(JobTests.Count("SELECT 施術報告書交付料 FROM M_管理"))
+        Dim p = OpenPrintSheet("訪問四郎", DialogResult.No, 報告書交付日:="20")
+        T_施術報告書交付料 = 0
+        Assert.Equal({"0", "16", "480"}, {p.lbl_通所.Text, p.lbl_訪問1.Text, p.lbl_施術報告書交付料.Text})
         p.Close()
     End Sub
 
