@@ -60,6 +60,18 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub EscapeOnALowerPageKeepsItsRowForTheSave()
+        Dim f = Open()
+        f.VScrollBar.Value = 20
+        f.txt_CD00.Text = "21" : f.txt_名称00.Text = "上田市"
+        Press(f, Keys.Escape)
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            Press(f, Keys.F12)
+        End Using
+        Assert.Equal("21:上田市", Rows())
+    End Sub
+
+    <Fact>
     Public Sub NameCutInsideADoubleByteCharacterKeepsTheWholeCharactersWithinTheLimit()
         Dim f = Open()
         f.txt_名称00.Text = "a" & "あいうえおかきくけこ"      ' 21 bytes; byte 20 is the first half of こ
