@@ -160,6 +160,7 @@ Partial Public Class M保険者番号
                 If Me.ActiveControl Is txt_CD00 AndAlso VScrollBar.Value = 0 Then
                     Call Btn_ESC.PerformClick()
                 Else
+                    明細格納()
                     VScrollBar.Value = 0
                     txt_CD00.Focus()
                     txt_CD00.SelectAll()

@@ -69,6 +69,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub EscapeOnALowerPageKeepsItsRowForTheSave()
+        Dim db = TestLayout.Make() & "Data/" & TestLayout.Month & "/Data.dat"
+        Dim f = Open()
+        f.VScrollBar.Value = 20
+        Row(f, "00", "39202029", "松本市後期高齢", "松本市", "")
+        Press(f, Keys.Escape)
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            Press(f, Keys.F12)
+        End Using
+        Assert.Equal({"39202029"}, TestLayout.Query(db, "SELECT 保険者番号 FROM " & Table).Cast(Of String))
+    End Sub
+
+    <Fact>
     Public Sub ByteLimitCutInsideADoubleByteCharacterStopsBeforeIt()
         TestLayout.Make()
         Dim f = Open()
