@@ -188,11 +188,13 @@ Partial Public Class M印刷設定
                     If VScrollBar.Value = 0 Then
                         Btn_ESC.PerformClick()
                     Else
+                        明細格納()
                         VScrollBar.Value = 0
                         txt_CD00.Focus()
                         txt_CD00.SelectAll()
                     End If
                 Else
+                    明細格納()
                     VScrollBar.Value = 0
                     txt_CD00.Focus()
                     txt_CD00.SelectAll()

@@ -94,6 +94,25 @@ Public Class PrintSettingTests
     End Sub
 
     <Fact>
+    Public Sub EscapeOnALowerPageKeepsItsRowsForTheSave()
+        MakeLayout()
+        Dim f = Open()
+        f.VScrollBar.Value = 20
+        f.txt_CD00.Text = "39202010" : f.Cmb_委任00.SelectedIndex = 1
+        f.ValidateChildren()
+        f.ActiveControl = f.txt_CD00
+        Press(f, Keys.Escape)                       ' from the first box
+        f.VScrollBar.Value = 20
+        f.Cmb_委任00.SelectedIndex = 2
+        f.ActiveControl = f.Cmb_委任00
+        Press(f, Keys.Escape)                       ' from another box
+        Using a As New MessageBoxAnswerer(DialogResult.OK, {DialogResult.Yes})
+            Press(f, Keys.F12)
+        End Using
+        Assert.Equal("138016:3:2:1,39202010:3:2:0", Saved())
+    End Sub
+
+    <Fact>
     Public Sub RowDeleteRemovesTheRowAndMovesTheNextUp()
         MakeLayout()
         TestLayout.Query(db, "INSERT INTO [M_印刷設定] VALUES('39202010',3,1,0)")
