@@ -202,7 +202,7 @@ Partial Public Class M機関登録
             Select Case Rdr("会社名2").ToString
                 ' The match is exact, including the full-width space. Any other name leaves the
                 ' radio buttons at their designer defaults.
-                Case "一般社団法人　evsazo"
+                Case "一般社団法人　架空療術協会第二"
                     Opt_鍼灸師会.Checked = True
             End Select
         End If

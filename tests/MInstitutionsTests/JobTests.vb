@@ -45,6 +45,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub TheAssociationSavedIsChosenAgainOnTheNextStart()
+        Dim f = Open()
+        f.Opt_鍼灸師会.Checked = True
+        RegisterFirst(f)
+        f.Close()
+        f = Open()
+        Assert.True(f.Opt_鍼灸師会.Checked)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ModeTwoLoadsByIdWithEnterOrSearchAndSavesAChange()
         Dim f = Open()
         RegisterFirst(f)
