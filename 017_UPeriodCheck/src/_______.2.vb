@@ -358,7 +358,7 @@ Partial Public Class 要加療期間確認
                 End If
 
             Case Keys.F12
-                Btn_F12.PerformClick()
+                If Btn_F12.Enabled Then Btn_F12.PerformClick()
 
             Case Keys.Escape
                 ' The first Escape returns to the top row. Only a press on row 00 at the top

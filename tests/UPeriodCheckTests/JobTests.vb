@@ -18,7 +18,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub ListsThePatientsWithTheirFlagsAndSavesTheAllowedOnes()
+    Public Sub ListsThePatientsWithTheirFlagsAndF12WithSaveDisabledDoesNothing()
         AddPatients()
         Dim f = U_PeriodCheck.My.MyProject.Forms.要加療期間確認
         f.Show()
@@ -28,13 +28,12 @@ Public Class JobTests
         Assert.Equal({"期限切れ", "", "期間不正"}, {f.lbl_不正00.Text, f.lbl_不正01.Text, f.lbl_不正02.Text})
         Assert.Equal("2", f.lbl_月平均01.Text)
 
-        f.ckb_許可02.Checked = True                 ' 田中 is allowed, 佐藤 is not
         Using a As New MessageBoxAnswerer(DialogResult.Yes)
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.F12)})
-            Assert.Contains("保存が完了しました。", a.AllText)
+            Press(f, Keys.F12)                          ' 保存 is disabled in the designer
+            Assert.Empty(a.Texts)
         End Using
-        Assert.Equal({"0002:0", "0003:1"}, TestLayout.Query(db, "SELECT 患者ID || ':' || 加療期間許可FLG FROM [E_患者シート（傷病）] WHERE 患者ID <> '0001' ORDER BY 患者ID").ToArray())
-        Assert.Equal({"0001", "0003"}, TestLayout.Query(db, "SELECT 患者ID FROM [E_患者シート（施術）] ORDER BY 患者ID").ToArray())
+        Assert.Equal({"0001", "0002", "0003"}, TestLayout.Query(db, "SELECT 患者ID FROM [E_患者シート（施術）] ORDER BY 患者ID").ToArray())
+        f.Close()
     End Sub
 
 End Class
