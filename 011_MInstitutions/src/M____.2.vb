@@ -229,7 +229,7 @@ Partial Public Class M機関登録
                 ' swallowed in the KeyPress handler below.
                 e.Handled = True
                 SelectNextControl(Me.ActiveControl, True, True, True, True)
-            Case System.Windows.Forms.Keys.F12 : Btn_F12.PerformClick()
+            Case System.Windows.Forms.Keys.F12 : If Btn_F12.Enabled Then Btn_F12.PerformClick()
             Case System.Windows.Forms.Keys.Escape
                 ' Escape in the first field abandons the entry. Anywhere else it only returns
                 ' focus to the first field.

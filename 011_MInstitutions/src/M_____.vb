@@ -217,7 +217,7 @@ READ:
 
             Case Keys.F11
                 ' F11 is acted on only in mode "3".
-                If Mid(処理区分.SelectedItem, 1, 1) = "3" Then Me.Btn_F11.PerformClick()
+                If Mid(処理区分.SelectedItem, 1, 1) = "3" AndAlso Me.Btn_F11.Enabled Then Me.Btn_F11.PerformClick()
 
             Case Keys.Escape
 

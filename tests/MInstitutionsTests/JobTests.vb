@@ -102,6 +102,18 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub F11BeforeAClinicIsLoadedDoesNothing()
+        Dim f = Open()
+        ChooseMode(f, 2)
+        f.機関ID.Text = "1"                         ' typed, not loaded: 削除 stays disabled
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            Press(f.機関ID, Keys.F11)
+            Assert.Empty(a.Texts)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub PostalCodeFillsOnlyAnEmptyAddress()
         Dim f = Open()
         ChooseMode(f, 0)
