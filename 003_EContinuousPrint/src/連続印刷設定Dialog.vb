@@ -48,6 +48,12 @@ Public Class 連続印刷設定Dialog
         If DataGridView.IsCurrentCellDirty Then DataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 
+    Private Sub DataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView.CellContentClick
+        ' Mono ticks the box without marking the cell dirty: the edit is committed here too, so the
+        ' count and 登録 read the tick just made.
+        DataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+    End Sub
+
     Private Sub DataGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView.CellValueChanged
         If e.RowIndex >= 0 Then 件数表示()
     End Sub

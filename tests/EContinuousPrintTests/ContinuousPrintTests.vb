@@ -240,6 +240,27 @@ Public Class ContinuousPrintTests
     End Sub
 
     <Fact>
+    Public Sub SettingsDialogF12RightAfterAClickSavesTheTick()
+        Dim f = Open()
+        Dim status = ""
+        Using d As New FormDriver("連続印刷設定Dialog", Sub(dlg)
+                                                       Dim grid = CType(dlg, 連続印刷設定Dialog).DataGridView
+                                                       Dim r = grid.GetCellDisplayRectangle(0, 2, False)
+                                                       Dim m As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+                                                       For Each ev In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}   ' the user's click on 0003's tick
+                                                           GetType(Control).GetMethod(ev, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {m})
+                                                       Next
+                                                       status = CType(dlg, 連続印刷設定Dialog).ToolStripStatusLabel.Text
+                                                       Press(dlg, Keys.F12)
+                                                   End Sub)
+            f.Btn_連続発行FLG.PerformClick()
+        End Using
+        Assert.Equal("連続発行 2件 ／ データ件数 3件", status)
+        Assert.Equal({"1", "1", "0"}, TestLayout.Query(db, "SELECT 連続発行FLG FROM E_患者シート ORDER BY 患者ID").Select(Function(x) x.ToString()))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub EmptyIdNoDocumentsAndNoTreatmentTakeTheCodesMessages()
         ' Only 0003, who has no treatment row, is printed continuously.
         Dim f = Open("UPDATE E_患者シート SET 連続発行FLG=0 WHERE 患者ID<>'0003'")
