@@ -65,6 +65,7 @@ Public Class 様式印刷
         M施術所FAX番号 = Rdr("FAX番号").ToString
         M県番号 = Rdr("県番号").ToString
         M特別会費率 = Rdr("特別会費率")
+        M福祉医療申請FLG = CInt(Rdr("福祉医療申請FLG"))
         Rdr.Close()
 
         ToolStripStatusLabel.Text = "端数処理　読込中...しばらくお待ちください" : Application.DoEvents()

@@ -11,13 +11,13 @@ Public Class StylePrintTests
         "Spreadsheet_FukushiKi", "Spreadsheet_AppForm1", "Spreadsheet_AppForm2", "OLD_Receipt", "OLD_Receipt"}
 
     ''' <summary>Lays out the installed folder and opens the main form as the start does.</summary>
-    Private Shared Function Open(ByRef app As String, Optional monthRounding As Integer = 0) As 様式印刷
+    Private Shared Function Open(ByRef app As String, Optional monthRounding As Integer = 0, Optional sqlAfter As String = "") As 様式印刷
         app = TestLayout.Make()
         Dim ini = app & "Exe/Z_Margin.INI"
         File.WriteAllText(ini, Text.RegularExpressions.Regex.Replace(File.ReadAllText(ini), "(\[保険請求端数処理\][^\[]*MONTH=)\d", "${1}" & monthRounding))
         ' The clinic as registered in 011 (機関登録) before forms are printed.
         Dim sql = Path.GetTempFileName()
-        File.WriteAllText(sql, "INSERT INTO M_機関 (機関ID, 施術所名, 施術者名, [機関ｺｰﾄﾞ（鍼灸）], 所在地) VALUES (0, 'さくら治療院', '山田太郎', '2012345', '長野市1-1');")
+        File.WriteAllText(sql, "INSERT INTO M_機関 (機関ID, 施術所名, 施術者名, [機関ｺｰﾄﾞ（鍼灸）], 所在地) VALUES (0, 'さくら治療院', '山田太郎', '2012345', '長野市1-1');" & sqlAfter)
         TestLayout.RunSql(sql, app & "Data/" & TestLayout.Month & "/Data.dat")
         Dim f = E_StylePrint.My.MyProject.Forms.様式印刷
         f.Show()
@@ -45,6 +45,16 @@ Public Class StylePrintTests
         Assert.Equal(M月度 <= "2024/09/01", f.Chk_往療内訳表.Enabled)
         Assert.False(f.Chk_福祉医療.Enabled)
         Assert.Equal("", f.ToolStripStatusLabel.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OpenWithWelfareClaimsSetOffersTheWelfareForms()
+        Dim app As String = Nothing
+        Dim f = Open(app, 0, "UPDATE M_管理 SET 福祉医療申請FLG = 1;")
+        Assert.True(f.Chk_福祉医療.Enabled AndAlso f.Chk_福祉医療旧.Enabled)
+        f.Btn_チェックON.PerformClick()
+        Assert.True(f.Chk_福祉医療.Checked AndAlso f.Chk_福祉医療旧.Checked)
         f.Close()
     End Sub
 
