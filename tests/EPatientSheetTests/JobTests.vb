@@ -92,6 +92,13 @@ Public Class JobTests
         f.患者ID.Enabled = True
     End Sub
 
+    ''' <summary>Escape on 患者シート, answering Yes: the patient being entered is dropped.</summary>
+    Private Shared Sub Discard(f As 患者シート)
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            Press(f.患者名, Keys.Escape)
+        End Using
+    End Sub
+
     ''' <summary>Fills the five sheets with a patient who passes the input checks.</summary>
     Friend Shared Sub Fill(f As 患者シート, name As String)
         f.患者名.Text = name
@@ -203,9 +210,7 @@ Public Class JobTests
         f.往療明細_前患家名2.Text = "佐藤宅" : f.往療明細_距離2.Text = "3.5"
         Assert.Contains("往療明細 [前患家名]が重複しています。", Save(f).AllText)
         Assert.Equal("0,0,0,0,0,0,0", RowsOf(id))
-        Using a As New MessageBoxAnswerer(DialogResult.Yes)
-            Press(f.患者名, Keys.Escape)
-        End Using
+        Discard(f)
     End Sub
 
     <Fact>
@@ -221,9 +226,7 @@ Public Class JobTests
         Assert.Equal("39202015", F保険証シート.保険者番号.Text)
         Assert.Equal("令和", F報告書シート.評価年号.Text)
         ' F1 / 検索: the search dialog's row is picked with Enter.
-        Using a As New MessageBoxAnswerer(DialogResult.Yes)
-            Press(f.患者名, Keys.Escape)
-        End Using
+        Discard(f)
         PickRow("M患者Dialog", id, Sub() f.Btn_検索.PerformClick())
         Assert.Equal(id, f.患者ID.Text)
         Assert.Equal("読込一郎", f.患者名.Text)
@@ -265,9 +268,7 @@ Public Class JobTests
         Assert.True(f.Visible, "step 9") : Assert.False(F保険証シート.Visible, "step 10")
         boxes.Dispose()
         Assert.Empty(boxes.Texts)
-        Using a As New MessageBoxAnswerer(DialogResult.Yes)
-            Press(f.患者名, Keys.Escape)
-        End Using
+        Discard(f)
     End Sub
 
     ''' <summary>A click on a day's button of 施術シート reaches the button, not the day label around it.</summary>
@@ -281,8 +282,8 @@ Public Class JobTests
             Dim b = F施術シート.Ctrl_施術A(4)
             Assert.Same(b, F施術シート.GetChildAtPoint(New Drawing.Point(b.Left + 2, b.Top + 2), GetChildAtPointSkip.Invisible))
             F施術シート.Btn_患者.PerformClick()
-            Press(f.患者名, Keys.Escape)
         End Using
+        Discard(f)
     End Sub
 
     ''' <summary>Leaving a field as the user does (its Validated handlers).</summary>
@@ -301,9 +302,7 @@ Public Class JobTests
             Assert.Equal("令和6/11/1-令和7/4/30", .同意自年号.Text & .同意自年.Text & "/" & .同意自月.Text & "/" & .同意自日.Text & "-" &
                          .同意至年号.Text & .同意至年.Text & "/" & .同意至月.Text & "/" & .同意至日.Text)
         End With
-        Using a As New MessageBoxAnswerer(DialogResult.Yes)
-            Press(f.患者名, Keys.Escape)
-        End Using
+        Discard(f)
     End Sub
 
     <Fact>
@@ -315,9 +314,7 @@ Public Class JobTests
             Leave(.郵便番号) : Leave(.患者_郵便番号)
             Assert.Equal({"長野県長野市南県町", "入力済"}, { .住所.Text, .患者_住所.Text})
         End With
-        Using a As New MessageBoxAnswerer(DialogResult.Yes)
-            Press(f.患者名, Keys.Escape)
-        End Using
+        Discard(f)
     End Sub
 
     <Fact>
@@ -337,9 +334,7 @@ Public Class JobTests
         Press(f.往療明細_往療ID1, Keys.Enter)
         Assert.Equal("往療先四郎", f.往療明細_前患家名1.Text)
         Assert.Equal(TestLayout.Query(Db, "SELECT 住所名 FROM [Q_患者検索画面] WHERE 患者ID='" & other & "'")(0).ToString(), f.往療明細_住所1.Text)
-        Using a As New MessageBoxAnswerer(DialogResult.Yes)
-            Press(f.患者名, Keys.Escape)
-        End Using
+        Discard(f)
     End Sub
 
 End Class
