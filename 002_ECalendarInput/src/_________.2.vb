@@ -464,7 +464,7 @@ Partial Public Class 施術カレンダー入力
             If MessageBox.Show("施術データは保存されていませんが" & vbCrLf & "終了してもよろしいですか？",
                      "終了",
                      MessageBoxButtons.YesNo,
-                     MessageBoxIcon.Question) = DialogResult.No Then
+                     MessageBoxIcon.Question) <> DialogResult.Yes Then
                 e.Cancel = True
                 Me.転帰.Focus()
                 Exit Sub
@@ -490,7 +490,7 @@ Partial Public Class 施術カレンダー入力
         Call 患者ID_KeyDown(Me.患者ID, New System.Windows.Forms.KeyEventArgs(Keys.F1))
     End Sub
     Private Sub Btn_保存_Click(sender As Object, e As EventArgs) Handles Btn_保存.Click
-        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         ' If saving fails, the patient stays on screen for correction.
         If データ保存() = False Then Exit Sub
 

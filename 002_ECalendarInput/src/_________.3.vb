@@ -44,7 +44,7 @@ Partial Public Class 施術カレンダー入力
                                     "このまま保存してもよろしいですか？" & vbCrLf & _
                                     "[はい]で保存、[いいえ]で戻ります。", _
                                     "入力確認", _
-                                    MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No Then
+                                    MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> Windows.Forms.DialogResult.Yes Then
                         Return False
                     End If
                 End If
@@ -172,7 +172,7 @@ Partial Public Class 施術カレンダー入力
                                 "このまま保存してもよろしいですか？" & vbCrLf & _
                                 "※要加療期間は " & Date.Parse(db要加療日E.Text).ToString("ggy年M月d日", CI_jaJP) & "です。", _
                                 "入力確認", _
-                                MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No Then
+                                MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> Windows.Forms.DialogResult.Yes Then
 
                     Return False
                 End If

@@ -108,7 +108,7 @@ Partial Public Class 連続印刷
         ' The same handler serves both buttons. The sender name decides print or preview and is
         ' passed down to 印刷処理 as R処理. Only printing asks for confirmation.
         If Sender.Name.ToString = "Btn_印刷" Then
-            If MessageBox.Show("印刷を開始しますが、よろしいですか？" & vbCrLf & IIf(rbtn_施術.Checked, "印刷様式は【施術のみ印刷】です", IIf(rbtn_データ.Checked, "印刷様式は【データ印刷】です", "")), "連続印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            If MessageBox.Show("印刷を開始しますが、よろしいですか？" & vbCrLf & IIf(rbtn_施術.Checked, "印刷様式は【施術のみ印刷】です", IIf(rbtn_データ.Checked, "印刷様式は【データ印刷】です", "")), "連続印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
                 Exit Sub
             End If
         End If

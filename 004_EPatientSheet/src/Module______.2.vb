@@ -126,7 +126,7 @@ Module Module_患者シート
                         If WK_保険種別コード <> 1 Then
                             If MessageBox.Show("患者シート [保険種別]７５歳到達者の為、" & vbCrLf & "後期高齢者に該当します。" & vbCrLf & vbCrLf & "このまま保存してもよろしいですか？" & vbCrLf & vbCrLf &
                                                "[はい]で保存、[いいえ]で患者シート画面に戻ります。", "入力確認", MessageBoxButtons.YesNo,
-                                               MessageBoxIcon.Warning) = vbNo Then
+                                               MessageBoxIcon.Warning) <> vbYes Then
                                 .Show()
                                 .年.Focus()
                                 GoTo 患者シートエラー
@@ -142,7 +142,7 @@ Module Module_患者シート
                     If WK_選択 >= 70 Then
                         If .Opt_高齢負担1割.Checked = False And .Opt_高齢負担2割.Checked = False And .Opt_高齢負担3割.Checked = False Then
                             If WK_保険種別コード = 2 Or WK_保険種別コード = 5 Or WK_保険種別コード = 6 Or WK_保険種別コード = 7 Then
-                                If MessageBox.Show("患者シート [保険種別]７０歳を超えている為、" & vbCrLf & "前期高齢者に該当します。" & vbCrLf & vbCrLf & "このまま保存してもよろしいですか？" & vbCrLf & vbCrLf & "[はい]で保存、[いいえ]で患者シート画面に戻ります。", "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = vbNo Then
+                                If MessageBox.Show("患者シート [保険種別]７０歳を超えている為、" & vbCrLf & "前期高齢者に該当します。" & vbCrLf & vbCrLf & "このまま保存してもよろしいですか？" & vbCrLf & vbCrLf & "[はい]で保存、[いいえ]で患者シート画面に戻ります。", "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> vbYes Then
                                     .Show()
                                     .年.Focus()
                                     GoTo 患者シートエラー
@@ -154,7 +154,7 @@ Module Module_患者シート
                     If WK_保険種別コード = 3 Then
                         If WK_選択 >= 65 Then
                             If MessageBox.Show("患者シート [保険種別]６５歳を超えている為、" & vbCrLf & "退職者医療に該当しません。" & vbCrLf & vbCrLf & "このまま保存してもよろしいですか？" & vbCrLf & vbCrLf &
-                                               "[はい]で保存、[いいえ]で患者シート画面に戻ります。", "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = vbNo Then
+                                               "[はい]で保存、[いいえ]で患者シート画面に戻ります。", "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> vbYes Then
                                 .Show()
                                 .年.Focus()
                                 GoTo 患者シートエラー
@@ -593,7 +593,7 @@ Module Module_患者シート
                             "このまま保存しますか？" & vbCrLf & "※" &
                                 IIf(Integer.Parse(.同意自日.Text) <= 15, M要加療期間1, M要加療期間2) & "ヶ月後は " & 要加療期間.ToString("ggy年M月d日", CI_jaJP) &
                                 " です。" & vbCrLf, "入力確認",
-                            MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = vbNo Then
+                            MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> vbYes Then
 
                         .Show()
                         .同意至年.Focus()
@@ -615,7 +615,7 @@ Module Module_患者シート
                    Or K発病日 <> .発病日.Text.Trim() Then
                     If MessageBox.Show("傷病シート [発病年月日]が変更されました。" & vbCrLf & vbCrLf &
                                        "このまま保存してもよろしいですか？" & vbCrLf & "[はい]で保存、[いいえ]で傷病シート画面に戻ります。",
-                                       "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = vbNo Then
+                                       "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> vbYes Then
                         .Show()
                         .発病年.Focus()
 
@@ -749,7 +749,7 @@ Module Module_患者シート
                 If .事業所名称.Text.Trim() = "" Then
                     If MessageBox.Show("保険証シート [事業所名称]が入力されていません。" & vbCrLf & vbCrLf _
                                        & "このまま保存してもよろしいですか？" & vbCrLf & "[はい]で保存、[いいえ]で保険証シート画面に戻ります。",
-                                       "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = vbNo Then
+                                       "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> vbYes Then
                         .Show()
                         .事業所名称.Focus()
                         GoTo 保険証シートエラー
@@ -1020,7 +1020,7 @@ Module Module_患者シート
                     If MessageBox.Show("施術シート [初療年月日]と [施術日]が一致しません。" & vbCrLf & vbCrLf _
                                        & "このまま保存してもよろしいですか？" & vbCrLf &
                                        "[はい]で保存、[いいえ]で施術カレンダー画面に戻ります。", "入力確認", MessageBoxButtons.YesNo,
-                                       MessageBoxIcon.Warning) = vbNo Then
+                                       MessageBoxIcon.Warning) <> vbYes Then
                         .Show()
                         .転帰.Focus()
                         GoTo 施術シートエラー
@@ -1170,7 +1170,7 @@ Module Module_患者シート
                     If MessageBox.Show("施術シート [施術日]が [要加療期間]を超えています。" & vbCrLf _
                                        & "このまま保存しますか？" & vbCrLf & "※要加療期間は " & WK要加療期間終了.ToString("ggy年M月d日", CI_jaJP) &
                                        " です。", "入力確認",
-                                    MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = vbNo Then
+                                    MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> vbYes Then
 
                         GoTo 要加療期間エラー
 

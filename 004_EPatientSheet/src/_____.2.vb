@@ -539,7 +539,7 @@ Partial Public Class 印刷シート
     ''' 全印刷: the month's documents this sheet has enabled, straight to the printer.
     ''' </summary>
     Private Sub Btn_全印刷_Click(sender As Object, e As EventArgs) Handles Btn_全印刷.Click
-        If MessageBox.Show("印刷を開始しますが、よろしいですか？", "印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+        If MessageBox.Show("印刷を開始しますが、よろしいですか？", "印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
             Exit Sub
         End If
         If Btn_施術録表面.Enabled Then 施術録("印刷", "MedicalRecord", "施術録（表面）")

@@ -188,7 +188,7 @@ Partial Public Class 患者シート
         ' confirmation needed.
         If 患者名.Enabled Then
             If MessageBox.Show("患者データは保存されていませんが、" & vbCrLf & "このまま終了しても、よろしいですか？",
-                               "終了", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+                               "終了", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
                 e.Cancel = True
             End If
         End If

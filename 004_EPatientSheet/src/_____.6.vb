@@ -526,7 +526,7 @@ Partial Public Class 患者シート
         End If
 
         ' The default button is No, so pressing Enter does not delete.
-        If MessageBox.Show("行削除しますが、よろしいですか？", "行削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.No Then
+        If MessageBox.Show("行削除しますが、よろしいですか？", "行削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
             w_ActiveCtl.Focus()
             Exit Sub
         End If

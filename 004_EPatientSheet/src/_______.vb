@@ -384,11 +384,10 @@ Partial Public Class 患者シート
     End Sub
 
     Private Sub Btn_削除_Click(sender As Object, e As EventArgs) Handles Btn_削除.Click
-        ' Any answer but No continues.
         If MessageBox.Show("データ削除しますが、よろしいですか？" & vbCrLf & vbCrLf &
                            "患者名：" & 患者名.Text, "削除",
                            MessageBoxButtons.YesNo,
-                           MessageBoxIcon.Question) <> DialogResult.No Then
+                           MessageBoxIcon.Question) = DialogResult.Yes Then
             ' The name is checked only after the confirmation, and an empty name stops before any
             ' delete.
             If String.IsNullOrEmpty(患者名.Text.Trim()) Then
@@ -461,7 +460,7 @@ Partial Public Class 患者シート
     Private Sub Btn_保存_Click(sender As Object, e As EventArgs) Handles Btn_保存.Click
         If MessageBox.Show("データ保存しますが、よろしいですか？", "保存",
                            MessageBoxButtons.YesNo,
-                           MessageBoxIcon.Question) <> DialogResult.No Then
+                           MessageBoxIcon.Question) = DialogResult.Yes Then
             If 往療内容エラーチェック() = False Then Exit Sub
 
             If 施術シート設定() = False Then Exit Sub

@@ -70,7 +70,7 @@ Partial Public Class 患者シート
                 ' patient.
                 If MessageBox.Show("この患者データは、他の施術者が管理しています。" & vbNewLine &
                                    "患者データの読込を続行しますか？", "機関ID",
-                                    MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.No Then
+                                    MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
                     Rdr.Close()
                     ToolStripStatusLabel.Text = ""
                     患者ID.SelectAll()

@@ -173,7 +173,7 @@ Public Class 様式印刷
 
     Private Sub Btn_印刷プレビュー_Click(sender As Object, e As EventArgs) Handles Btn_印刷.Click, Btn_プレビュー.Click
         If sender.Name = "Btn_印刷" Then
-            If MessageBox.Show("印刷を開始しますが、よろしいですか？", "印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            If MessageBox.Show("印刷を開始しますが、よろしいですか？", "印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
                 Exit Sub
             End If
             Dim intBuff As Integer

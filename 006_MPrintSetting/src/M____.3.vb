@@ -183,7 +183,7 @@ Partial Public Class M印刷設定
 
 #Region "ボタン処理"
     Private Sub Btn_ESC_Click(sender As Object, e As EventArgs) Handles Btn_ESC.Click
-        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         Close()
     End Sub
@@ -195,7 +195,7 @@ Partial Public Class M印刷設定
         ' Runs Validating on every enabled tab-stop control, so each entered number has its name
         ' looked up before the rows are checked.
         If Not ValidateChildren(ValidationConstraints.Enabled Or ValidationConstraints.TabStop) Then Exit Sub
-        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         '画面情報を退避
         明細格納()
@@ -316,7 +316,7 @@ ERR_SCRL:
     End Sub
 
     Private Sub Btn_行削除_Click(sender As Object, e As EventArgs) Handles Btn_行削除.Click
-        If MessageBox.Show("行削除しますが、よろしいですか？", "行削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.No Then
+        If MessageBox.Show("行削除しますが、よろしいですか？", "行削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
             ActiveControl.Focus()
             Exit Sub
         End If

@@ -141,7 +141,7 @@ Public Class 月次更新
 
         If MessageBox.Show("月次更新を開始しますが、よろしいですか？", _
                            "更新開始", MessageBoxButtons.YesNo, _
-                           MessageBoxIcon.Question) = Windows.Forms.DialogResult.No _
+                           MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes _
                            Then Exit Sub
 
         '更新月のフォルダが既にあれば、更新は中止

@@ -345,7 +345,7 @@ Partial Public Class M福祉番号
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub Btn_ESC_Click(sender As Object, e As EventArgs) Handles Btn_ESC.Click
-        If MessageBox.Show("終了しますが、よろしいですか？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
+        If MessageBox.Show("終了しますが、よろしいですか？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
         Me.Close()
     End Sub
 
@@ -357,7 +357,7 @@ Partial Public Class M福祉番号
     ''' <remarks></remarks>
     Private Sub Btn_F12_Click(sender As Object, e As EventArgs) Handles Btn_F12.Click
         ' The row being edited is stored first so that validation and saving see the current text.
-        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
+        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
 
         '-----------------------------------------------------------------
         '明細にフォーカスがある場合は格納

@@ -31,7 +31,7 @@ Partial Public Class M福祉番号
 
         If MessageBox.Show("行削除しますが、よろしいですか？",
                            "行削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question,
-                           MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
+                           MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
             ActiveControl.Focus()
             Exit Sub
         End If

@@ -97,7 +97,7 @@ Public Class アップデート
   End Sub
 
   Private Sub Btn_中断_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_中断.Click
-    If MessageBox.Show("アップデートを中断しても　よろしいですか？", "アップデート", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.No Then
+    If MessageBox.Show("アップデートを中断しても　よろしいですか？", "アップデート", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) <> System.Windows.Forms.DialogResult.Yes Then
       Exit Sub
     End If
 
@@ -112,7 +112,7 @@ Public Class アップデート
   Private Sub Btn_開始_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_開始.Click
     Dim WK_Path As String = ""
 
-    If MessageBox.Show("アップデートを開始しますが　よろしいですか？", "アップデート開始", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
+    If MessageBox.Show("アップデートを開始しますが　よろしいですか？", "アップデート開始", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> System.Windows.Forms.DialogResult.Yes Then
       Exit Sub
     End If
 

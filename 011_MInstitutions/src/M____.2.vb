@@ -306,7 +306,7 @@ Partial Public Class M機関登録
         '削除確認
         If MessageBox.Show("データ削除しますが、よろしいですか？", "削除",
                 MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) _
-                = Windows.Forms.DialogResult.No Then Exit Sub
+                <> Windows.Forms.DialogResult.Yes Then Exit Sub
 
         ' An empty name means no record was loaded for this ID. The check runs only after the user
         ' has confirmed.

@@ -4,7 +4,7 @@ Partial Public Class M機関登録
     '登録ボタンが押された時
     Private Sub Btn_F12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Btn_F12.Click
         ' Answering No leaves the form and the database untouched.
-        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then Exit Sub
+        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> System.Windows.Forms.DialogResult.Yes Then Exit Sub
 
         StatusBarLabel.Text = "入力エラーチェック中..."
 

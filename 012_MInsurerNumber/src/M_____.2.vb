@@ -332,7 +332,7 @@ Partial Public Class M保険者番号
     '#   ESCキー押下
     '###################################################################
     Private Sub Btn_ESC_Click(sender As Object, e As EventArgs) Handles Btn_ESC.Click
-        If MessageBox.Show("終了しますが、よろしいですか？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+        If MessageBox.Show("終了しますが、よろしいですか？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
             Exit Sub
         Else
             Me.Close()
@@ -348,7 +348,7 @@ Partial Public Class M保険者番号
         Dim TmpVal4 As Integer
 
         '確認メッセージ
-        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
             Exit Sub
         End If
 
@@ -502,7 +502,7 @@ Partial Public Class M保険者番号
         Dim RowNo As Integer
         Dim RowWk As Integer
 
-        If MessageBox.Show("行削除しますが、よろしいですか？", "行削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.No Then
+        If MessageBox.Show("行削除しますが、よろしいですか？", "行削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
             ActiveControl.Focus()
             Exit Sub
         End If

@@ -35,7 +35,7 @@ Public Class M余白設定
     End Sub
 
     Private Sub Btn_ESC_Click(sender As Object, e As EventArgs) Handles Btn_ESC.Click
-        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         Close()
     End Sub
@@ -56,7 +56,7 @@ Public Class M余白設定
             End If
         Next
 
-        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         データ登録()
 

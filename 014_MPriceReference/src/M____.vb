@@ -160,7 +160,7 @@ Partial Public Class M料金参照
 
 #Region "ボタン処理"
     Private Sub Btn_ESC_Click(sender As Object, e As EventArgs) Handles Btn_ESC.Click
-        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         Close()
     End Sub
@@ -177,7 +177,7 @@ Partial Public Class M料金参照
             End If
         Next
 
-        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("データ保存しますが、よろしいですか？", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         StatusBarLabel.Text = "料金データ 保存中..."
         Application.DoEvents()

@@ -41,7 +41,7 @@ Public Class Preview_Frm
     End Sub
 
     Private Sub Btn_印刷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_印刷.Click
-        If MessageBox.Show("印刷を開始しますが、よろしいですか？", "印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+        If MessageBox.Show("印刷を開始しますが、よろしいですか？", "印刷", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then
             Exit Sub
         End If
 

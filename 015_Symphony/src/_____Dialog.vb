@@ -66,7 +66,7 @@ Public Class データ削除Dialog
 
         If MessageBox.Show("データ削除を実行しますが、よろしいですか？" & vbNewLine & vbNewLine &
                                    "【 " & btn.ToString("yyyy年M月") & " 】以前のデータが削除されます。", "データ削除",
-                                   MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+                                   MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
             Cmb_削除年.Focus()
             Exit Sub
         End If

@@ -339,7 +339,7 @@ Re_Read:
         '   患者コピー
         '------------------------------------------------------------------------------------------------------------------------------------
 
-        If MessageBox.Show("患者コピーを開始しますが、よろしいですか？", "患者コピー", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+        If MessageBox.Show("患者コピーを開始しますが、よろしいですか？", "患者コピー", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
             Exit Sub
         End If
 
@@ -404,7 +404,7 @@ Re_Read:
             ' 新規発番　（カレントID)
             z患者ID = Me.患者ID.Text
         Else
-            If MessageBox.Show("患者ID(" & 患者ID.Text & ")は使用されています。" & vbCrLf & "新しいID番号を付けてもよろしいですか？", "患者ID番号", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.No Then
+            If MessageBox.Show("患者ID(" & 患者ID.Text & ")は使用されています。" & vbCrLf & "新しいID番号を付けてもよろしいですか？", "患者ID番号", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> DialogResult.Yes Then
                 ' Declining skips the copy but still releases the target connection.
                 GoTo End_Close
             End If

@@ -353,7 +353,7 @@ Partial Public Class 要加療期間確認
     End Sub
 
     Private Sub Btn_ESC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_ESC.Click
-        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show("終了しますが、よろしいですか？", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         Me.Close()
     End Sub
@@ -379,7 +379,7 @@ Partial Public Class 要加療期間確認
 
     Private Sub Btn_F12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_F12.Click
         If MessageBox.Show("データ保存しますが、よろしいですか？" & vbCrLf _
-                        & "【注意】許可しない患者の施術データは、全てクリアされます。", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+                        & "【注意】許可しない患者の施術データは、全てクリアされます。", "保存", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
         ' Captures ticks on the rows currently shown, which are not yet in Mデータ.
         Call 明細格納()

@@ -121,11 +121,13 @@ Public Class MessageBoxAnswerer
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
+    ''' <summary>An answer that presses the Escape key instead of a button.</summary>
+    Public Const Escape As DialogResult = DialogResult.None
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private ReadOnly defaultAnswer As DialogResult
     Private WithEvents timer As New Timer With {.Interval = 50}
 
-    ''' <param name="answers">The button to press for each box in turn; after the last, defaultAnswer.</param>
+    ''' <param name="answers">The button to press for each box in turn (Escape: the Escape key); after the last, defaultAnswer.</param>
     Public Sub New(Optional defaultAnswer As DialogResult = DialogResult.OK, Optional answers As DialogResult() = Nothing)
         Me.defaultAnswer = defaultAnswer
         If answers IsNot Nothing Then
@@ -142,6 +144,10 @@ Public Class MessageBoxAnswerer
             Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Texts.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
             Dim want As DialogResult = If(answers.Count > 0, answers.Dequeue(), defaultAnswer)
+            If want = Escape Then
+                f.GetType().GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Keys.Escape})
+                Continue For
+            End If
             Dim buttons = f.Controls.OfType(Of Button)().ToList()
             Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = want)
             If b Is Nothing Then b = buttons.FirstOrDefault()

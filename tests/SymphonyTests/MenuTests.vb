@@ -108,4 +108,20 @@ Public Class MenuTests
         Assert.Equal({"201911", "202001", TestLayout.Month}, Directory.GetDirectories(app & "Data").Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
     End Sub
 
+    <Fact>
+    Public Sub EscapeOnTheDataDeleteQuestionKeepsEveryMonth()
+        OpenMenu()
+        Directory.CreateDirectory(app & "Data/201909")
+        Using a As New MessageBoxAnswerer(MessageBoxAnswerer.Escape), d As New FormDriver("データ削除Dialog", Sub(x)
+                                                                                                     Dim dlg = DirectCast(x, データ削除Dialog)
+                                                                                                     dlg.Cmb_削除年.SelectedIndex = 0
+                                                                                                     dlg.Btn_データ削除.PerformClick()
+                                                                                                     dlg.Close()
+                                                                                                 End Sub)
+            f.Btn_データ削除.PerformClick()
+            Assert.Single(a.Texts)
+        End Using
+        Assert.Equal({"201909", TestLayout.Month}, Directory.GetDirectories(app & "Data").Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
+    End Sub
+
 End Class
