@@ -243,7 +243,7 @@ Partial Public Class 施術カレンダー入力
                            MessageBox.Show("[同意／加療期間]に不備があります。" & vbCrLf & "このまま読み込みますか？" & vbCrLf & vbCrLf &
                                            "要加療期間・至が " & 要加療期間E.ToString("ggy年M月d日", CI_jaJP) & " で保存されています。" & vbCrLf &
                                            "※" & IIf(要加療同意期間F.Day <= 15, M要加療期間1, M要加療期間2) & "ヶ月後は " & 要加療期間2.ToString("ggy年M月d日", CI_jaJP) & " です。" & vbCrLf,
-                                           "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then
+                                           "入力確認", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) <> DialogResult.Yes Then
                             画面クリア()
                             Exit Sub
                         End If
@@ -453,7 +453,7 @@ Partial Public Class 施術カレンダー入力
                     ' Btn_リセット is enabled above.
                     Btn_検索.Enabled = False
                     患者ID.Enabled = False
-                    転帰.FindForm()
+                    転帰.Focus()
 
                     ' The Do block runs once. Exit Do ends it after a full load.
                     Exit Do

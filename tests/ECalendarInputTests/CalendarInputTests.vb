@@ -38,6 +38,7 @@ Public Class CalendarInputTests
     ''' </summary>
     Private Sub LoadBehindTheLicenceCheck(f As 施術カレンダー入力)
         AddPatient()
+        f.患者ID.Focus()
         f.患者ID.Text = "0001"
         Using a As New MessageBoxAnswerer(DialogResult.OK)
             Press(f.患者ID, Keys.Enter)
@@ -68,6 +69,8 @@ Public Class CalendarInputTests
             For Each c As Control In { .転帰, .集計月度, .提出回数, .経過所見, .Btn_金額確認, .Btn_保存, .Btn_リセット}
                 c.Enabled = True
             Next
+            .患者ID.Enabled = False
+            .転帰.Focus()
         End With
     End Sub
 
@@ -135,6 +138,20 @@ Public Class CalendarInputTests
         Assert.Equal("経過良好", TestLayout.Query(db, "SELECT 施術経過所見 FROM [E_患者シート（傷病）] WHERE 患者ID='0001'")(0))
         Assert.Equal("4", CStr(TestLayout.Query(db, "SELECT [領収書（日）] FROM E_患者シート WHERE 患者ID='0001'")(0)))
         Assert.False(f.Btn_保存.Enabled)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub F12TypedAfterALoadAsksToSave()
+        Dim f = Open()
+        LoadBehindTheLicenceCheck(f)
+        ' The key goes where the keyboard focus is, as the message loop hands on a WM_KEYDOWN.
+        Dim c = f.ActiveControl
+        Assert.True(c.Enabled, c.Name)
+        Using a As New MessageBoxAnswerer(DialogResult.No)
+            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {Message.Create(c.Handle, &H100, New IntPtr(Keys.F12), IntPtr.Zero)})
+            Assert.Equal({"データ保存しますが、よろしいですか？"}, a.Texts)
+        End Using
         Close(f)
     End Sub
 
