@@ -264,9 +264,9 @@ CREATE TABLE [E_患者シート（往療）] (
 CREATE TABLE [E_患者シート（傷病）] (
   [患者ID] TEXT,
   [発病年月日（年号）] TEXT,
-  [発病年月日（年）] int DEFAULT 0,
-  [発病年月日（月）] int DEFAULT 0,
-  [発病年月日（日）] int DEFAULT 0,
+  [発病年月日（年）] TEXT,
+  [発病年月日（月）] TEXT,
+  [発病年月日（日）] TEXT,
   [初療年月日（年号）] TEXT,
   [初療年月日（年）] int DEFAULT 0,
   [初療年月日（月）] int DEFAULT 0,

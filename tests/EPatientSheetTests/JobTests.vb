@@ -223,6 +223,8 @@ Public Class JobTests
         Assert.Equal("読込一郎", f.患者名.Text)
         Assert.Equal("佐藤宅", f.往療明細_前患家名0.Text)
         Assert.Equal("腰痛症", F傷病シート.傷病名.Text)
+        ' Fill leaves the onset date empty, and it comes back empty.
+        Assert.Equal({"", "", ""}, {F傷病シート.発病年.Text, F傷病シート.発病月.Text, F傷病シート.発病日.Text})
         Assert.Equal("39202015", F保険証シート.保険者番号.Text)
         Assert.Equal("令和", F報告書シート.評価年号.Text)
         ' F1 / 検索: the search dialog's row is picked with Enter.
