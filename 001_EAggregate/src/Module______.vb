@@ -572,8 +572,8 @@ Module Module_集計表共有
                         wしし = row("請求先番号").ToString
                         w法定FLG = row("法定FLG")
                 End Select
-                ' Merges into an existing sheet row with the same 請求先番号 and 施術種別. On a merge any
-                ' non-zero 本人家族FLG counts as 家族, but on first insert only 1 does.
+                ' Merges into an existing sheet row with the same 請求先番号 and 施術種別. On a merge and
+                ' on first insert any non-zero 本人家族FLG counts as 家族.
                 Dim rows = syuDataSet.tbl集計表_支給申請総括票1.Select("保険者番号='" & row("請求先番号") & "' AND (施術種別=" & row("施術種別") & ")")
                 If rows.Length > 0 Then
                     If row("本人家族FLG") = 0 Then
@@ -587,7 +587,7 @@ Module Module_集計表共有
                     End If
                 Else
                     ' The argument order must match the column order of tbl集計表_支給申請総括票1.
-                    syuDataSet.tbl集計表_支給申請総括票1.Rows.Add(row("県番号").ToString, wしし, row("請求先番号").ToString, row("保険者名").ToString, row("施術種別"), IIf(row("本人家族FLG") = 0, row("件数"), 0), IIf(row("本人家族FLG") = 0, row("施術金額"), 0), IIf(row("本人家族FLG") = 1, row("件数"), 0), IIf(row("本人家族FLG") = 1, row("施術金額"), 0), w法定FLG)
+                    syuDataSet.tbl集計表_支給申請総括票1.Rows.Add(row("県番号").ToString, wしし, row("請求先番号").ToString, row("保険者名").ToString, row("施術種別"), IIf(row("本人家族FLG") = 0, row("件数"), 0), IIf(row("本人家族FLG") = 0, row("施術金額"), 0), IIf(row("本人家族FLG") <> 0, row("件数"), 0), IIf(row("本人家族FLG") <> 0, row("施術金額"), 0), w法定FLG)
                 End If
             Next
         End Using
