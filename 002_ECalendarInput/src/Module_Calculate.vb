@@ -825,7 +825,7 @@ Module Module_Calculate
             End If
             ' This is the first part-count 通所 price spread per part, rounded to an Integer. For
             ' example, 1,500 over 5 parts gives 300 per part, whatever visit price each day used.
-            w変形徒手単価 = Convert.ToInt32(T_マ単価0 / Z_部位数)
+            If Z_部位数 > 0 Then w変形徒手単価 = Convert.ToInt32(T_マ単価0 / Z_部位数)
 
             If Z_部位数 > 0 Then
                 s料金数 = r2_1 + r2_2 + r2_3 + r2_4 + r2_5
@@ -1495,26 +1495,29 @@ Module Module_Calculate
                 Catch ex As Exception
                     Exit For
                 End Try
-                zCmd.CommandText = "SELECT @生年月日 FROM [Q_状態記入書・頻回確認（16回以上）] WHERE (患者名='" & Replace(z患者名, "'", "''") & "') AND (機関ID=" & M機関ID & ")"
-                Dim zStr As String = Convert.ToString(zCmd.ExecuteScalar)
-                If String.IsNullOrEmpty(zStr) = False Then
-                    ' The birth date is matched as text, so both sides must use the same format.
-                    If z生年月日 = zStr Then
-                        '生年月日同一の患者名データ　確認
-                        For i As Integer = 4 To 0 Step -1
-                            If String.IsNullOrEmpty(Z状態記入書頻回(i).年号) Then
-                                Z状態記入書頻回(i).年号 = zDay3.ToString("gg", CI_jaJP)
-                                Z状態記入書頻回(i).年 = zDay3.ToString("yy", CI_jaJP).TrimStart("0")
-                                Z状態記入書頻回(i).月 = zDay3.Month
-                                Exit For
-                            End If
-                        Next
+                Try
+                    zCmd.CommandText = "SELECT @生年月日 FROM [Q_状態記入書・頻回確認（16回以上）] WHERE (患者名='" & Replace(z患者名, "'", "''") & "') AND (機関ID=" & M機関ID & ")"
+                    Dim zStr As String = Convert.ToString(zCmd.ExecuteScalar)
+                    If String.IsNullOrEmpty(zStr) = False Then
+                        ' The birth date is matched as text, so both sides must use the same format.
+                        If z生年月日 = zStr Then
+                            '生年月日同一の患者名データ　確認
+                            For i As Integer = 4 To 0 Step -1
+                                If String.IsNullOrEmpty(Z状態記入書頻回(i).年号) Then
+                                    Z状態記入書頻回(i).年号 = zDay3.ToString("gg", CI_jaJP)
+                                    Z状態記入書頻回(i).年 = zDay3.ToString("yy", CI_jaJP).TrimStart("0")
+                                    Z状態記入書頻回(i).月 = zDay3.Month
+                                    Exit For
+                                End If
+                            Next
+                        End If
                     End If
-                End If
-                ' Each month's file has its own connection, closed before the next month is tried.
-                zCmd.Dispose()
-                zCnn.Close()
-                zCnn.Dispose()
+                Finally
+                    ' Each month's file has its own connection, closed before the next month is tried.
+                    zCmd.Dispose()
+                    zCnn.Close()
+                    zCnn.Dispose()
+                End Try
 
                 ' Once slot 0 is set, five months have been found and the search ends.
                 If String.IsNullOrEmpty(Z状態記入書頻回(0).年号) = False Then Exit Sub
