@@ -181,6 +181,7 @@ Friend Module Module_施術カレンダー共有
             End If
             Rdr.Close()
             '-----------------------------
+            Z_負担割合 = 0
             If .db負担割合.Text = "0" Then
                 Z_負担割合 = 1
             End If
