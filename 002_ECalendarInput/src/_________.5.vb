@@ -376,7 +376,7 @@ Partial Public Class 施術カレンダー入力
 
                 ElseIf Ctrl_前患家名(日付).SelectedIndex < 0 Then
 
-                    Ctrl_日(日付).BackColor = Color.Khaki
+                    Ctrl_日(日付).BackColor = Color.IndianRed
 
                 End If
 
