@@ -79,6 +79,7 @@ Partial Public Class 施術カレンダー入力
             '文字列をバイト型配列に変換
             Dim stB() As Byte = System.Text.Encoding.GetEncoding(932).GetBytes(sender.Text)
             'バイト型配列を制限するバイト数まで取得し、文字列に戻す
+            If System.Text.Encoding.GetEncoding(932).GetByteCount(System.Text.Encoding.GetEncoding(932).GetChars(stB, 0, LimitNum)) > LimitNum Then LimitNum -= 1 ' a cut inside a double-byte character: cut before it
             sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(stB, 0, LimitNum)
             '入力位置をテキストの末尾へ
             sender.SelectionStart = LimitNum
