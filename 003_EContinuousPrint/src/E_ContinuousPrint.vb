@@ -14,15 +14,17 @@ Partial Public Class 連続印刷
                 ' TextChanged, so editing re-enables the lookup.
                 If String.IsNullOrEmpty(lbl_患者名.Text) Then
 
-                    If String.IsNullOrEmpty(txt_患者ID.Text.Trim) Then
+                    ' Empty text, text that is longer than Integer can hold or text that is not all
+                    ' digits, for example after a paste, is reported as an input error.
+                    Dim 患者番号 As Integer
+                    If Not Integer.TryParse(txt_患者ID.Text.Trim, 患者番号) Then
                         MessageBox.Show("患者IDを 確認して下さい", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Exit Sub
                     End If
 
                     ' Zero-pads the typed number to four digits, so "123" becomes "0123" and
-                    ' matches the stored 患者ID text. Integer.Parse throws if the text is longer
-                    ' than Integer can hold or is not all digits, for example after a paste.
-                    txt_患者ID.Text = String.Format("{0:D4}", Integer.Parse(txt_患者ID.Text.Trim))
+                    ' matches the stored 患者ID text.
+                    txt_患者ID.Text = String.Format("{0:D4}", 患者番号)
 
                     Dim count As Integer = 1
                     ' count is the 1-based position of the patient in this ordering and becomes
