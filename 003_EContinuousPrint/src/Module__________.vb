@@ -34,6 +34,12 @@ Module Module_連続印刷共通
         Z_初療日 = 0
         Z_初検料FLG = 0
 
+        Z_まる福種別 = 0
+        Z_まる福自己負担割合 = 0
+        Z_まる福自己負担額 = 0
+        Z_まる福償還払FLG = 0
+        Z_負担割合 = 0
+
         Z_施術別 = 0
         Z_部位数 = 0
         Z_部位数2 = 0
@@ -159,7 +165,7 @@ Module Module_連続印刷共通
             'まる福保険種別
             Z_まる福種別 = Rdr("まる福種別")
 
-            ' Only codes 0 to 3 are copied; any other code leaves the earlier value in place.
+            ' Only codes 0 to 3 are copied; any other code leaves the 0 set at the start.
             If Rdr("（まる福）自己負担") = 0 Then Z_まる福自己負担割合 = 0
             If Rdr("（まる福）自己負担") = 1 Then Z_まる福自己負担割合 = 1
             If Rdr("（まる福）自己負担") = 2 Then Z_まる福自己負担割合 = 2
@@ -179,8 +185,8 @@ Module Module_連続印刷共通
             '負担割合
             Select Case Rdr("負担割合")
                 ' Codes are paired by ratio here, since the pair only matters for the
-                ' public-expense split further down. A code not listed leaves Z_負担割合 unchanged
-                ' from whatever it held before.
+                ' public-expense split further down. A code not listed leaves Z_負担割合 at the 0
+                ' set at the start.
                 Case 0 '１割
                     Z_負担割合 = 1
                 Case 1 '３割
