@@ -548,6 +548,7 @@ Partial Public Class 傷病シート
             Dim bt As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
             ' The text is rebuilt from the first MaxByte bytes and the caret is moved to that
             ' position.
+            If System.Text.Encoding.GetEncoding(932).GetByteCount(System.Text.Encoding.GetEncoding(932).GetChars(bt, 0, MaxByte)) > MaxByte Then MaxByte -= 1 ' a cut inside a double-byte character: cut before it
             Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(bt, 0, MaxByte)
             Sender.SelectionStart = MaxByte
         End If
