@@ -1601,7 +1601,7 @@ Module Module_患者シート
 
         ' ReDim without Preserve resets every row, so the 回数 totals below start from zero on each
         ' call. Row 0 is always the clinic.
-        ReDim 往療Gd内容(15)
+        ReDim 往療Gd内容(16)
 
         ' 施術所
         往療Gd内容(0).行 = "0"
@@ -1684,7 +1684,7 @@ Module Module_患者シート
                     If PTRそば.Ctrl_前患家名(x).SelectedIndex >= 1 Then
                         WK訪問日数 = WK訪問日数 + 1
 
-                        For i As Integer = 0 To 15
+                        For i As Integer = 0 To 往療Gd内容.Length - 1
                             If 往療Gd内容(i).前患家名 = PTRそば.Ctrl_前患家名(x).Text Then
                                 往療Gd内容(i).回数 += 1
                                 Exit For
