@@ -273,7 +273,7 @@ Module Module_患者シート共有
 
                 If .Ctrl_前患家名(I).SelectedIndex > 0 Then
                     Z_施術明細(I).前患家名 = .Ctrl_前患家名(I).Text
-                    Select Case .Ctrl_訪問(I).Text
+                    Select Case IIf(.Ctrl_訪問(I).Checked, .Ctrl_訪問(I).Text, "")
                         Case "訪１"
                             Z_施術明細(I).訪問FLG = 1
                         Case "訪２"
