@@ -52,6 +52,9 @@ Public Class 報告書シート
         ' above would run after it, repainting the checked box MediumBlue over the red set there,
         ' so the generic handler is taken off this one box.
         RemoveHandler chk_交付.CheckedChanged, AddressOf Check_CheckedChanged
+        RemoveHandler 施術報告内容.Enter, AddressOf TextBox_Enter
+        RemoveHandler 施術報告経過.Enter, AddressOf TextBox_Enter
+        RemoveHandler 必要な理由.Enter, AddressOf TextBox_Enter
 
         '年号選択
         Cmd.CommandText = "SELECT * FROM [M_年号] WHERE 現在FLG>0 ORDER BY 現在FLG"
@@ -573,6 +576,7 @@ Public Class 報告書シート
 
             If vnt_maxLen < vnt_maxbyte Then
                 Dim vnt_maxtext() As Byte = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
+                If System.Text.Encoding.GetEncoding(932).GetByteCount(System.Text.Encoding.GetEncoding(932).GetChars(vnt_maxtext, 0, vnt_maxLen)) > vnt_maxLen Then vnt_maxLen -= 1 ' a cut inside a double-byte character: cut before it
 
                 ' Assigning Text raises TextChanged again; the second pass is within the limit, so
                 ' it stops there.
