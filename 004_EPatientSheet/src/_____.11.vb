@@ -214,7 +214,7 @@ Partial Public Class 施術シート
                             If Ctrl_前患家名(w明細No).SelectedIndex > 0 Then
                                 Ctrl_日(w明細No).BackColor = Color.Khaki
                             ElseIf Ctrl_前患家名(w明細No).SelectedIndex < 0 Then
-                                Ctrl_日(w明細No).BackColor = Color.Khaki
+                                Ctrl_日(w明細No).BackColor = Color.IndianRed
                             End If
                         End If
                     End With
@@ -439,7 +439,7 @@ Partial Public Class 施術シート
             Dim bytes As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(sender.Text)
             ' Setting Text raises TextChanged again; the shortened text is within the limit, so
             ' that call does nothing.
-            sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(bytes, 0, BYTES_MAX)
+            sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(bytes, 0, BYTES_MAX - If(sjis.GetByteCount(sjis.GetChars(bytes, 0, BYTES_MAX)) > BYTES_MAX, 1, 0))
 
             sender.SelectionStart = BYTES_MAX
 
