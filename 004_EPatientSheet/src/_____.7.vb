@@ -114,7 +114,8 @@ Partial Public Class 患者シート
         End If
     End Sub
     Private Sub TextBox数値_Validated(ByVal Sender As Object, ByVal e As System.EventArgs)
-        If Not String.IsNullOrEmpty(Sender.Text.Trim) Then
+        Dim w_Val As Decimal
+        If Not String.IsNullOrEmpty(Sender.Text.Trim) AndAlso Decimal.TryParse(CStr(Sender.Text).Trim, w_Val) Then
             ' A value of zero is shown as blank.
             If Decimal.Parse(Sender.Text.trim) = 0 Then
                 Sender.text = ""
@@ -144,6 +145,7 @@ Partial Public Class 患者シート
             Dim w_Byte As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
             ' Setting Text raises this handler again. That pass is within the limit, so it stops
             ' there.
+            If System.Text.Encoding.GetEncoding(932).GetByteCount(System.Text.Encoding.GetEncoding(932).GetChars(w_Byte, 0, w_Max)) > w_Max Then w_Max -= 1 ' a cut inside a double-byte character: cut before it
             Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(w_Byte, 0, w_Max)
             Sender.SelectionStart = w_Max
         End If
