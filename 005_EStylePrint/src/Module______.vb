@@ -284,13 +284,12 @@ Module Module_福井県設定
                 If Not String.IsNullOrEmpty(地域市町村名) Then
                     Dim more As DataRow() = syuDataSet.tbl集計表_福祉総括表.Select("市町村ｺｰﾄﾞ='" & 地域市町村名 & "'")
                     If more.Length > 0 Then
-                        ' These are assignments, not additions. If two burden-holder numbers map
-                        ' to the same municipality, the one processed last replaces the earlier
-                        ' values.
-                        more(0).Item("件数") = Row.Item("件数")
-                        more(0).Item("費用額") = Row.Item("施術合計額")
-                        more(0).Item("一部負担金") = Row.Item("一部負担金")
-                        more(0).Item("まる福負担額") = Row.Item("まる福負担額")
+                        ' These are additions rather than assignments because several
+                        ' burden-holder numbers can map to the same municipality.
+                        more(0).Item("件数") += Row.Item("件数")
+                        more(0).Item("費用額") += Row.Item("施術合計額")
+                        more(0).Item("一部負担金") += Row.Item("一部負担金")
+                        more(0).Item("まる福負担額") += Row.Item("まる福負担額")
                     End If
 
                 End If
@@ -405,7 +404,7 @@ Module Module_福井県設定
                 Retstring = "09"
             Case "坂井市"
                 Retstring = "10"
-            Case "池田市"
+            Case "池田市", "池田町"
                 Retstring = "63"
             Case "美浜市" '福井には存在しないが一応
                 Retstring = "74"
