@@ -334,6 +334,7 @@ Partial Public Class M機関登録
         Catch ex As Exception
             ' OLETxn is a shared field, so it is tested before Rollback.
             If OLETxn IsNot Nothing Then OLETxn.Rollback()
+            StatusBarLabel.Text = ""
             MessageBox.Show("エラーが発生しました。削除処理を中断します。" & vbCrLf & ex.Message, "削除エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()
             Exit Sub
