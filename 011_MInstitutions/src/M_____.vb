@@ -27,7 +27,14 @@ READ:
                 Application.DoEvents()
                 ' The KeyPress filter admits only digits and control keys, so the ID goes into the
                 ' SQL as a parsed integer.
-                Cmd.CommandText = "SELECT * FROM [M_機関] WHERE 機関ID=" & Integer.Parse(機関ID.Text)
+                Dim 機関ID値 As Integer
+                If Not Integer.TryParse(機関ID.Text, 機関ID値) Then
+                    StatusBarLabel.Text = ""
+                    MessageBox.Show("該当する[機関ID]は登録されていません。", "機関ID 不正", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Sender.SelectAll()
+                    Exit Sub
+                End If
+                Cmd.CommandText = "SELECT * FROM [M_機関] WHERE 機関ID=" & 機関ID値
                 Rdr = Cmd.ExecuteReader()
 
                 ' The reader is closed before returning, because the shared command cannot run
