@@ -385,8 +385,8 @@ Partial Public Class M保険者番号
                         VScrollBar.Value = TmpVal3
                         TmpVal2 = TmpVal - TmpVal3
                     End If
-                    Ctrl_CD(TmpVal2).Focus()
-                    Ctrl_CD(TmpVal2).SelectAll()
+                    Ctrl_名称(TmpVal2).Focus()
+                    Ctrl_名称(TmpVal2).SelectAll()
                     Exit Sub
                 End If
 
