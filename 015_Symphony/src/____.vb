@@ -121,6 +121,9 @@ Public Class 月度切替Dialog
         Dim w月度 As String
 
         '▼月度切替
+        If Cmb_月度.SelectedValue Is Nothing Then
+            Exit Sub
+        End If
         w月度 = Date.Parse(Cmb_月度.SelectedValue).ToString("yyyyMM")
 
         '▼ INI(NAME)
