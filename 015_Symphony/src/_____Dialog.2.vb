@@ -66,6 +66,7 @@ Public Class  施術者切替Dialog
     End Sub
 
     Private Sub Btn_施術者切替_Click(sender As Object, e As EventArgs) Handles Btn_施術者切替.Click
+        Dim w_旧機関ID = M機関ID
         M機関ID = Integer.Parse(Cmb_施術者.SelectedValue)
 
         '/** INIファイル書き込み
@@ -77,6 +78,7 @@ Public Class  施術者切替Dialog
         ' WritePrivateProfileString returns zero on failure; the dialog then stays open and M_管理
         ' is left unchanged.
         If w_RC = 0 Then
+            M機関ID = w_旧機関ID
             MessageBox.Show("施術者切替(INIファイル更新)にてエラーが発生しました。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
