@@ -39,10 +39,10 @@ Module Module_患者データコピー共有
          'Begin Trans
          Try
 
-            ' Cmd reads the source rows in レコート追加, and ADO.NET requires a command on a connection
+            ' zCmd runs the deletes, inserts and updates, and ADO.NET requires a command on a connection
             ' with a pending transaction to carry that transaction.
-            OLETxn = Cnn.BeginTransaction
-            Cmd.Transaction = OLETxn
+            OLETxn = zCnn.BeginTransaction
+            zCmd.Transaction = OLETxn
 
             .ToolStripStatusLabel.Text = " 患者データ 追加中..."
             Application.DoEvents()
@@ -152,6 +152,7 @@ Module Module_患者データコピー共有
             OLETxn.Commit()
 
          Catch ex As Exception     'エラー時の処理
+            If Not Rdr Is Nothing AndAlso Not Rdr.IsClosed Then Rdr.Close()
             If Not OLETxn Is Nothing Then OLETxn.Rollback()
             MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & ex.Message, "保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Err.Clear()
@@ -193,8 +194,8 @@ Module Module_患者データコピー共有
             If Rdr.GetName(i) = "患者ID" Then
                zCmd.Parameters.AddWithValue("@P" & i, If(z患者ID, ""))
             ElseIf IsDBNull(Rdr(i)) Then
-               ' DBNull becomes an empty string whatever the column type.
-               zCmd.Parameters.AddWithValue("@P" & i, "")
+               ' DBNull is passed on as NULL whatever the column type.
+               zCmd.Parameters.AddWithValue("@P" & i, DBNull.Value)
             Else
                zCmd.Parameters.AddWithValue("@P" & i, Rdr(i))
             End If

@@ -12,6 +12,7 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly names As New List(Of String)
         Friend ReadOnly Rows As New List(Of Object())
         Private row As Integer = -1
+        Private closed As Boolean
 
         Friend Sub New(r As Mono.Data.Sqlite.SqliteDataReader)
             For i = 0 To r.FieldCount - 1
@@ -82,7 +83,14 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             row = Rows.Count
+            closed = True
         End Sub
+
+        Public ReadOnly Property IsClosed As Boolean
+            Get
+                Return closed
+            End Get
+        End Property
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
