@@ -19,11 +19,12 @@ Partial Public Class 施術カレンダー入力
         Select Case e.KeyCode
             Case Keys.Enter
                 '入力チェック
-                If String.IsNullOrEmpty(患者ID.Text.Trim) Then
+                Dim 患者番号 As Integer
+                If Not Integer.TryParse(患者ID.Text.Trim, 患者番号) Then
                     MessageBox.Show("[患者ID]を確認して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
-                患者ID.Text = String.Format("{0:D4}", Integer.Parse(患者ID.Text.Trim))
+                患者ID.Text = String.Format("{0:D4}", 患者番号)
                 画面クリア()
 患者読込:
                 Do

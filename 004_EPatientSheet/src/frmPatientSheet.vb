@@ -11,12 +11,13 @@ Partial Public Class 患者シート
         ' does nothing.
         Select Case (e.KeyCode)
             Case Keys.Enter
-                If String.IsNullOrEmpty(患者ID.Text.Trim()) Then
+                Dim 患者番号 As Integer
+                If Not Integer.TryParse(患者ID.Text.Trim(), 患者番号) Then
                     MessageBox.Show("[患者ID]を確認して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
 
                 Else
-                    患者ID.Text = String.Format("{0:D4}", Integer.Parse(患者ID.Text.Trim())) '桁数調整
+                    患者ID.Text = String.Format("{0:D4}", 患者番号) '桁数調整
                 End If
 
             Case Keys.F1 '検索

@@ -246,11 +246,12 @@ Partial Public Class 患者コピー
 
         Select Case e.KeyCode
             Case Keys.Enter
-                If String.IsNullOrEmpty(患者ID.Text.Trim) Then
+                Dim 患者番号 As Integer
+                If Not Int32.TryParse(患者ID.Text.Trim, 患者番号) Then
                     MessageBox.Show("[患者ID]を確認して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
-                患者ID.Text = String.Format("{0:D4}", Int32.Parse(患者ID.Text.Trim))
+                患者ID.Text = String.Format("{0:D4}", 患者番号)
 
 ' F1 jumps back here with the search result. That value is used without the padding above.
 Re_Read:
