@@ -383,6 +383,7 @@ Partial Public Class 施術カレンダー入力
                 End If
             End If
         Next
+        RemoveHandler 経過所見.Enter, AddressOf TextBox_Enter
 
         ' 「従事施術者」の項目（チェック）
         ' 従事施術者表示

@@ -139,6 +139,9 @@ Partial Public Class 傷病シート
             End If
         Next
 
+        RemoveHandler レセプト摘要.Enter, AddressOf TextBox_Enter
+        RemoveHandler 紹介状.Enter, AddressOf TextBox_Enter
+
         '施術録と同じものを個別に対応
         AddHandler 傷病名.Enter, AddressOf TextBox_Enter  'テキストボックス内をすべて選択状態の背景色にする
         ' 傷病名 is a ComboBox, so the loop above skips it and its handlers are attached here.

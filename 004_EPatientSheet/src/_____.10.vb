@@ -304,6 +304,7 @@ Partial Public Class 施術シート
                 End If
             End If
         Next Ctl
+        RemoveHandler 経過所見.Enter, AddressOf TextBox_Enter
 
     End Sub
 #End Region
