@@ -1,9 +1,9 @@
 Friend Module Module_施術カレンダー共有
     '【往療】
-    Public 往療Gd内容(15) As 往療内容
+    Public 往療Gd内容(16) As 往療内容
     ''' <summary>
-    ''' One row of the visit grid. 往療Gd内容 is declared with upper bound 15, so it has 16 rows,
-    ''' indexed 0 to 15.
+    ''' One row of the visit grid. 往療Gd内容 is declared with upper bound 16, so it has 17 rows,
+    ''' indexed 0 to 16: the clinic and up to 16 visit places.
     ''' </summary>
     Structure 往療内容
         Public 行 As Integer

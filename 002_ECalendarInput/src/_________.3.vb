@@ -224,10 +224,10 @@ Partial Public Class 施術カレンダー入力
 
         For i = 0 To Ctrl_日.Length - 1
             If Not String.IsNullOrEmpty(Ctrl_前患家名(i).Text) Then
-                ' Scans 16 rows of 往療Gd内容. A name already held stops the scan, and a new name
+                ' Scans every row of 往療Gd内容. A name already held stops the scan, and a new name
                 ' takes the first empty slot and moves to the next day. With no empty slot left
                 ' the save is refused.
-                For k = 0 To 15
+                For k = 0 To 往療Gd内容.Length - 1
                     If Ctrl_前患家名(i).Text = 往療Gd内容(k).前患家名 Then
 
                         If 前患家名(0) = 往療Gd内容(k).前患家名 Then

@@ -90,7 +90,7 @@ Partial Public Class 施術カレンダー入力
                     End If
                     If Rdr("連続発行FLG") = 1 Then Btn_連続発行.Checked = True
                     '往療データ
-                    ReDim 往療Gd内容(15)
+                    ReDim 往療Gd内容(16)
                     往療Gd内容(0).行 = "0"
                     往療Gd内容(0).前患家名 = "施術所"
                     往療Gd内容(0).住所 = M施術所住所

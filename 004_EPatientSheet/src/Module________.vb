@@ -31,7 +31,7 @@ Module Module_患者シート共有
         Public 特別地域 As Integer
     End Structure
 
-    Public 往療Gd内容(15) As 往療内容
+    Public 往療Gd内容(16) As 往療内容
     Public Structure 往療内容
         Public 行 As Integer
         Public 前患家名 As String

@@ -308,7 +308,7 @@ Partial Public Class 施術シート
 
             ' The per-address counts are rebuilt from every row, not adjusted, so a changed
             ' selection is not counted twice.
-            For i As Integer = 0 To 15
+            For i As Integer = 0 To 往療Gd内容.Length - 1
                 往療Gd内容(i).回数 = 0
             Next
             Dim w往数 As Integer = 0
@@ -319,7 +319,7 @@ Partial Public Class 施術シート
                         If Ctrl_前患家名(i).SelectedIndex > 0 Then
                             Ctrl_日(i).BackColor = Color.Khaki
                             w往数 += 1
-                            For kri As Integer = 0 To 15
+                            For kri As Integer = 0 To 往療Gd内容.Length - 1
                                 ' Rows are matched to table entries by address name text. Only the
                                 ' first matching entry is counted.
                                 If 往療Gd内容(kri).前患家名 = Ctrl_前患家名(i).Text Then
@@ -469,7 +469,7 @@ Partial Public Class 施術シート
             End If
             ' Rows are added in table order and only for addresses used at least once.
             Dim w行 As Integer = 0
-            For i As Integer = 0 To 15
+            For i As Integer = 0 To 往療Gd内容.Length - 1
                 If 往療Gd内容(i).回数 <> 0 Then
                     .Rows.Insert(w行, 1)
                     .Item(0, w行).Value = 往療Gd内容(i).前患家名
