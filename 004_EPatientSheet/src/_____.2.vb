@@ -831,9 +831,10 @@ Partial Public Class 印刷シート
     End Sub
 
     Private Sub txt_金額_Leave(Sender As Object, e As EventArgs)
-        If Not String.IsNullOrEmpty(Sender.Text.Trim) Then
-            ' The text must be digits within Integer range, or Parse throws. For example, 12345
-            ' becomes "12,345".
+        Dim w_Val As Integer
+        If Not String.IsNullOrEmpty(Sender.Text.Trim) AndAlso Integer.TryParse(CStr(Sender.Text), w_Val) Then
+            ' Text that is not digits within Integer range, for example after a paste, is left as
+            ' typed. For example, 12345 becomes "12,345".
             Sender.Text = FormatNumber(Integer.Parse(Sender.Text), 0, TriState.True, TriState.UseDefault, TriState.True)
         End If
     End Sub
@@ -929,7 +930,7 @@ Partial Public Class 印刷シート
         sender.Text = sender.Text.Replace(",", "")
     End Sub
     Private Sub TextBox数値_Validated(sender As Object, e As EventArgs)
-        If Not String.IsNullOrEmpty(sender.Text.ToString.Trim) Then
+        If Not String.IsNullOrEmpty(sender.Text.ToString.Trim) AndAlso IsNumeric(sender.Text) Then
             '数値を3位ごとにコンマ区切り
             sender.Text = FormatNumber(sender.Text.Replace(",", ""), 0, TriState.UseDefault, TriState.UseDefault, TriState.True)
         End If

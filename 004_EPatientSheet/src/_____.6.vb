@@ -311,7 +311,8 @@ Partial Public Class 患者シート
 
     ' 往療距離_検証
     Private Sub 往療距離_Validating(Sender As Object, e As System.ComponentModel.CancelEventArgs)
-        If String.IsNullOrEmpty(Sender.Text.Trim) = False AndAlso Convert.ToDouble(M最大距離) < Double.Parse(Sender.Text.Trim) Then
+        Dim w_Val As Double
+        If Double.TryParse(CStr(Sender.Text).Trim, w_Val) AndAlso Convert.ToDouble(M最大距離) < w_Val Then
             MessageBox.Show("往療距離が、最大距離(" & M最大距離 & "Km)を超えています。" & vbCrLf & "訂正して下さい。", "往療", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' Cancelling keeps focus in the field until the distance is within M最大距離.
             e.Cancel = True
@@ -321,8 +322,9 @@ Partial Public Class 患者シート
     ' 往療距離_検証済
     Private Sub 往療距離_Validated(Sender As Object, e As EventArgs)
         Dim wIdx As Integer
+        Dim w_Val As Decimal
 
-        If String.IsNullOrEmpty(Sender.Text.Trim) = False Then
+        If String.IsNullOrEmpty(Sender.Text.Trim) = False AndAlso Decimal.TryParse(CStr(Sender.Text).Trim, w_Val) Then
             ' The slot index is the last character of the control name, so this only works for
             ' single-digit suffixes 0 to 3.
             wIdx = Integer.Parse(Strings.Right(Sender.Name.ToString(), 1))
