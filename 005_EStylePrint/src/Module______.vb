@@ -406,7 +406,7 @@ Module Module_福井県設定
                 Retstring = "10"
             Case "池田市", "池田町"
                 Retstring = "63"
-            Case "美浜市" '福井には存在しないが一応
+            Case "美浜市", "美浜町" '福井には存在しないが一応
                 Retstring = "74"
             Case "高浜町"
                 Retstring = "77"
