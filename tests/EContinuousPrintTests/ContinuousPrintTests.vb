@@ -267,10 +267,13 @@ Public Class ContinuousPrintTests
         Using a As New MessageBoxAnswerer()
             f.txt_患者ID.Text = ""
             Press(f.txt_患者ID, Keys.Enter)
+            ' A pasted ID that is not all digits takes the same message.
+            f.txt_患者ID.Text = "12a"
+            Press(f.txt_患者ID, Keys.Enter)
             f.Btn_施術録表面.PerformClick()
             f.Btn_プレビュー.PerformClick()
             f.Btn_領収書.PerformClick()
-            Assert.Equal({"患者IDを 確認して下さい", "個別印刷する患者を選択して下さい", "[印刷物]を確認してください。", "該当するデータはありません"}, a.Texts)
+            Assert.Equal({"患者IDを 確認して下さい", "患者IDを 確認して下さい", "個別印刷する患者を選択して下さい", "[印刷物]を確認してください。", "該当するデータはありません"}, a.Texts)
         End Using
         Assert.Empty(Printed(app))
         f.Close()

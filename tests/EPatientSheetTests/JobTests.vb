@@ -288,6 +288,34 @@ Public Class JobTests
         Discard(f)
     End Sub
 
+    ''' <summary>All sixteen visit places (4 on screen, the rest scrolled) are listed on 施術シート's days.</summary>
+    <Fact>
+    Public Sub SixteenVisitPlacesAreListedOnTheTreatmentSheet()
+        Dim f = Open()
+        NewPatientBehindTheCheck(f)
+        Fill(f, "施術七郎")
+        f.往療明細_前患家名1.Text = "宅1" : f.往療明細_距離1.Text = "1.0"
+        f.往療明細_前患家名2.Text = "宅2" : f.往療明細_距離2.Text = "1.0"
+        f.往療明細_前患家名3.Text = "宅3" : f.往療明細_距離3.Text = "1.0"
+        For i = 4 To 15
+            M往療明細データ(i).前患家名 = "宅" & i : M往療明細データ(i).距離 = "1.0"
+        Next
+        Using a As New MessageBoxAnswerer(DialogResult.Yes)
+            f.Btn_施術.PerformClick()
+            Assert.Equal(18, F施術シート.Ctrl_前患家名(0).Items.Count)
+            F施術シート.Btn_患者.PerformClick()
+        End Using
+        Discard(f)
+    End Sub
+
+    ''' <summary>傷病シート's byte limit, met inside a double-byte character, keeps the whole characters.</summary>
+    <Fact>
+    Public Sub AByteLimitInsideADoubleByteCharacterKeepsTheWholeCharacters()
+        Open()
+        F傷病シート.業務上その他.Text = "a" & StrDup(6, "あ")       ' 13 bytes; byte 12 is the first half of the last あ
+        Assert.Equal("a" & StrDup(5, "あ"), F傷病シート.業務上その他.Text)
+    End Sub
+
     ''' <summary>Leaving a field as the user does (its Validated handlers).</summary>
     Private Shared Sub Leave(c As Control)
         GetType(Control).GetMethod("OnValidated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})

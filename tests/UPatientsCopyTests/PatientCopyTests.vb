@@ -101,6 +101,8 @@ Public Class PatientCopyTests
         Assert.Equal(",0", TestLayout.Query(Db("202412"), "SELECT 施術経過所見||','||加療期間許可FLG FROM [E_患者シート（傷病）] WHERE 患者ID = '0006'")(0))
         Assert.Equal("0,0", TestLayout.Query(Db("202412"), "SELECT 施術報告書交付FLG||','||[交付日（年）] FROM [E_患者シート（報告書）] WHERE 患者ID = '0006'")(0))
         Assert.Equal("長野市", TestLayout.Query(Db("202412"), "SELECT 住所 FROM [E_患者シート（往療）] WHERE 患者ID = '0006'")(0))
+        ' A NULL is copied as NULL.
+        Assert.Equal(1L, TestLayout.Query(Db("202412"), "SELECT COUNT(*) FROM [E_患者シート（保険証）] WHERE 患者ID = '0006' AND 保険者名 IS NULL")(0))
     End Sub
 
     <Fact>
