@@ -1179,7 +1179,7 @@ Module Module_患者シート
 
             End If
 
-            ' #1209  施術者名と施術番号の整合性チェック
+            ' 施術者名と施術番号の整合性チェック
             Dim intV施術者番 As Integer
             ' Blank practitioner numbers are skipped, and 9 is always accepted. Any other number
             ' must index a non-empty entry of M従事施術者名 from 1 upward, so index 0 is never accepted.
@@ -1538,7 +1538,7 @@ Module Module_患者シート
                             .Ctrl_日(x).BackColor = Color.IndianRed
 
                         Else
-                            If .Ctrl_前患家名(x).SelectedIndex = 0 Then     ''#1146 (2)
+                            If .Ctrl_前患家名(x).SelectedIndex = 0 Then
                                 .Ctrl_日(x).BackColor = Color.LightGreen    ' 施術所の場合
                             Else
                                 .Ctrl_日(x).BackColor = Color.Khaki
@@ -1668,7 +1668,7 @@ Module Module_患者シート
                             PTRそば.Ctrl_訪問(x).Font = New Font(PTRそば.KH訪問.Font.Name, 11, FontStyle.Regular)
                             PTRそば.Ctrl_訪問(x).BackColor = SystemColors.Control
                         Else
-                            PTRそば.Ctrl_訪問(x).Visible = True '#1144
+                            PTRそば.Ctrl_訪問(x).Visible = True
                         End If
 
                     End If

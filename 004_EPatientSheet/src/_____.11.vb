@@ -53,7 +53,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 施術A_CheckedChanged(ByVal Sender As Object, ByVal e As System.EventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         If 画面制御FLG.Text <> "1" Then
             ' "A" marks that this handler is running, so the B handler ignores the B check it sets
             ' below; it also stops this handler from running again for that change.
@@ -173,7 +173,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 施術B_CheckedChanged(ByVal Sender As System.Object, ByVal e As System.EventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         If 画面制御FLG.Text <> "1" AndAlso 画面制御FLG.Text <> "A" Then
             Dim w明細No As Integer = Sender.Tag
             If Sender.Checked = True Then
@@ -249,7 +249,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 施術C_CheckedChanged(ByVal Sender As System.Object, ByVal e As System.EventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         '施術C用　変更時
         If 画面制御FLG.Text <> "1" Then
             Dim w明細No As Integer = Sender.Tag
@@ -269,7 +269,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 前患家名_KeyDown(ByVal Sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         Select Case e.KeyCode
             Case Keys.Delete
                 ' Delete picks index 0 (no prior home). The index-change handler then hides and
@@ -279,7 +279,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 前患家名_SelectedIndexChanged(ByVal Sender As System.Object, ByVal e As System.EventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         '前患家名　変更時
         If 画面制御FLG.Text <> "1" Then
             Dim w明細No As Integer = Sender.Tag
@@ -339,7 +339,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 訪問_Click(ByVal sender As Object, ByVal e As EventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         Dim w明細No As Integer = sender.Tag
         ' The caption cycles 訪問 → 訪１ → 訪２ → 訪３ → 訪４ → 訪問. Any other caption also resets to 訪問 and
         ' unchecks.
@@ -365,7 +365,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 訪問_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         If 画面制御FLG.Text <> "1" Then
             If sender.Checked = True Then
                 sender.Font = New Font(KH訪問.Font.Name, 11, FontStyle.Bold)
@@ -378,7 +378,7 @@ Partial Public Class 施術シート
     End Sub
 
     Private Sub 訪問_VisibleChanged(ByVal Sender As System.Object, ByVal e As System.EventArgs)
-        '###114 コメント追加 Visualバージョン違いの為、Handles削除
+        'Visualバージョン違いの為、Handles削除
         If 画面制御FLG.Text <> "1" Then
             ' A hidden visit toggle is always unchecked, so it cannot stay set on a row without
             ' travel.
