@@ -34,7 +34,7 @@ Public Class CalendarInputTests
 
     ''' <summary>
     ''' Enter on 患者ID 0001: the load clears the screen and stops at the licence check; then the form
-    ''' is set as the load would leave it for this patient (its lines in _________.4.vb).
+    ''' is set as the load would leave it for this patient (its lines in 施術カレンダー入力.患者読込.vb).
     ''' </summary>
     Private Sub LoadBehindTheLicenceCheck(f As 施術カレンダー入力)
         AddPatient()
@@ -194,7 +194,7 @@ Public Class CalendarInputTests
         Close(f)
     End Sub
 
-    ''' <summary>Module__________.vb: a day without a 前患家名 keeps its practitioner number.</summary>
+    ''' <summary>Module_施術カレンダー共有.vb: a day without a 前患家名 keeps its practitioner number.</summary>
     <Fact>
     Public Sub PractitionerNumberIsKeptOnDaysWithoutAPreviousHouse()
         Dim f = Open()
