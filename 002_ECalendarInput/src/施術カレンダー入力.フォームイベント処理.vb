@@ -400,7 +400,7 @@ Partial Public Class 施術カレンダー入力
 
         ToolStripStatusLabel.Text = ""
     End Sub
-    Private Sub 施術シート_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub 施術カレンダー入力_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Return
                 If Me.ActiveControl.Name.ToString = "患者ID" Then
@@ -445,7 +445,7 @@ Partial Public Class 施術カレンダー入力
                 End If
         End Select
     End Sub
-    Private Sub 施術シート_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub 施術カレンダー入力_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' Outside 経過所見, any character typed with Ctrl held is swallowed. In 経過所見, Ctrl+Enter
         ' arrives as a line feed, not Chr(13), so it still inserts a new line.
         If Me.ActiveControl IsNot 経過所見 Then 'Ctrl+Enter以外を無視したいできればEnter自体を無視はしたくない場合
@@ -472,7 +472,7 @@ Partial Public Class 施術カレンダー入力
             End If
         End If
     End Sub
-    Private Sub 施術シート_FormClosed(eventSender As Object, eventArgs As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub 施術カレンダー入力_FormClosed(eventSender As Object, eventArgs As FormClosedEventArgs) Handles Me.FormClosed
         ' Release the command before closing the connection it came from.
         If (Cmd IsNot Nothing) Then Cmd.Dispose()
         If (Cnn IsNot Nothing) Then

@@ -93,7 +93,7 @@ Public Class 報告書シート
     '**************************************************************************************
     '** キー制御（カーソル制御/ショートカットキー）
     '**************************************************************************************
-    Private Sub 傷病シート_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub 報告書シート_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             ' Enterキー
             Case Keys.Enter
@@ -182,7 +182,7 @@ Public Class 報告書シート
         End Select
     End Sub
 
-    Private Sub 傷病シート_FormClosed(eventSender As Object, eventArgs As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub 報告書シート_FormClosed(eventSender As Object, eventArgs As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Closing disposes the form. Navigation only hides it, so its entries survive moving
         ' between screens.
         Me.Dispose()

@@ -339,7 +339,7 @@ Partial Public Class 要加療期間確認
     End Sub
 
     '管理
-    Private Sub M印刷設定_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub 要加療期間確認_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 e.Handled = True
@@ -374,7 +374,7 @@ Partial Public Class 要加療期間確認
     End Sub
 
     ''' <summary>マウスのホイール入力</summary>
-    Private Sub M印刷設定_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
+    Private Sub 要加療期間確認_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
         明細格納()
 
         Dim CL As Integer
@@ -403,7 +403,7 @@ Partial Public Class 要加療期間確認
     End Sub
 
     '終了
-    Private Sub M印刷設定_Frm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub 要加療期間確認_Frm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         If Not Cmd Is Nothing Then Cmd.Dispose()
         If Not Cnn Is Nothing Then
