@@ -823,11 +823,11 @@ Module Module_Calculate
                 w初検料 = CInt(r1_1)
                 w施術区分 = 1
             End If
-            ' This is the first part-count 通所 price spread per part, rounded to an Integer. For
-            ' example, 1,500 over 5 parts gives 300 per part, whatever visit price each day used.
-            If Z_部位数 > 0 Then w変形徒手単価 = Convert.ToInt32(T_マ単価0 / Z_部位数)
 
             If Z_部位数 > 0 Then
+                ' This is the first part-count 通所 price spread per part, rounded to an Integer. For
+                ' example, 1,500 over 5 parts gives 300 per part, whatever visit price each day used.
+                w変形徒手単価 = Convert.ToInt32(T_マ単価0 / Z_部位数)
                 s料金数 = r2_1 + r2_2 + r2_3 + r2_4 + r2_5
                 s面数 = r3_1 + r3_2 + r3_3 + r3_4 + r3_5
                 ' Each flagged part gets every 料金1 day. For example, 300 per part over 8 days

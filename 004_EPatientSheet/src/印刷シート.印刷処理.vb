@@ -832,10 +832,10 @@ Partial Public Class 印刷シート
 
     Private Sub txt_金額_Leave(Sender As Object, e As EventArgs)
         Dim w_Val As Integer
-        If Not String.IsNullOrEmpty(Sender.Text.Trim) AndAlso Integer.TryParse(CStr(Sender.Text), w_Val) Then
+        If Integer.TryParse(CStr(Sender.Text), w_Val) Then
             ' Text that is not digits within Integer range, for example after a paste, is left as
             ' typed. For example, 12345 becomes "12,345".
-            Sender.Text = FormatNumber(Integer.Parse(Sender.Text), 0, TriState.True, TriState.UseDefault, TriState.True)
+            Sender.Text = FormatNumber(w_Val, 0, TriState.True, TriState.UseDefault, TriState.True)
         End If
     End Sub
 #End Region

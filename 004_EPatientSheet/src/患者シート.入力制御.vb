@@ -115,14 +115,14 @@ Partial Public Class 患者シート
     End Sub
     Private Sub TextBox数値_Validated(ByVal Sender As Object, ByVal e As System.EventArgs)
         Dim w_Val As Decimal
-        If Not String.IsNullOrEmpty(Sender.Text.Trim) AndAlso Decimal.TryParse(CStr(Sender.Text).Trim, w_Val) Then
+        If Decimal.TryParse(CStr(Sender.Text).Trim, w_Val) Then
             ' A value of zero is shown as blank.
-            If Decimal.Parse(Sender.Text.trim) = 0 Then
+            If w_Val = 0 Then
                 Sender.text = ""
             Else
                 ' The value is shown with one decimal place, a leading zero and no digit grouping.
                 ' For example, "7" becomes "7.0" and "12.34" becomes "12.3".
-                Sender.Text = FormatNumber(Decimal.Parse(Sender.Text.trim), 1, TriState.True, TriState.False, TriState.False)
+                Sender.Text = FormatNumber(w_Val, 1, TriState.True, TriState.False, TriState.False)
             End If
         End If
     End Sub

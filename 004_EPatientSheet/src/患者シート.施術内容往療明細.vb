@@ -324,16 +324,16 @@ Partial Public Class 患者シート
         Dim wIdx As Integer
         Dim w_Val As Decimal
 
-        If String.IsNullOrEmpty(Sender.Text.Trim) = False AndAlso Decimal.TryParse(CStr(Sender.Text).Trim, w_Val) Then
+        If Decimal.TryParse(CStr(Sender.Text).Trim, w_Val) Then
             ' The slot index is the last character of the control name, so this only works for
             ' single-digit suffixes 0 to 3.
             wIdx = Integer.Parse(Strings.Right(Sender.Name.ToString(), 1))
             ' A zero distance with no patient name is cleared. Any other value is shown with one
             ' decimal place and no digit grouping, so 3 becomes 3.0.
-            If Decimal.Parse(Sender.Text.trim) = 0 AndAlso String.IsNullOrEmpty(Ctrl_前患家名(wIdx).Text) Then
+            If w_Val = 0 AndAlso String.IsNullOrEmpty(Ctrl_前患家名(wIdx).Text) Then
                 Sender.text = ""
             Else
-                Sender.Text = FormatNumber(Decimal.Parse(Sender.Text.trim), 1, TriState.True, TriState.False, TriState.False)
+                Sender.Text = FormatNumber(w_Val, 1, TriState.True, TriState.False, TriState.False)
             End If
         End If
     End Sub
