@@ -23,9 +23,10 @@ Public Class データ削除Dialog
                 履歴データ(i) = 年月Folder(i).Name.Substring(0, 4) & "/" & 年月Folder(i).Name.Substring(4, 2) & "/01"
             End If
         Next
+        履歴データ = Array.FindAll(履歴データ, Function(d) d IsNot Nothing)
 
-        ' The start month comes from the first folder returned, and the count is the number of
-        ' folders.
+        ' The start month comes from the first month folder, and the count is the number of month
+        ' folders ("000000" is not one).
         lbl_履歴.Text = "★" & Date.Parse(履歴データ(0)).ToString("ggy", CI_jaJP) & "年(" & Date.Parse(履歴データ(0)).Year & "年)" & Date.Parse(履歴データ(0)).Month & "月度から、" & (履歴データ.Length).ToString & "ヵ月分のデータ保存されています。"
         ToolStripStatusLabel.Text = ""
     End Sub
@@ -86,8 +87,8 @@ Public Class データ削除Dialog
                 Dim foldername As Integer = 0
                 Integer.TryParse(年月Folder(i).Name, foldername)
                 ' Folder names are compared as yyyyMM integers, and the cutoff month itself is
-                ' included.
-                If btn年月 >= foldername Then
+                ' included. "000000" and a name that is not a number give 0 and are kept.
+                If foldername > 0 AndAlso btn年月 >= foldername Then
                     ' With DoNothing, cancelling a dialog does not throw, so the loop goes on.
                     My.Computer.FileSystem.DeleteDirectory(年月Folder(i).FullName, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.DoNothing)
                     削除件数 += 1

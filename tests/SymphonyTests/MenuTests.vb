@@ -88,7 +88,7 @@ Public Class MenuTests
     <Fact>
     Public Sub DataDeleteRemovesTheMonthsOlderThanTheChosenYears()
         OpenMenu()
-        For Each m In {"201909", "201910", "201911", "202001"}
+        For Each m In {"000000", "201909", "201910", "201911", "202001"}
             Directory.CreateDirectory(app & "Data/" & m)
         Next
         Dim history As String = Nothing
@@ -100,12 +100,12 @@ Public Class MenuTests
                                                                                                   dlg.Btn_データ削除.PerformClick()
                                                                                               End Sub)
             f.Btn_データ削除.PerformClick()
-            ' 5 years before 2024/11, less one month: 2019/10 and older go.
+            ' 5 years before 2024/11, less one month: 2019/10 and older go; 000000 is no month and stays.
             Assert.Contains("【 2019年10月 】以前", a.AllText)
             Assert.Contains("【 2件 】", a.AllText)
         End Using
         Assert.Equal("★令和1年(2019年)9月度から、5ヵ月分のデータ保存されています。", history)
-        Assert.Equal({"201911", "202001", TestLayout.Month}, Directory.GetDirectories(app & "Data").Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
+        Assert.Equal({"000000", "201911", "202001", TestLayout.Month}, Directory.GetDirectories(app & "Data").Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
     End Sub
 
     <Fact>
