@@ -74,9 +74,8 @@ Partial Public Class 傷病シート
         '----------------------------------
         '  同意書区分の制御
         '----------------------------------
-        Select Case M同意傷病名FLG
-            ' Both this block and the next switch on M同意傷病名FLG, so 1 both limits the choice to 同意書
-            ' and locks chk_同意傷病名 on. Any value other than 1 or 9 leaves the controls as designed.
+        Select Case M同意書区分FLG
+            ' Any value other than 1 or 9 leaves the controls as designed.
             Case 1                '同意書だけ出力可能の場合（接骨）
                 Opt_診断書.Enabled = False
                 Opt_その他.Enabled = False

@@ -122,6 +122,7 @@ Module Module_ALL
     Public M福祉償還払連動FLG As Integer = 0
     Public M世帯主本人FLG As Integer = 0
     Public Mまる福償還払FLG As Integer = 0
+    Public M同意書区分FLG As Integer = 0
     Public M同意傷病名FLG As Integer = 0
     Public M要加療期間FLG As Integer = 0
     Public M月次経過所見FLG As Integer = 1
